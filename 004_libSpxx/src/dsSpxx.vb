@@ -1,0 +1,2 @@
+Partial Class dsSpxx
+End Class
