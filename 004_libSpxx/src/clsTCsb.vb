@@ -14,12 +14,15 @@ Public Class clsTCsb
         ByCoId
         ByVvId
         ByPcId
+        [Global] = ByCoId : 有效 = ByCoId
+        LocalComputer = ByPcId : Local = ByPcId : optHandId = ByPcId : Pubshared = ByPcId : AllOperator = ByPcId : All = ByPcId
     End Enum
 
     Public Enum tyTypeCode
         ValueSPLB = 65
         ValueJLDW = 64
         ValueSPYS = 66
+        商品类别 = ValueSPLB : 计量单位 = ValueJLDW : 商品颜色 = ValueSPYS
     End Enum
     ''' <summary>
     ''' gVvCoId and gVvId are pasted unquoted into SQL and row filters, so they must hold numeric
@@ -590,7 +593,7 @@ Public Class clsTCsb
         Return DeleteCsb("33", strVer)
     End Function
 #Region "全局参数（ByVVId）"
-    Public Function InsertGlobalParaMemo(ByVal strParaCode As String, ByVal strParaMemo As String, ByVal erIn As EffectRange) As integer
+    Public Function InsertGlobalParaMemo(ByVal strParaCode As String, ByVal strParaMemo As String, Optional ByVal erIn As EffectRange = EffectRange.ByPcId) As integer
         If erIn = EffectRange.ByCoId Then
             InsertGlobalParaMemoByCoId(strParaCode, strParaMemo)
 
@@ -605,7 +608,7 @@ Public Class clsTCsb
     End Function
 
 
-    Public Function GetGlobalParaMemo(ByVal strParaCode As String, ByVal erIn As EffectRange) As String
+    Public Function GetGlobalParaMemo(ByVal strParaCode As String, Optional ByVal erIn As EffectRange = EffectRange.ByPcId) As String
         If erIn = EffectRange.ByCoId Then
             Return GetGlobalParaMemoByCoId(strParaCode)
 

@@ -99,7 +99,7 @@ Public Class frmHY_HYXX
     End Sub
 
 
-    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         Call btnAdd_Click(sender, e)
     End Sub
 

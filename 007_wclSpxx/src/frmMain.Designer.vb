@@ -13,6 +13,7 @@ Partial Class frmMain
         End If
         MyBase.Dispose(disposing)
     End Sub
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
 

@@ -149,7 +149,7 @@ Partial Public Class frmSP_POS
 
     End Sub
 
-    Private Sub actMyQry(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 我的疑问ToolStripMenuItem.Click
+    Private Sub actMyQry(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 我的疑问ToolStripMenuItem.Click, btnHelp.Click
         Dim frmQry As New wclUser.frmMyHelp
         Try
 
@@ -207,7 +207,7 @@ Partial Public Class frmSP_POS
         End Try
     End Sub
 
-    Private Sub actPay(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 付款ToolStripMenuItem.Click
+    Private Sub actPay(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 付款ToolStripMenuItem.Click, btnPay.Click
         ' Payment is only taken for totals above 0.01. An empty or zero-value sale does nothing.
         If dSpSum > 0.01 Then
             SaveXsxx()
@@ -215,11 +215,11 @@ Partial Public Class frmSP_POS
 
     End Sub
 
-    Private Sub actSaveGdxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 挂单ToolStripMenuItem.Click
+    Private Sub actSaveGdxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 挂单ToolStripMenuItem.Click, btnHang.Click
         SaveGdxx()
     End Sub
 
-    Private Sub actGetGdspxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 解挂ToolStripMenuItem.Click
+    Private Sub actGetGdspxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 解挂ToolStripMenuItem.Click, btnResume.Click
         ' A suspended sale may only be resumed when no sale is in progress, so the current sale is
         ' not overwritten.
         If bSaleState = False Then
@@ -231,11 +231,11 @@ Partial Public Class frmSP_POS
 
     End Sub
 
-    Private Sub actClearAllData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 全清ToolStripMenuItem.Click
+    Private Sub actClearAllData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 全清ToolStripMenuItem.Click, btnDelAll.Click
         ClearAllData()
     End Sub
 
-    Private Sub actSptj(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 统计ToolStripMenuItem.Click
+    Private Sub actSptj(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 统计ToolStripMenuItem.Click, btnCount.Click
         Try
             Dim f As frmSP_TJ_POS = New frmSP_TJ_POS
             f.sBiz = Me.sBiz
@@ -248,12 +248,12 @@ Partial Public Class frmSP_POS
         End Try
     End Sub
 
-    Private Sub actModiNextSpsl(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 数量ToolStripMenuItem.Click
+    Private Sub actModiNextSpsl(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 数量ToolStripMenuItem.Click, btnNum.Click
         txtSl.Focus()
         txtSl.SelectAll()
     End Sub
 
-    Private Sub actModiCurSpsl(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 修改价格ToolStripMenuItem.Click, 修改折扣ToolStripMenuItem.Click
+    Private Sub actModiCurSpsl(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 修改价格ToolStripMenuItem.Click, 修改折扣ToolStripMenuItem.Click, btnModi.Click
         ModiSpxx()
 
     End Sub
@@ -283,7 +283,7 @@ Partial Public Class frmSP_POS
 
     End Sub
 
-    Private Sub actConfig(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 系统设置ToolStripMenuItem.Click
+    Private Sub actConfig(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 系统设置ToolStripMenuItem.Click, btnSetup.Click
         ShowConfig()
     End Sub
 
@@ -315,7 +315,7 @@ Partial Public Class frmSP_POS
         End Try
     End Sub
 
-    Private Sub actDelSpxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub actDelSpxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click, btnDel.Click
         ' The delete is ignored while the quantity box has focus, so the shortcut does not remove
         ' a row while a quantity is being typed.
         If dgMain.CurrentRowIndex >= 0 And Not txtSl.Focused Then
@@ -360,12 +360,12 @@ Partial Public Class frmSP_POS
         Me.Close()
     End Sub
 
-    Private Sub actQrySpxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDown.Click
+    Private Sub actQrySpxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDown.Click, btnQuery.Click
         ShowPosQry("")
     End Sub
 
 
-    Private Sub actHY_Hyxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 会员YToolStripMenuItem.Click
+    Private Sub actHY_Hyxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 会员YToolStripMenuItem.Click, btnVip.Click
         Dim f As Form
 
         Dim Frm As Form
@@ -549,7 +549,7 @@ Partial Public Class frmSP_POS
 
 
     Private Sub 查看资料VToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-                            Handles 查看资料VToolStripMenuItem.Click
+                            Handles 查看资料VToolStripMenuItem.Click, tvVVInfo.DoubleClick
         Dim sParentName, sNodeTag As String
         Dim sParentText, sNodeText As String
         Dim sId As String
@@ -654,6 +654,69 @@ Partial Public Class frmSP_POS
 
     Private Sub SdToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SdToolStripMenuItem.Click
         PosPrintJjd()
+    End Sub
+
+    '交接单:当前VV号今天的销售件数和金额
+    Private Function GetJjdStr() As String
+        Dim dSl As Double = 0, dJe As Decimal = 0, row As DataRow
+        Dim ds As DataSet = sBiz.sSpxxMod.sSpxx.GetQryTjSpxsByVvId(New DataSet, " and a.VV_ID=" & sBiz.sUserMod.gVvUserInfo.VV_ID.ToString & " and a.操作时间>='" & Today.ToString("yyyy-MM-dd") & "'")
+        If ds.Tables.Contains("POS销售商品") Then
+            For Each row In ds.Tables("POS销售商品").Rows
+                If Not IsDBNull(row("销售数量")) Then dSl += CDbl(row("销售数量"))
+                If Not IsDBNull(row("销售总金额")) Then dJe += CDec(row("销售总金额"))
+            Next
+        End If
+        Return "交接单" & vbCrLf & "VV号:" & sBiz.sUserMod.gVvUserInfo.VV_ID.ToString & vbCrLf & "交班时间:" & Now.ToString("yyyy-MM-dd HH:mm") & vbCrLf _
+            & "------------------------------------" & vbCrLf & "今日销售件数:" & dSl.ToString & vbCrLf & "今日销售金额:" & dJe.ToString("F") & vbCrLf
+    End Function
+
+    Private Sub PosPrintJjd()
+        Try
+            Dim strJjd As String = GetJjdStr()
+            Me.sBiz.sLog.AddLog("打印交接单", Me.sBiz.sUserMod.gVvUserInfo.VV_ID.ToString, "")
+            MsgBox(strJjd, MsgBoxStyle.Information, "交接单")
+        Catch ex As Exception
+            PCLASS_B001.pub.clsTTrace.TraceError(ex)
+        End Try
+    End Sub
+
+    '消息数/发送信息:打开消息窗体,选中联系人时预选该联系人
+    Private Sub tsbTlkCount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbTlkCount.Click, 发送信息MToolStripMenuItem.Click
+        Dim f As New wclUser.frmVVTalk
+        Try
+            If clsTTree.GetTreeViewSelectedNodeParentName(tvVVInfo) = "VV_FRIEND" Then
+                f.init(sBiz.sUserMod.sVVUser.GetVVUserInfoByVVId(New libUser.dsVVUserInfo, clsTTree.GetTreeViewSelectedNodeName(tvVVInfo)))
+            ElseIf sender Is 发送信息MToolStripMenuItem Then
+                Exit Sub
+            End If
+            f.sBiz = Me.sBiz
+            f.Owner = Me
+            f.StartPosition = FormStartPosition.CenterParent
+            f.ShowDialog()
+        Catch ex As Exception
+            PCLASS_B001.pub.clsTTrace.TraceError(ex)
+        End Try
+    End Sub
+
+    '销售日期不能晚于今天;离开后回到条码框
+    Private Sub dtpSale_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpSale.Leave
+        If dtpSale.Value.Date > Today Then
+            dtpSale.Value = Today
+            MsgBox("销售日期不能晚于今天", MsgBoxStyle.Information, "提示")
+        End If
+        txtSpbm.Focus()
+        txtSpbm.SelectAll()
+    End Sub
+
+    '恢复上次选择的帮助方式(<< 文字, || 按钮, >> 排行)
+    Private Sub selectHelpKind()
+        Dim s As String = sBiz.sSpxxMod.sCsb.GetGlobalParaMemo("tcHelp.SelectedIndex", clsTCsb.EffectRange.LocalComputer)
+        If IsNumeric(s) AndAlso CInt(s) >= 0 AndAlso CInt(s) < tcHelp.TabCount Then tcHelp.SelectedIndex = CInt(s)
+    End Sub
+
+    Private Sub tcHelp_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tcHelp.SelectedIndexChanged
+        sBiz.sSpxxMod.sCsb.InsertGlobalParaMemo("tcHelp.SelectedIndex", tcHelp.SelectedIndex.ToString, clsTCsb.EffectRange.LocalComputer)
+        txtSpbm.Focus()
     End Sub
 
 End Class

@@ -156,7 +156,7 @@ Partial Class SLogin
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 26.19543!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 73.80457!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel1.Controls.Add(Me.StatusStrip1, 1, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.StatusStrip1, 0, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.PictureBox2, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.GroupBox1, 1, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.gbxKind, 1, 2)

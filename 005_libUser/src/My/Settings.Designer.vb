@@ -47,7 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=db.sposservice.example,9133;Initial Catalog=sq_jalderix;Persist Security Info=True;Us"& _ 
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=sq_jalderix;Persist Security Info=True;Us"& _ 
             "er ID=sq_jalderix;Password=<password>")>  _
         Public ReadOnly Property sq_jalderixConnectionString1() As String
             Get
@@ -58,7 +58,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=db.sposservice.example,9133;Initial Catalog=sq_jalderix;User ID=sq_jalderix;Password=<pa"& _ 
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=sq_jalderix;User ID=sq_jalderix;Password=<pa"& _ 
             "ssword>")>  _
         Public ReadOnly Property sq_jalderixConnectionString() As String
             Get
@@ -68,7 +68,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://sposservice.example/service/s_Sms.asmx"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8731/service/s_Sms.asmx"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl)>  _
         Public ReadOnly Property libUser_srvSms_S_SMS() As String
             Get
@@ -79,7 +79,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://sposservice.example/service/srvSpos.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8731/service/srvSpos.asmx")>  _
         Public ReadOnly Property libUser_srvSpos_srvSpos() As String
             Get
                 Return CType(Me("libUser_srvSpos_srvSpos"),String)
@@ -89,10 +89,36 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://sposservice.example/service/srvSpos.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8731/service/srvSpos.asmx")>  _
         Public ReadOnly Property libUser_srvDns_srvSpos() As String
             Get
                 Return CType(Me("libUser_srvDns_srvSpos"),String)
+            End Get
+        End Property
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public ReadOnly Property SmtpServer() As String
+            Get
+                Return CType(Me("SmtpServer"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("2525")>  _
+        Public ReadOnly Property SmtpPort() As Integer
+            Get
+                Return CType(Me("SmtpPort"),Integer)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("service@sq_jalderix.local")>  _
+        Public ReadOnly Property SmtpFrom() As String
+            Get
+                Return CType(Me("SmtpFrom"),String)
             End Get
         End Property
     End Class

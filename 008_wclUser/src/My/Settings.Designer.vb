@@ -110,7 +110,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=;Initial Catalog=sq_jalderix;Persist Security Info=True;User ID=db_user;Password=YOUR_PASSWORD")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=sq_jalderix;Persist Security Info=True;User ID=db_user;Password=YOUR_PASSWORD")>  _
         Public ReadOnly Property jalderixConnectionString() As String
             Get
                 Return CType(Me("jalderixConnectionString"),String)

@@ -1,0 +1,487 @@
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports PCLASS_B001.pub
+
+Namespace pub
+
+    ''' <summary>
+    ''' 用户: login, defaults of the login forms, rights, VV registration, password change/reset
+    ''' and VV talk. The VV accounts (VVUSERS) live on the remote database.
+    ''' </summary>
+    Partial Public Class clsTBizSpxx
+
+        ''' <summary>密码连续错误的最多次数</summary>
+        Private Const MAX_PWD_RETRY As Integer = 3
+
+#Region "远程数据库"
+        ''' <summary>
+        ''' 远程连接串: the VV user centre connection of libUser (connection string
+        ''' "libUser.My.MySettings.sq_jalderixConnectionString" of the program's config).
+        ''' </summary>
+        Private Function GetRemoteConnString() As String
+            Dim cs As System.Configuration.ConnectionStringSettings = _
+                System.Configuration.ConfigurationManager.ConnectionStrings("libUser.My.MySettings.sq_jalderixConnectionString")
+            If cs Is Nothing OrElse String.IsNullOrEmpty(cs.ConnectionString) Then Return ""
+            Return cs.ConnectionString
+        End Function
+
+        Private Function IsRemoteDbReady() As Boolean
+            Dim strConn As String = GetRemoteConnString()
+            If strConn = "" Then Return False
+            Try
+                Using cnn As New SqlConnection(strConn)
+                    cnn.Open()
+                End Using
+                Return True
+            Catch ex As Exception
+                Return False
+            End Try
+        End Function
+
+        Private Function RemoteExecute(ByVal strSql As String, ByVal ParamArray paras() As SqlParameter) As Integer
+            Using cnn As New SqlConnection(GetRemoteConnString())
+                Using cmd As New SqlCommand(strSql, cnn)
+                    cmd.Parameters.AddRange(paras)
+                    cnn.Open()
+                    Return cmd.ExecuteNonQuery()
+                End Using
+            End Using
+        End Function
+
+        Private Function RemoteFill(ByVal dtIn As DataTable, ByVal strSql As String, ByVal ParamArray paras() As SqlParameter) As Integer
+            Using cnn As New SqlConnection(GetRemoteConnString())
+                Using cmd As New SqlCommand(strSql, cnn)
+                    cmd.Parameters.AddRange(paras)
+                    Using da As New SqlDataAdapter(cmd)
+                        Return da.Fill(dtIn)
+                    End Using
+                End Using
+            End Using
+        End Function
+
+        Private Shared Function Para(ByVal strName As String, ByVal tp As SqlDbType, ByVal oValue As Object) As SqlParameter
+            Dim p As New SqlParameter(strName, tp)
+            If oValue Is Nothing Then
+                p.Value = DBNull.Value
+            Else
+                p.Value = oValue
+            End If
+            Return p
+        End Function
+
+        Private Const SQL_VVUSERS As String = "SELECT VV_ID, CZ_ID, VV_NAME, VV_PWD, VV_MOBILE, VV_TEL, VV_MAIL, ADDR1, ADDR2, ADDR3, ADDR4, ADDR5, CONT, ASK1, ANS1, ASK2, ANS2, ASK3, ANS3, STATE, GRADE, REMAIN, GOLDS, LogIp, LogTime, LogVer, USERGROUP, WORKGROUP, MEMO, QRY_PWD, VV_TEACHER FROM VVUSERS"
+
+        ''' <summary>
+        ''' The VVUSERS row of a login name: the VV number, the mobile number or the user name;
+        ''' Nothing when there is none.
+        ''' </summary>
+        Private Function GetVVUserRowByLogin(ByVal strLogin As String) As libUser.dsVVUserInfo.VVUSERSRow
+            Dim ds As New libUser.dsVVUserInfo
+            Dim strSql As String = SQL_VVUSERS & " WHERE VV_NAME=@LOGIN OR VV_MOBILE=@LOGIN"
+            Dim dId As Decimal
+            Dim paras As New List(Of SqlParameter)
+            paras.Add(Para("@LOGIN", SqlDbType.VarChar, strLogin))
+            If strLogin.Length <= 10 AndAlso Decimal.TryParse(strLogin, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, dId) Then
+                strSql &= " OR VV_ID=@VVID"
+                paras.Add(Para("@VVID", SqlDbType.Decimal, dId))
+            End If
+            RemoteFill(ds.VVUSERS, strSql, paras.ToArray)
+            If ds.VVUSERS.Count = 0 Then Return Nothing
+            ' The VV number wins over a name or mobile that happens to look the same.
+            For Each row As libUser.dsVVUserInfo.VVUSERSRow In ds.VVUSERS.Rows
+                If row.VV_ID.ToString = strLogin Then Return row
+            Next
+            Return ds.VVUSERS(0)
+        End Function
+
+        Private Function GetVVUserRowByField(ByVal strField As String, ByVal strValue As String) As libUser.dsVVUserInfo.VVUSERSRow
+            Dim ds As New libUser.dsVVUserInfo
+            RemoteFill(ds.VVUSERS, SQL_VVUSERS & " WHERE " & strField & "=@V", Para("@V", SqlDbType.VarChar, strValue))
+            If ds.VVUSERS.Count = 0 Then Return Nothing
+            Return ds.VVUSERS(0)
+        End Function
+#End Region
+
+#Region "登录"
+        ''' <summary>
+        ''' 登录窗体的默认值: fills the user (and company) lists with the accounts used on this
+        ''' computer and returns the last user, company, cashier/back office and edition.
+        ''' </summary>
+        Public Function bizUserGetDefaultValues(ByVal coItems As ComboBox.ObjectCollection, ByVal userItems As ComboBox.ObjectCollection) As clsTResult.rltLoginInfo
+            Dim rlt As New clsTResult.rltLoginInfo
+            Dim sCsb As libSpxx.clsTCsb = sSpxxMod.sCsb
+            If Not IsNothing(userItems) Then
+                For Each strUser As String In sCsb.GetVVUserRange()
+                    If strUser <> "" AndAlso Not userItems.Contains(strUser) Then userItems.Add(strUser)
+                Next
+            End If
+            If Not IsNothing(coItems) Then
+                For Each strCo As String In sCsb.GetVVCoRange()
+                    If strCo <> "" AndAlso Not coItems.Contains(strCo) Then coItems.Add(strCo)
+                Next
+            End If
+            rlt.strVVUserID = sCsb.GetVVUserIdDefault()
+            rlt.strVVCoID = sCsb.GetVVCoIdDefault()
+            Dim iType As Integer = CInt(sCsb.GetProgramTypeDefault())
+            If iType <> -1 Then
+                Dim tp As EnumAppType = CType(iType, EnumAppType)
+                rlt.bFrontChecked = (tp = EnumAppType.ShowWssmPos Or tp = EnumAppType.ShowNssmPos Or tp = EnumAppType.ShowSssmPos)
+                rlt.bBackChecked = Not rlt.bFrontChecked
+                If Not rlt.bFrontChecked Then
+                    rlt.bFreChecked = (tp = EnumAppType.sfSssmFre)
+                    rlt.bVipChecked = (tp = EnumAppType.sfSssmVip)
+                    rlt.bNorChecked = Not (rlt.bFreChecked Or rlt.bVipChecked)
+                End If
+            End If
+            Return rlt
+        End Function
+
+        ''' <summary>
+        ''' The program type of a login: the start (DbType) picks WSSM/NSSM/SSSM, the cashier choice
+        ''' picks the POS, and for SSSM back office the edition picks the menu.
+        ''' </summary>
+        Private Function GetAppTypeByLogin(ByVal bFront As Boolean, ByVal bFre As Boolean, ByVal bNor As Boolean, ByVal bVip As Boolean) As EnumAppType
+            Select Case dtMe
+                Case EnumDbType.Lx_Local
+                    If bFront Then Return EnumAppType.ShowWssmPos
+                    Return EnumAppType.ShowWssmSystem
+                Case EnumDbType.Lx_Ncc
+                    If bFront Then Return EnumAppType.ShowNssmPos
+                    Return EnumAppType.ShowNssmSystem
+                Case EnumDbType.Lx_Ssn
+                    If bFront Then Return EnumAppType.ShowSssmPos
+                    If bFre Then Return EnumAppType.sfSssmFre
+                    If bVip Then Return EnumAppType.sfSssmVip
+                    Return EnumAppType.sfSssmNor
+                Case Else
+                    Return EnumAppType.sfUnknow
+            End Select
+        End Function
+
+        Private Function GetVerTypeName(ByVal tp As EnumAppType) As String
+            Select Case tp
+                Case EnumAppType.sfSssmFre : Return "免费版"
+                Case EnumAppType.sfSssmVip : Return "尊贵版"
+                Case EnumAppType.sfSssmNor : Return "普及版"
+                Case EnumAppType.ShowWssmPos, EnumAppType.ShowNssmPos, EnumAppType.ShowSssmPos : Return "收银版"
+                Case Else : Return "标准版"
+            End Select
+        End Function
+
+        ''' <summary>
+        ''' 密码检查: None keeps the login open (empty user, wrong password), Abort closes it after
+        ''' MAX_PWD_RETRY wrong passwords, OK logs the user in: it sets the user, company, AppType and
+        ''' edition, records the login on the VV account and keeps the defaults for the next login.
+        ''' Without the network server the account last used on this computer is checked offline.
+        ''' </summary>
+        Public Function bizUserIsPwdChkPassed(ByVal coItems As ComboBox.ObjectCollection, ByVal userItems As ComboBox.ObjectCollection, _
+                                              ByVal strCoId As String, ByVal strUserId As String, ByVal strPwd As String, _
+                                              ByVal bFront As Boolean, ByVal bFre As Boolean, ByVal bNor As Boolean, ByVal bVip As Boolean, _
+                                              ByRef iRetry As Integer, ByVal strProductVer As String) As DialogResult
+            Return UserPwdCheck(coItems, userItems, strCoId, strUserId, strPwd, bFront, bFre, bNor, bVip, iRetry, strProductVer, False)
+        End Function
+
+        ''' <summary>管理员登录: as bizUserIsPwdChkPassed, and the user must hold the admin right.</summary>
+        Public Function bizUserIsPwdChkAdmPassed(ByVal coItems As ComboBox.ObjectCollection, ByVal userItems As ComboBox.ObjectCollection, _
+                                                 ByVal strCoId As String, ByVal strUserId As String, ByVal strPwd As String, _
+                                                 ByVal bFront As Boolean, ByVal bFre As Boolean, ByVal bNor As Boolean, ByVal bVip As Boolean, _
+                                                 ByRef iRetry As Integer, ByVal strProductVer As String) As DialogResult
+            Return UserPwdCheck(coItems, userItems, strCoId, strUserId, strPwd, bFront, bFre, bNor, bVip, iRetry, strProductVer, True)
+        End Function
+
+        Private Function UserPwdCheck(ByVal coItems As ComboBox.ObjectCollection, ByVal userItems As ComboBox.ObjectCollection, _
+                                      ByVal strCoId As String, ByVal strUserId As String, ByVal strPwd As String, _
+                                      ByVal bFront As Boolean, ByVal bFre As Boolean, ByVal bNor As Boolean, ByVal bVip As Boolean, _
+                                      ByRef iRetry As Integer, ByVal strProductVer As String, ByVal bAdmin As Boolean) As DialogResult
+            strUserId = If(strUserId, "").Trim
+            strCoId = If(strCoId, "").Trim
+            If strCoId = "" Then strCoId = "0"
+            If strUserId = "" Then
+                MsgBox("请输入VV用户", MsgBoxStyle.Information, "系统提示")
+                Return DialogResult.None
+            End If
+            If Not IsNumeric(strCoId) Then
+                MsgBox("单位编号只能是数字", MsgBoxStyle.Information, "系统提示")
+                Return DialogResult.None
+            End If
+
+            Dim rowUser As libUser.dsVVUserInfo.VVUSERSRow = Nothing
+            Dim strPwdEnc As String = sSafe.EnCrypt(strPwd)
+            Dim bPassed As Boolean = False
+            Dim bOnline As Boolean = IsRemoteDbReady()
+            Try
+                If bOnline Then
+                    rowUser = GetVVUserRowByLogin(strUserId)
+                    bPassed = Not IsNothing(rowUser) AndAlso rowUser.VV_PWD = strPwdEnc
+                Else
+                    rowUser = GetVVUserRowOffline(strUserId)
+                    bPassed = Not IsNothing(rowUser) AndAlso rowUser.VV_PWD = strPwdEnc
+                End If
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                MsgBox("登录出错:" & ex.Message, MsgBoxStyle.Exclamation, "系统提示")
+                Return DialogResult.None
+            End Try
+
+            If Not bPassed Then
+                iRetry += 1
+                If iRetry >= MAX_PWD_RETRY Then
+                    MsgBox("密码错误已达" & MAX_PWD_RETRY & "次,程序将退出", MsgBoxStyle.Exclamation, "系统提示")
+                    Return DialogResult.Abort
+                End If
+                MsgBox("用户或密码错误,还可以重试" & (MAX_PWD_RETRY - iRetry) & "次", MsgBoxStyle.Exclamation, "系统提示")
+                Return DialogResult.None
+            End If
+
+            ' 登录成功
+            iRetry = 0
+            Dim strVVId As String = rowUser.VV_ID.ToString
+            sUserMod.gVvUserInfo = rowUser
+            sUserMod.gVVUserID = strVVId
+            sUserMod.gVvCoId = strCoId
+            sSpxxMod.sSpxx.gVvCoId = strCoId
+            sSpxxMod.sSpxx.gVvUserId = strVVId
+            sSpxxMod.sCsb.gVvCoId = strCoId
+            sSpxxMod.sCsb.gVvId = strVVId
+
+            If bAdmin Then
+                If sSpxxMod.sSpxx.IsExistVVAdmin() AndAlso Not sSpxxMod.sSpxx.CheckVVAdminRightByVVId(strVVId) Then
+                    MsgBox("该用户没有管理员权限", MsgBoxStyle.Exclamation, "系统提示")
+                    Return DialogResult.None
+                End If
+            End If
+
+            AppType = GetAppTypeByLogin(bFront, bFre, bNor, bVip)
+            AppInfo.sVerType = GetVerTypeName(AppType)
+            If Not String.IsNullOrEmpty(strProductVer) Then AppInfo.strProductVer = strProductVer
+
+            If bOnline Then
+                Try
+                    Dim host As New PCLASS_C001.pub.clsTHost
+                    RemoteExecute("UPDATE VVUSERS SET LogIp=@IP, LogTime=@TM, LogVer=@VER WHERE VV_ID=@VVID", _
+                                  Para("@IP", SqlDbType.VarChar, host.LocalIp), _
+                                  Para("@TM", SqlDbType.DateTime, Now), _
+                                  Para("@VER", SqlDbType.VarChar, AppInfo.strProductVer), _
+                                  Para("@VVID", SqlDbType.Decimal, rowUser.VV_ID))
+                Catch ex As Exception
+                    clsTTrace.TraceError(ex)
+                End Try
+            End If
+
+            ' 保存默认值
+            Dim sCsb As libSpxx.clsTCsb = sSpxxMod.sCsb
+            sCsb.SetVVUserIdDefault(strUserId)
+            sCsb.SetNewVVUserInfo(strUserId, strVVId & "|" & rowUser.VV_NAME & "|" & rowUser.VV_PWD)
+            sCsb.SetProgramTypeDefault(AppType)
+            If strCoId <> "0" Then
+                sCsb.SetVVCoIdDefault(strCoId)
+                sCsb.SetNewVVCoInfo(strCoId, strCoId)
+            End If
+            If Not IsNothing(userItems) AndAlso Not userItems.Contains(strUserId) Then userItems.Add(strUserId)
+            If Not IsNothing(coItems) AndAlso strCoId <> "0" AndAlso Not coItems.Contains(strCoId) Then coItems.Add(strCoId)
+
+            clsTTrace.TraceInformation("登陆", strVVId, "用户登陆:" & AppType.ToString)
+            Return DialogResult.OK
+        End Function
+
+        ''' <summary>
+        ''' Offline check: the account info this computer kept at its last online login
+        ''' ("VV_ID|VV_NAME|VV_PWD"), as a detached VVUSERS row.
+        ''' </summary>
+        Private Function GetVVUserRowOffline(ByVal strUserId As String) As libUser.dsVVUserInfo.VVUSERSRow
+            Dim infos As Hashtable = sSpxxMod.sCsb.GetVVUserInfos()
+            If Not infos.ContainsKey(strUserId) Then Return Nothing
+            Dim parts() As String = CStr(infos(strUserId)).Split("|"c)
+            If parts.Length < 3 Then Return Nothing
+            Dim ds As New libUser.dsVVUserInfo
+            Dim row As libUser.dsVVUserInfo.VVUSERSRow = ds.VVUSERS.NewVVUSERSRow
+            row.VV_ID = CDec(parts(0))
+            row.VV_NAME = parts(1)
+            row.VV_PWD = parts(2)
+            row.ASK1 = "" : row.ANS1 = "" : row.ASK2 = "" : row.ANS2 = "" : row.ASK3 = "" : row.ANS3 = ""
+            ds.VVUSERS.AddVVUSERSRow(row)
+            Return row
+        End Function
+
+        ''' <summary>
+        ''' 权限检查 after the login: passes while rights are not switched on (EnableRight) or no
+        ''' administrator exists yet. Otherwise a user without a rights row is added without rights
+        ''' (a new user, who must be granted rights) and stopped, and a user without the right for
+        ''' the chosen program (POS: RIGHT1, else RIGHT0) is stopped.
+        ''' </summary>
+        Public Function bizIsUserRightPassed() As Boolean
+            Try
+                Dim sp As libSpxx.clsTSpxx = sSpxxMod.sSpxx
+                If sSpxxMod.sCsb.GetGlobalParaMemo("EnableRight", libSpxx.clsTCsb.EffectRange.Local) <> "YES" Then Return True
+                If Not sp.IsExistVVAdmin() Then Return True
+                Dim strVVId As String = sUserMod.gVVUserID
+                If Not sp.IsExistVVRightByVVId(strVVId) Then
+                    Dim ds As New libSpxx.dsVVRight
+                    Dim row As libSpxx.dsVVRight.VVRIGHTRow = ds.VVRIGHT.NewVVRIGHTRow
+                    row.VV_ID = sUserMod.gVvUserInfo.VV_ID
+                    row.VV_NAME = sUserMod.gVvUserInfo.VV_NAME
+                    row.CO_ID = CDec(sUserMod.gVvCoId)
+                    row.RIGHT0 = 0
+                    row.RIGHT1 = 0
+                    ds.VVRIGHT.AddVVRIGHTRow(row)
+                    sp.InsertVVRight(row)
+                    MsgBox("新用户,请联系管理员分配权限", MsgBoxStyle.Information, "系统提示")
+                    Return False
+                End If
+                Dim bPos As Boolean = (AppType = EnumAppType.ShowWssmPos Or AppType = EnumAppType.ShowNssmPos Or AppType = EnumAppType.ShowSssmPos)
+                Dim bRight As Boolean
+                If bPos Then
+                    bRight = sp.CheckVVPosRightByVVId(strVVId)
+                Else
+                    bRight = sp.CheckVVAdminRightByVVId(strVVId)
+                End If
+                If Not bRight Then
+                    MsgBox("您没有使用该模块的权限,请联系管理员", MsgBoxStyle.Information, "系统提示")
+                End If
+                Return bRight
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                Return False
+            End Try
+        End Function
+#End Region
+
+#Region "注册与密码"
+        ''' <summary>
+        ''' VV用户注册: a new VVUSERS account with a random 8-digit password, sent by SMS to the
+        ''' mobile. Returns the new VV number; submit stays enabled only when it failed.
+        ''' </summary>
+        Public Function bizUserRegByValues(ByVal strName As String, ByVal strMobile As String, ByVal strMail As String, _
+                                           ByVal strQqMsn As String, ByVal strProductVer As String) As clsTResult.rltUserReg
+            Dim rlt As New clsTResult.rltUserReg
+            Try
+                Dim strPwd As String = NewRandomDigits(8)
+                Dim host As New PCLASS_C001.pub.clsTHost
+                RemoteExecute("INSERT INTO VVUSERS (VV_NAME, VV_PWD, VV_MOBILE, VV_MAIL, CONT, ASK1, ANS1, ASK2, ANS2, ASK3, ANS3, STATE, GRADE, REMAIN, GOLDS, LogIp, LogTime, LogVer) " & _
+                              "VALUES (@VV_NAME, @VV_PWD, @VV_MOBILE, @VV_MAIL, @CONT, '', '', '', '', '', '', 0, 0, 0, 0, @LogIp, @LogTime, @LogVer)", _
+                              Para("@VV_NAME", SqlDbType.VarChar, strName.Trim), _
+                              Para("@VV_PWD", SqlDbType.VarChar, sSafe.EnCrypt(strPwd)), _
+                              Para("@VV_MOBILE", SqlDbType.VarChar, strMobile.Trim), _
+                              Para("@VV_MAIL", SqlDbType.VarChar, strMail.Trim), _
+                              Para("@CONT", SqlDbType.VarChar, strQqMsn), _
+                              Para("@LogIp", SqlDbType.VarChar, host.LocalIp), _
+                              Para("@LogTime", SqlDbType.DateTime, Now), _
+                              Para("@LogVer", SqlDbType.VarChar, strProductVer))
+                Dim row As libUser.dsVVUserInfo.VVUSERSRow = GetVVUserRowByField("VV_NAME", strName.Trim)
+                If IsNothing(row) Then
+                    rlt.strReturn = "注册失败,请稍后再试"
+                    rlt.bSubmitEnable = True
+                    Return rlt
+                End If
+                rlt.strVVID = row.VV_ID.ToString
+                Dim strSms As String = ""
+                Try
+                    strSms = sUserMod.sVVUser.SendSms("您的VV号:" & rlt.strVVID & ",密码:" & strPwd, strMobile.Trim, row.VV_ID, row.VV_PWD)
+                Catch ex As Exception
+                    clsTTrace.TraceError(ex)
+                End Try
+                rlt.strReturn = "注册成功,VV号:" & rlt.strVVID & ",密码已发送到手机" & strMobile.Trim & " " & strSms
+                rlt.bSubmitEnable = False
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                rlt.strReturn = "注册失败:" & ex.Message
+                rlt.bSubmitEnable = True
+            End Try
+            Return rlt
+        End Function
+
+        Private Shared rnd As New Random
+        Private Shared Function NewRandomDigits(ByVal iLen As Integer) As String
+            Dim sb As New System.Text.StringBuilder
+            SyncLock rnd
+                For i As Integer = 1 To iLen
+                    sb.Append(rnd.Next(0, 10))
+                Next
+            End SyncLock
+            Return sb.ToString
+        End Function
+
+        ''' <summary>
+        ''' 修改密码 of the logged-in user: the old password must match and the new one be typed
+        ''' twice the same. Returns the rows changed (above 0 done).
+        ''' </summary>
+        Public Function bizUserChangePassword(ByVal strOldPwd As String, ByVal strNewPwd As String, ByVal strConfirmPwd As String) As Integer
+            If IsNothing(sUserMod.gVvUserInfo) Then
+                MsgBox("请先登录", MsgBoxStyle.Information, "系统提示")
+                Return 0
+            End If
+            If strNewPwd.Length = 0 Then
+                MsgBox("新密码不能为空", MsgBoxStyle.Information, "系统提示")
+                Return 0
+            End If
+            If strNewPwd <> strConfirmPwd Then
+                MsgBox("两次输入的新密码不一致", MsgBoxStyle.Information, "系统提示")
+                Return 0
+            End If
+            If sSafe.EnCrypt(strOldPwd) <> sUserMod.gVvUserInfo.VV_PWD Then
+                MsgBox("原密码不正确", MsgBoxStyle.Information, "系统提示")
+                Return 0
+            End If
+            Dim strEnc As String = sSafe.EnCrypt(strNewPwd)
+            Dim i As Integer = sUserMod.sVVUser.PassChg(sUserMod.gVVUserID, strEnc)
+            If i > 0 Then
+                sUserMod.gVvUserInfo.VV_PWD = strEnc
+                sUserMod.gVvUserInfo.AcceptChanges()
+                MsgBox("密码修改成功", MsgBoxStyle.Information, "系统提示")
+            End If
+            Return i
+        End Function
+
+        ''' <summary>
+        ''' 找回密码(手机): sends a 6-digit check code by SMS to the account with this mobile; the
+        ''' code and the VV number come back for the form to check and reset.
+        ''' </summary>
+        Public Function bizHelpSendForgetPwdMobile(ByVal strMobile As String, ByRef strCode As String, ByRef strVVId As String) As clsTResult.rltSmsSend
+            Dim rlt As New clsTResult.rltSmsSend
+            Try
+                Dim row As libUser.dsVVUserInfo.VVUSERSRow = GetVVUserRowByField("VV_MOBILE", strMobile.Trim)
+                If IsNothing(row) Then
+                    rlt.strReturn = "该手机号没有注册"
+                    Return rlt
+                End If
+                strCode = NewRandomDigits(6)
+                strVVId = row.VV_ID.ToString
+                Dim strSms As String = sUserMod.sVVUser.SendSms("您的验证码:" & strCode, strMobile.Trim, row.VV_ID, row.VV_PWD)
+                rlt.iReturn = 1
+                rlt.strReturn = "验证码已发送到手机,请查收 " & strSms
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                rlt.strReturn = "发送失败:" & ex.Message
+            End Try
+            Return rlt
+        End Function
+
+        ''' <summary>找回密码(邮箱): as the mobile version, the code goes by mail.</summary>
+        Public Function bizHelpSendForgetPwdMail(ByVal strMail As String, ByRef strCode As String, ByRef strVVId As String) As clsTResult.rltMailSend
+            Dim rlt As New clsTResult.rltMailSend
+            Try
+                If Not sMail.IsValidEmail(strMail) Then
+                    rlt.strReturn = "邮箱格式不正确"
+                    Return rlt
+                End If
+                Dim row As libUser.dsVVUserInfo.VVUSERSRow = GetVVUserRowByField("VV_MAIL", strMail.Trim)
+                If IsNothing(row) Then
+                    rlt.strReturn = "该邮箱没有注册"
+                    Return rlt
+                End If
+                strCode = NewRandomDigits(6)
+                strVVId = row.VV_ID.ToString
+                sMail.SendMail(strMail, "找回密码验证码", "VV号:" & strVVId & vbCrLf & "您的验证码:" & strCode)
+                rlt.iReturn = 1
+                rlt.strReturn = "验证码已发送到邮箱,请查收"
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                rlt.strReturn = "发送失败:" & ex.Message
+            End Try
+            Return rlt
+        End Function
+#End Region
+
+    End Class
+
+End Namespace

@@ -1,0 +1,28 @@
+#!/usr/bin/env bash
+# Installs what this machine lacks, restores and builds every part in JALDERIX.sln, then runs all tests.
+set -euo pipefail
+cd "$(dirname "$0")"
+
+pkgs=()
+command -v mono >/dev/null 2>&1 || pkgs+=(mono-complete)
+command -v xvfb-run >/dev/null 2>&1 || pkgs+=(xvfb)
+command -v xauth >/dev/null 2>&1 || pkgs+=(xauth)
+if [ ${#pkgs[@]} -gt 0 ]; then
+    apt-get update -qq
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${pkgs[@]}"
+fi
+
+export MONO_IOMAP=all
+dotnet build JALDERIX.sln -nologo -v q
+log=$(mktemp)
+set +e
+xvfb-run -a dotnet test tests/Tests.vbproj --no-build -nologo 2>&1 | tee "$log"
+rc=${PIPESTATUS[0]}
+set -e
+# One plain closing line: "N passed, N failed".
+line=$(grep -E '(Passed|Failed)!' "$log" | tail -n 1)
+passed=$(sed -E 's/.*Passed: *([0-9]+).*/\1/' <<<"$line")
+failed=$(sed -E 's/.*Failed: *([0-9]+).*/\1/' <<<"$line")
+rm -f "$log"
+echo "${passed:-0} passed, ${failed:-0} failed"
+exit "$rc"
