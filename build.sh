@@ -7,6 +7,8 @@ pkgs=()
 command -v mono >/dev/null 2>&1 || pkgs+=(mono-complete)
 command -v xvfb-run >/dev/null 2>&1 || pkgs+=(xvfb)
 command -v xauth >/dev/null 2>&1 || pkgs+=(xauth)
+/usr/bin/python3 -c "import aiosmtpd" >/dev/null 2>&1 || pkgs+=(python3-aiosmtpd)
+command -v gcc >/dev/null 2>&1 || pkgs+=(gcc)
 if [ ${#pkgs[@]} -gt 0 ]; then
     apt-get update -qq
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${pkgs[@]}"

@@ -140,7 +140,6 @@ Partial Public Class dsCnCity
             MyBase.Columns.Add(Me.columnNumberId)
             Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCity)
-            Me.columnNumberId.AllowDBNull = false
             Me.columnNumberId.MaxLength = 12
             Me.columnCity.MaxLength = 15
         End Sub
@@ -167,7 +166,11 @@ Partial Public Class dsCnCity
 
         Public Property NumberId() As String
             Get
-                Return CType(Me(Me.tableCNCITY.NumberIdColumn),String)
+                Try 
+                    Return CType(Me(Me.tableCNCITY.NumberIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 CNCITY 中列 NumberId 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableCNCITY.NumberIdColumn) = value
@@ -179,7 +182,7 @@ Partial Public Class dsCnCity
                 Try 
                     Return CType(Me(Me.tableCNCITY.CityColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“CNCITY”中列“City”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 CNCITY 中列 City 的值为 DBNull。", e)
                 End Try
             End Get
             Set

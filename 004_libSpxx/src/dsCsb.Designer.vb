@@ -210,7 +210,6 @@ Partial Public Class dsCsb
             MyBase.Columns.Add(Me.columnCO_ID)
             Me.columnVV_ID = New Global.System.Data.DataColumn("VV_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVV_ID)
-            Me.columnCS_ID.AllowDBNull = false
             Me.columnCS_ID.MaxLength = 24
             Me.columnCS_TypeCode.MaxLength = 10
             Me.columnCS_TypeName.MaxLength = 50
@@ -241,7 +240,11 @@ Partial Public Class dsCsb
 
         Public Property CS_ID() As String
             Get
-                Return CType(Me(Me.table参数表.CS_IDColumn),String)
+                Try 
+                    Return CType(Me(Me.table参数表.CS_IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 参数表 中列 CS_ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.table参数表.CS_IDColumn) = value
@@ -253,7 +256,7 @@ Partial Public Class dsCsb
                 Try 
                     Return CType(Me(Me.table参数表.CS_TypeCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“参数表”中列“CS_TypeCode”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 参数表 中列 CS_TypeCode 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -266,7 +269,7 @@ Partial Public Class dsCsb
                 Try 
                     Return CType(Me(Me.table参数表.CS_TypeNameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“参数表”中列“CS_TypeName”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 参数表 中列 CS_TypeName 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -279,7 +282,7 @@ Partial Public Class dsCsb
                 Try 
                     Return CType(Me(Me.table参数表.CS_ParaCodeColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“参数表”中列“CS_ParaCode”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 参数表 中列 CS_ParaCode 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -292,7 +295,7 @@ Partial Public Class dsCsb
                 Try 
                     Return CType(Me(Me.table参数表.CS_ParaNameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“参数表”中列“CS_ParaName”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 参数表 中列 CS_ParaName 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -305,7 +308,7 @@ Partial Public Class dsCsb
                 Try 
                     Return CType(Me(Me.table参数表.CS_MemoColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“参数表”中列“CS_Memo”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 参数表 中列 CS_Memo 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -318,7 +321,7 @@ Partial Public Class dsCsb
                 Try 
                     Return CType(Me(Me.table参数表.CS_ModiTimeColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“参数表”中列“CS_ModiTime”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 参数表 中列 CS_ModiTime 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -331,7 +334,7 @@ Partial Public Class dsCsb
                 Try 
                     Return CType(Me(Me.table参数表.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“参数表”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 参数表 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -344,7 +347,7 @@ Partial Public Class dsCsb
                 Try 
                     Return CType(Me(Me.table参数表.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“参数表”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 参数表 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

@@ -140,7 +140,6 @@ Partial Public Class dsDictBusi
             MyBase.Columns.Add(Me.columnBusiId)
             Me.columnBusiName = New Global.System.Data.DataColumn("BusiName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBusiName)
-            Me.columnBusiId.AllowDBNull = false
             Me.columnBusiId.MaxLength = 12
             Me.columnBusiName.MaxLength = 15
         End Sub
@@ -167,7 +166,11 @@ Partial Public Class dsDictBusi
 
         Public Property BusiId() As String
             Get
-                Return CType(Me(Me.tableDICT_BUSI.BusiIdColumn),String)
+                Try 
+                    Return CType(Me(Me.tableDICT_BUSI.BusiIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 DICT_BUSI 中列 BusiId 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableDICT_BUSI.BusiIdColumn) = value
@@ -179,7 +182,7 @@ Partial Public Class dsDictBusi
                 Try 
                     Return CType(Me(Me.tableDICT_BUSI.BusiNameColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“DICT_BUSI”中列“BusiName”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 DICT_BUSI 中列 BusiName 的值为 DBNull。", e)
                 End Try
             End Get
             Set

@@ -220,7 +220,7 @@ Partial Public Class dsHyjf
                 Try 
                     Return CType(Me(Me.tableHYJF.HYIDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYJF”中列“HYID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYJF 中列 HYID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -233,7 +233,7 @@ Partial Public Class dsHyjf
                 Try 
                     Return CType(Me(Me.tableHYJF.USEDSCOREColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYJF”中列“USEDSCORE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYJF 中列 USEDSCORE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -246,7 +246,7 @@ Partial Public Class dsHyjf
                 Try 
                     Return CType(Me(Me.tableHYJF.MEMOINFOColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYJF”中列“MEMOINFO”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYJF 中列 MEMOINFO 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -259,7 +259,7 @@ Partial Public Class dsHyjf
                 Try 
                     Return CType(Me(Me.tableHYJF.CZYColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYJF”中列“CZY”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYJF 中列 CZY 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -272,7 +272,7 @@ Partial Public Class dsHyjf
                 Try 
                     Return CType(Me(Me.tableHYJF.CRDATEColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYJF”中列“CRDATE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYJF 中列 CRDATE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -285,7 +285,7 @@ Partial Public Class dsHyjf
                 Try 
                     Return CType(Me(Me.tableHYJF.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYJF”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYJF 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -298,7 +298,7 @@ Partial Public Class dsHyjf
                 Try 
                     Return CType(Me(Me.tableHYJF.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYJF”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYJF 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

@@ -300,9 +300,7 @@ Partial Public Class dsHyxx
             MyBase.Columns.Add(Me.columnCO_ID)
             Me.columnVV_ID = New Global.System.Data.DataColumn("VV_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVV_ID)
-            Me.columnCZID.AllowDBNull = false
             Me.columnCZID.MaxLength = 24
-            Me.columnID.AllowDBNull = false
             Me.columnID.MaxLength = 50
             Me.columnNAME.MaxLength = 50
             Me.columnCARDTYPE.MaxLength = 10
@@ -335,7 +333,11 @@ Partial Public Class dsHyxx
 
         Public Property CZID() As String
             Get
-                Return CType(Me(Me.tableHYXX.CZIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableHYXX.CZIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 CZID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableHYXX.CZIDColumn) = value
@@ -344,7 +346,11 @@ Partial Public Class dsHyxx
 
         Public Property ID() As String
             Get
-                Return CType(Me(Me.tableHYXX.IDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableHYXX.IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableHYXX.IDColumn) = value
@@ -356,7 +362,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.NAMEColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“NAME”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 NAME 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -369,7 +375,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.CARDTYPEColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“CARDTYPE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 CARDTYPE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -382,7 +388,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.GRADEColumn),Short)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“GRADE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 GRADE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -395,7 +401,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.SCOREColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“SCORE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 SCORE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -408,7 +414,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.MOBILEColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“MOBILE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 MOBILE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -421,7 +427,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.IDCARDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“IDCARD”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 IDCARD 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -434,7 +440,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.ADDRColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“ADDR”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 ADDR 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -447,7 +453,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.STARTDATEColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“STARTDATE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 STARTDATE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -460,7 +466,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.ENDDATEColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“ENDDATE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 ENDDATE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -473,7 +479,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.USEDSCOREColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“USEDSCORE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 USEDSCORE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -486,7 +492,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.USEDCOUNTColumn),Short)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“USEDCOUNT”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 USEDCOUNT 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -499,7 +505,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.MEMOINFOColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“MEMOINFO”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 MEMOINFO 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -512,7 +518,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.CZYColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“CZY”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 CZY 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -525,7 +531,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.USESTATEColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“USESTATE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 USESTATE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -538,7 +544,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -551,7 +557,7 @@ Partial Public Class dsHyxx
                 Try 
                     Return CType(Me(Me.tableHYXX.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“HYXX”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 HYXX 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

@@ -270,7 +270,6 @@ Partial Public Class dsJhd
             MyBase.Columns.Add(Me.columnCO_ID)
             Me.columnVV_ID = New Global.System.Data.DataColumn("VV_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVV_ID)
-            Me.column操作ID.AllowDBNull = false
             Me.column操作ID.MaxLength = 24
             Me.column供货商操作ID.MaxLength = 24
             Me.column仓库操作ID.MaxLength = 24
@@ -302,7 +301,11 @@ Partial Public Class dsJhd
 
         Public Property 操作ID() As String
             Get
-                Return CType(Me(Me.table进货单.操作IDColumn),String)
+                Try 
+                    Return CType(Me(Me.table进货单.操作IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 操作ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.table进货单.操作IDColumn) = value
@@ -314,7 +317,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.供货商操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“供货商操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 供货商操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -327,7 +330,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.仓库操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“仓库操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 仓库操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -340,7 +343,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.进货日期Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“进货日期”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 进货日期 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -353,7 +356,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.应付金额Column),Double)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“应付金额”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 应付金额 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -366,7 +369,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.实付金额Column),Double)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“实付金额”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 实付金额 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -379,7 +382,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.经办人IDColumn),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“经办人ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 经办人ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -392,7 +395,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.原始单据号Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“原始单据号”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 原始单据号 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -405,7 +408,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.优惠金额Column),Double)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“优惠金额”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 优惠金额 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -418,7 +421,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.操作员Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“操作员”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 操作员 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -431,7 +434,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.操作时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“操作时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 操作时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -444,7 +447,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.备注Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“备注”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 备注 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -457,7 +460,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.删除标志Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“删除标志”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 删除标志 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -470,7 +473,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -483,7 +486,7 @@ Partial Public Class dsJhd
                 Try 
                     Return CType(Me(Me.table进货单.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“进货单”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 进货单 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

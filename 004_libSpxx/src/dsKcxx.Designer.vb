@@ -290,7 +290,6 @@ Partial Public Class dsKcxx
             MyBase.Columns.Add(Me.columnVV_ID)
             Me.column商品操作ID = New Global.System.Data.DataColumn("商品操作ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column商品操作ID)
-            Me.column操作ID.AllowDBNull = false
             Me.column操作ID.MaxLength = 24
             Me.column门市编号.MaxLength = 10
             Me.column商品条码.MaxLength = 24
@@ -320,7 +319,11 @@ Partial Public Class dsKcxx
 
         Public Property 操作ID() As String
             Get
-                Return CType(Me(Me.table库存信息.操作IDColumn),String)
+                Try 
+                    Return CType(Me(Me.table库存信息.操作IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 操作ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.table库存信息.操作IDColumn) = value
@@ -332,7 +335,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.门市编号Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“门市编号”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 门市编号 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -345,7 +348,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.商品条码Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“商品条码”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 商品条码 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -358,7 +361,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.原有库存Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“原有库存”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 原有库存 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -371,7 +374,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.变动原因Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“变动原因”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 变动原因 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -384,7 +387,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.变动数量Column),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“变动数量”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 变动数量 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -397,7 +400,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.库存数量Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“库存数量”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 库存数量 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -410,7 +413,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.预设售价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“预设售价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 预设售价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -423,7 +426,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.操作员Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“操作员”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 操作员 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -436,7 +439,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.操作时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“操作时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 操作时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -449,7 +452,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.删除标志Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“删除标志”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 删除标志 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -462,7 +465,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -475,7 +478,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -488,7 +491,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table库存信息.商品操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“库存信息”中列“商品操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 库存信息 中列 商品操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1003,7 +1006,6 @@ Partial Public Class dsKcxx
             MyBase.Columns.Add(Me.columnCO_ID)
             Me.columnVV_ID = New Global.System.Data.DataColumn("VV_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVV_ID)
-            Me.column操作ID.AllowDBNull = false
             Me.column操作ID.MaxLength = 24
             Me.column所属类别.MaxLength = 10
             Me.column商品名称.MaxLength = 100
@@ -1040,7 +1042,11 @@ Partial Public Class dsKcxx
 
         Public Property 操作ID() As String
             Get
-                Return CType(Me(Me.table商品信息.操作IDColumn),String)
+                Try 
+                    Return CType(Me(Me.table商品信息.操作IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 操作ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.table商品信息.操作IDColumn) = value
@@ -1052,7 +1058,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.所属类别Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“所属类别”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 所属类别 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1065,7 +1071,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品名称Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品名称”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品名称 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1078,7 +1084,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品条码Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品条码”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品条码 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1091,7 +1097,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品简码Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品简码”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品简码 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1104,7 +1110,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品单位Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品单位”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品单位 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1117,7 +1123,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.规格型号Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“规格型号”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 规格型号 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1130,7 +1136,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品颜色Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品颜色”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品颜色 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1143,7 +1149,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.预设进价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“预设进价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 预设进价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1156,7 +1162,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.预设售价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“预设售价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 预设售价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1169,7 +1175,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.库存下限Column),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“库存下限”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 库存下限 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1182,7 +1188,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.生产厂商Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“生产厂商”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 生产厂商 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1195,7 +1201,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.是否特价Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“是否特价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 是否特价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1208,7 +1214,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品库存量Column),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品库存量”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品库存量 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1221,7 +1227,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.上次进货价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“上次进货价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 上次进货价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1234,7 +1240,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品保质期Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品保质期”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品保质期 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1247,7 +1253,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品成本价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品成本价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品成本价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1260,7 +1266,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.是否使用Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“是否使用”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 是否使用 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1273,7 +1279,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品折扣Column),Single)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品折扣”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品折扣 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1286,7 +1292,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.会员特价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“会员特价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 会员特价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1299,7 +1305,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.商品特价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“商品特价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 商品特价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1312,7 +1318,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.特价期限Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“特价期限”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 特价期限 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1325,7 +1331,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.开始时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“开始时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 开始时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1338,7 +1344,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.结束时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“结束时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 结束时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1351,7 +1357,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.单项打折Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“单项打折”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 单项打折 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1364,7 +1370,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.销售数量Column),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“销售数量”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 销售数量 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1377,7 +1383,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.备注Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“备注”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 备注 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1390,7 +1396,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.操作员Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“操作员”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 操作员 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1403,7 +1409,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.操作时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“操作时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 操作时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1416,7 +1422,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.删除标志Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“删除标志”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 删除标志 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1429,7 +1435,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.是否不积分Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“是否不积分”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 是否不积分 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1442,7 +1448,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1455,7 +1461,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.table商品信息.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品信息”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品信息 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1822,7 +1828,6 @@ Partial Public Class dsKcxx
             MyBase.Columns.Add(Me.columnKCBDID)
             Me.columnKCBDNAME = New Global.System.Data.DataColumn("KCBDNAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKCBDNAME)
-            Me.columnCZID.AllowDBNull = false
             Me.columnCZID.MaxLength = 24
             Me.columnKCBDNAME.MaxLength = 20
         End Sub
@@ -1849,7 +1854,11 @@ Partial Public Class dsKcxx
 
         Public Property CZID() As String
             Get
-                Return CType(Me(Me.tableDICT_KCBD.CZIDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableDICT_KCBD.CZIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 DICT_KCBD 中列 CZID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableDICT_KCBD.CZIDColumn) = value
@@ -1861,7 +1870,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.tableDICT_KCBD.KCBDIDColumn),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“DICT_KCBD”中列“KCBDID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 DICT_KCBD 中列 KCBDID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -1874,7 +1883,7 @@ Partial Public Class dsKcxx
                 Try 
                     Return CType(Me(Me.tableDICT_KCBD.KCBDNAMEColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“DICT_KCBD”中列“KCBDNAME”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 DICT_KCBD 中列 KCBDNAME 的值为 DBNull。", e)
                 End Try
             End Get
             Set

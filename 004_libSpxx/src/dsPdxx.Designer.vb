@@ -180,8 +180,6 @@ Partial Public Class dsPdxx
             MyBase.Columns.Add(Me.columnCO_ID)
             Me.columnVV_ID = New Global.System.Data.DataColumn("VV_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVV_ID)
-            Me.columnCZY.AllowDBNull = false
-            Me.columnSPTM.AllowDBNull = false
             Me.columnSPTM.MaxLength = 13
         End Sub
 
@@ -207,7 +205,11 @@ Partial Public Class dsPdxx
 
         Public Property CZY() As Integer
             Get
-                Return CType(Me(Me.tablePDXX.CZYColumn),Integer)
+                Try 
+                    Return CType(Me(Me.tablePDXX.CZYColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 PDXX 中列 CZY 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tablePDXX.CZYColumn) = value
@@ -216,7 +218,11 @@ Partial Public Class dsPdxx
 
         Public Property SPTM() As String
             Get
-                Return CType(Me(Me.tablePDXX.SPTMColumn),String)
+                Try 
+                    Return CType(Me(Me.tablePDXX.SPTMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 PDXX 中列 SPTM 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tablePDXX.SPTMColumn) = value
@@ -228,7 +234,7 @@ Partial Public Class dsPdxx
                 Try 
                     Return CType(Me(Me.tablePDXX.PDSLColumn),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“PDXX”中列“PDSL”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 PDXX 中列 PDSL 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -241,7 +247,7 @@ Partial Public Class dsPdxx
                 Try 
                     Return CType(Me(Me.tablePDXX.PDDATEColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“PDXX”中列“PDDATE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 PDXX 中列 PDDATE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -254,7 +260,7 @@ Partial Public Class dsPdxx
                 Try 
                     Return CType(Me(Me.tablePDXX.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“PDXX”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 PDXX 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -267,7 +273,7 @@ Partial Public Class dsPdxx
                 Try 
                     Return CType(Me(Me.tablePDXX.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“PDXX”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 PDXX 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

@@ -250,7 +250,6 @@ Partial Public Class dsSpcg
             MyBase.Columns.Add(Me.columnCO_ID)
             Me.columnVV_ID = New Global.System.Data.DataColumn("VV_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVV_ID)
-            Me.column操作ID.AllowDBNull = false
             Me.column操作ID.MaxLength = 48
             Me.column门市编号.MaxLength = 48
             Me.column商品条码.MaxLength = 48
@@ -281,7 +280,11 @@ Partial Public Class dsSpcg
 
         Public Property 操作ID() As String
             Get
-                Return CType(Me(Me.table商品采购.操作IDColumn),String)
+                Try 
+                    Return CType(Me(Me.table商品采购.操作IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 操作ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.table商品采购.操作IDColumn) = value
@@ -293,7 +296,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.门市编号Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“门市编号”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 门市编号 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -306,7 +309,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.商品条码Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“商品条码”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 商品条码 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -319,7 +322,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.参考进价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“参考进价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 参考进价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -332,7 +335,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.数量Column),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“数量”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 数量 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -345,7 +348,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.上次进价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“上次进价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 上次进价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -358,7 +361,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.操作时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“操作时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 操作时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -371,7 +374,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.操作员Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“操作员”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 操作员 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -384,7 +387,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.删除标志Column),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“删除标志”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 删除标志 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -397,7 +400,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.进货单操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“进货单操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 进货单操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -410,7 +413,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.商品操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“商品操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 商品操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -423,7 +426,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -436,7 +439,7 @@ Partial Public Class dsSpcg
                 Try 
                     Return CType(Me(Me.table商品采购.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品采购”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品采购 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

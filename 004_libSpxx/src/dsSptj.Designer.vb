@@ -220,7 +220,6 @@ Partial Public Class dsSptj
             MyBase.Columns.Add(Me.columnCO_ID)
             Me.columnVV_ID = New Global.System.Data.DataColumn("VV_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVV_ID)
-            Me.column操作ID.AllowDBNull = false
             Me.column操作ID.MaxLength = 24
             Me.column商品操作ID.MaxLength = 24
             Me.column商品条码.MaxLength = 13
@@ -249,7 +248,11 @@ Partial Public Class dsSptj
 
         Public Property 操作ID() As String
             Get
-                Return CType(Me(Me.table商品调价.操作IDColumn),String)
+                Try 
+                    Return CType(Me(Me.table商品调价.操作IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 操作ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.table商品调价.操作IDColumn) = value
@@ -261,7 +264,7 @@ Partial Public Class dsSptj
                 Try 
                     Return CType(Me(Me.table商品调价.商品操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品调价”中列“商品操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 商品操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -274,7 +277,7 @@ Partial Public Class dsSptj
                 Try 
                     Return CType(Me(Me.table商品调价.商品条码Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品调价”中列“商品条码”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 商品条码 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -287,7 +290,7 @@ Partial Public Class dsSptj
                 Try 
                     Return CType(Me(Me.table商品调价.门市编号Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品调价”中列“门市编号”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 门市编号 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -300,7 +303,7 @@ Partial Public Class dsSptj
                 Try 
                     Return CType(Me(Me.table商品调价.原先售价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品调价”中列“原先售价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 原先售价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -313,7 +316,7 @@ Partial Public Class dsSptj
                 Try 
                     Return CType(Me(Me.table商品调价.预设售价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品调价”中列“预设售价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 预设售价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -326,7 +329,7 @@ Partial Public Class dsSptj
                 Try 
                     Return CType(Me(Me.table商品调价.操作时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品调价”中列“操作时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 操作时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -339,7 +342,7 @@ Partial Public Class dsSptj
                 Try 
                     Return CType(Me(Me.table商品调价.删除标志Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品调价”中列“删除标志”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 删除标志 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -352,7 +355,7 @@ Partial Public Class dsSptj
                 Try 
                     Return CType(Me(Me.table商品调价.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品调价”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -365,7 +368,7 @@ Partial Public Class dsSptj
                 Try 
                     Return CType(Me(Me.table商品调价.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“商品调价”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 商品调价 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

@@ -235,7 +235,6 @@ Partial Public Class dsSpxs
             MyBase.Columns.Add(Me.columnCO_ID)
             Me.columnVV_ID = New Global.System.Data.DataColumn("VV_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVV_ID)
-            Me.column操作ID.AllowDBNull = false
             Me.column操作ID.MaxLength = 24
             Me.column备注.MaxLength = 100
             Me.column操作员.MaxLength = 20
@@ -264,7 +263,11 @@ Partial Public Class dsSpxs
 
         Public Property 操作ID() As String
             Get
-                Return CType(Me(Me.tablePOS销售单.操作IDColumn),String)
+                Try 
+                    Return CType(Me(Me.tablePOS销售单.操作IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 操作ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tablePOS销售单.操作IDColumn) = value
@@ -276,7 +279,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售单.销售日期Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售单”中列“销售日期”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 销售日期 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -289,7 +292,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售单.应付金额Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售单”中列“应付金额”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 应付金额 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -302,7 +305,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售单.实付金额Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售单”中列“实付金额”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 实付金额 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -315,7 +318,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售单.备注Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售单”中列“备注”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 备注 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -328,7 +331,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售单.操作员Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售单”中列“操作员”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 操作员 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -341,7 +344,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售单.会员操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售单”中列“会员操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 会员操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -354,7 +357,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售单.操作时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售单”中列“操作时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 操作时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -367,7 +370,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售单.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售单”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -380,7 +383,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售单.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售单”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售单 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -693,7 +696,6 @@ Partial Public Class dsSpxs
             MyBase.Columns.Add(Me.columnCO_ID)
             Me.columnVV_ID = New Global.System.Data.DataColumn("VV_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVV_ID)
-            Me.column操作ID.AllowDBNull = false
             Me.column操作ID.MaxLength = 24
             Me.column销售操作ID.MaxLength = 24
             Me.column商品操作ID.MaxLength = 24
@@ -724,7 +726,11 @@ Partial Public Class dsSpxs
 
         Public Property 操作ID() As String
             Get
-                Return CType(Me(Me.tablePOS销售商品.操作IDColumn),String)
+                Try 
+                    Return CType(Me(Me.tablePOS销售商品.操作IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 操作ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tablePOS销售商品.操作IDColumn) = value
@@ -736,7 +742,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.销售操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“销售操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 销售操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -749,7 +755,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.商品操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“商品操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 商品操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -762,7 +768,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.商品条码Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“商品条码”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 商品条码 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -775,7 +781,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.商品名称Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“商品名称”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 商品名称 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -788,7 +794,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.销售单价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“销售单价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 销售单价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -801,7 +807,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.销售数量Column),Double)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“销售数量”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 销售数量 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -814,7 +820,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.销售总金额Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“销售总金额”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 销售总金额 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -827,7 +833,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.打折率Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“打折率”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 打折率 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -840,7 +846,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.折后金额Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“折后金额”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 折后金额 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -853,7 +859,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.操作员Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“操作员”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 操作员 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -866,7 +872,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.操作时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“操作时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 操作时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -879,7 +885,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.删除标志Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“删除标志”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 删除标志 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -892,7 +898,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.是否不积分Column),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“是否不积分”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 是否不积分 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -905,7 +911,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -918,7 +924,7 @@ Partial Public Class dsSpxs
                 Try 
                     Return CType(Me(Me.tablePOS销售商品.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“POS销售商品”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 POS销售商品 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

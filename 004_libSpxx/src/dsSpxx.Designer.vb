@@ -814,7 +814,7 @@ Partial Public Class dsSpxx
             Me.column操作ID.MaxLength = 24
             Me.column所属类别.MaxLength = 10
             Me.column商品名称.MaxLength = 100
-            Me.column商品条码.MaxLength = 13
+            Me.column商品条码.MaxLength = 18
             Me.column商品简码.MaxLength = 20
             Me.column商品单位.MaxLength = 10
             Me.column规格型号.MaxLength = 30

@@ -195,7 +195,6 @@ Partial Public Class dsUser
             MyBase.Columns.Add(Me.columnUSER_PWD)
             Me.columnIS_ENABLE = New Global.System.Data.DataColumn("IS_ENABLE", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIS_ENABLE)
-            Me.columnUSER_ID.AllowDBNull = false
             Me.columnUSER_ID.MaxLength = 20
             Me.columnUSER_NAME.MaxLength = 50
             Me.columnUSER_DESC.MaxLength = 100
@@ -225,7 +224,11 @@ Partial Public Class dsUser
 
         Public Property USER_ID() As String
             Get
-                Return CType(Me(Me.tableUSERS.USER_IDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableUSERS.USER_IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 USERS 中列 USER_ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableUSERS.USER_IDColumn) = value
@@ -237,7 +240,7 @@ Partial Public Class dsUser
                 Try 
                     Return CType(Me(Me.tableUSERS.USER_NAMEColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“USERS”中列“USER_NAME”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 USERS 中列 USER_NAME 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -250,7 +253,7 @@ Partial Public Class dsUser
                 Try 
                     Return CType(Me(Me.tableUSERS.USER_DESCColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“USERS”中列“USER_DESC”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 USERS 中列 USER_DESC 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -263,7 +266,7 @@ Partial Public Class dsUser
                 Try 
                     Return CType(Me(Me.tableUSERS.GROUP_NAMEColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“USERS”中列“GROUP_NAME”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 USERS 中列 GROUP_NAME 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -276,7 +279,7 @@ Partial Public Class dsUser
                 Try 
                     Return CType(Me(Me.tableUSERS.USER_PWDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“USERS”中列“USER_PWD”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 USERS 中列 USER_PWD 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -289,7 +292,7 @@ Partial Public Class dsUser
                 Try 
                     Return CType(Me(Me.tableUSERS.IS_ENABLEColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“USERS”中列“IS_ENABLE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 USERS 中列 IS_ENABLE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -430,7 +433,6 @@ Partial Public Class dsUser
             MyBase.Columns.Add(Me.columnGROUP_NAME)
             Me.columnGROUP_DESC = New Global.System.Data.DataColumn("GROUP_DESC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGROUP_DESC)
-            Me.columnGROUP_NAME.AllowDBNull = false
             Me.columnGROUP_NAME.MaxLength = 50
             Me.columnGROUP_DESC.MaxLength = 100
         End Sub
@@ -457,7 +459,11 @@ Partial Public Class dsUser
 
         Public Property GROUP_NAME() As String
             Get
-                Return CType(Me(Me.tableUSERGROUP.GROUP_NAMEColumn),String)
+                Try 
+                    Return CType(Me(Me.tableUSERGROUP.GROUP_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 USERGROUP 中列 GROUP_NAME 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableUSERGROUP.GROUP_NAMEColumn) = value
@@ -469,7 +475,7 @@ Partial Public Class dsUser
                 Try 
                     Return CType(Me(Me.tableUSERGROUP.GROUP_DESCColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“USERGROUP”中列“GROUP_DESC”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 USERGROUP 中列 GROUP_DESC 的值为 DBNull。", e)
                 End Try
             End Get
             Set

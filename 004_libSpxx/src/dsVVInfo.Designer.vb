@@ -326,7 +326,6 @@ Partial Public Class dsVVInfo
             Me.columnVV_TEL.MaxLength = 20
             Me.columnVV_MAIL.MaxLength = 30
             Me.columnCONT.MaxLength = 30
-            Me.columnCO_NAME.AllowDBNull = false
             Me.columnCO_NAME.MaxLength = 50
             Me.columnCO_ADDR.MaxLength = 50
             Me.columnCO_BUSI.MaxLength = 100
@@ -362,7 +361,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.VV_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“VV_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 VV_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -375,7 +374,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.VV_GROUPColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“VV_GROUP”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 VV_GROUP 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -388,7 +387,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.VV_NAMEColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“VV_NAME”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 VV_NAME 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -401,7 +400,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.VV_MOBILEColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“VV_MOBILE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 VV_MOBILE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -414,7 +413,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.VV_TELColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“VV_TEL”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 VV_TEL 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -427,7 +426,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.VV_MAILColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“VV_MAIL”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 VV_MAIL 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -440,7 +439,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CONTColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CONT”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CONT 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -453,7 +452,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.IS_STOREColumn),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“IS_STORE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 IS_STORE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -466,7 +465,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.IS_SUPPLIERColumn),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“IS_SUPPLIER”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 IS_SUPPLIER 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -479,7 +478,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.IS_PRODUCERColumn),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“IS_PRODUCER”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 IS_PRODUCER 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -489,7 +488,11 @@ Partial Public Class dsVVInfo
 
         Public Property CO_NAME() As String
             Get
-                Return CType(Me(Me.tableVVINFO.CO_NAMEColumn),String)
+                Try 
+                    Return CType(Me(Me.tableVVINFO.CO_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CO_NAME 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableVVINFO.CO_NAMEColumn) = value
@@ -501,7 +504,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CO_ADDRColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CO_ADDR”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CO_ADDR 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -514,7 +517,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CO_BUSIColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CO_BUSI”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CO_BUSI 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -527,7 +530,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CO_DUTYColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CO_DUTY”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CO_DUTY 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -540,7 +543,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CO_BANKColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CO_BANK”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CO_BANK 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -553,7 +556,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CO_BANKACCOUNTColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CO_BANKACCOUNT”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CO_BANKACCOUNT 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -566,7 +569,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CO_WEBColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CO_WEB”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CO_WEB 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -579,7 +582,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CZYColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CZY”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CZY 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -592,7 +595,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CRDATEColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CRDATE”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CRDATE 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -605,7 +608,7 @@ Partial Public Class dsVVInfo
                 Try 
                     Return CType(Me(Me.tableVVINFO.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVINFO”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVINFO 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

@@ -250,7 +250,6 @@ Partial Public Class dsVVRight
             MyBase.Columns.Add(Me.columnRIGHT9)
             Me.columnCO_ID = New Global.System.Data.DataColumn("CO_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCO_ID)
-            Me.columnVV_ID.AllowDBNull = false
             Me.columnVV_NAME.MaxLength = 30
         End Sub
 
@@ -276,7 +275,11 @@ Partial Public Class dsVVRight
 
         Public Property VV_ID() As Decimal
             Get
-                Return CType(Me(Me.tableVVRIGHT.VV_IDColumn),Decimal)
+                Try 
+                    Return CType(Me(Me.tableVVRIGHT.VV_IDColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 VV_ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableVVRIGHT.VV_IDColumn) = value
@@ -288,7 +291,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.VV_NAMEColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“VV_NAME”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 VV_NAME 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -301,7 +304,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT0Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT0”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT0 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -314,7 +317,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT1Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT1”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT1 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -327,7 +330,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT2Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT2”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT2 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -340,7 +343,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT3Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT3”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT3 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -353,7 +356,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT4Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT4”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT4 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -366,7 +369,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT5Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT5”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT5 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -379,7 +382,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT6Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT6”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT6 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -392,7 +395,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT7Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT7”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT7 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -405,7 +408,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT8Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT8”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT8 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -418,7 +421,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.RIGHT9Column),Byte)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“RIGHT9”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 RIGHT9 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -431,7 +434,7 @@ Partial Public Class dsVVRight
                 Try 
                     Return CType(Me(Me.tableVVRIGHT.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VVRIGHT”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VVRIGHT 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

@@ -240,7 +240,6 @@ Partial Public Class dsVwSpcg
             MyBase.Columns.Add(Me.column进货单操作ID)
             Me.columnCO_ID = New Global.System.Data.DataColumn("CO_ID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCO_ID)
-            Me.column操作ID.AllowDBNull = false
             Me.column操作ID.MaxLength = 48
             Me.column商品操作ID.MaxLength = 24
             Me.column商品名称.MaxLength = 100
@@ -271,7 +270,11 @@ Partial Public Class dsVwSpcg
 
         Public Property 操作ID() As String
             Get
-                Return CType(Me(Me.tableVW_SPXX_SPCG.操作IDColumn),String)
+                Try 
+                    Return CType(Me(Me.tableVW_SPXX_SPCG.操作IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 操作ID 的值为 DBNull。", e)
+                End Try
             End Get
             Set
                 Me(Me.tableVW_SPXX_SPCG.操作IDColumn) = value
@@ -283,7 +286,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.商品操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“商品操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 商品操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -296,7 +299,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.商品名称Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“商品名称”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 商品名称 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -309,7 +312,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.商品条码Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“商品条码”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 商品条码 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -322,7 +325,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.参考进价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“参考进价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 参考进价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -335,7 +338,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.数量Column),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“数量”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 数量 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -348,7 +351,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.上次进价Column),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“上次进价”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 上次进价 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -361,7 +364,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.操作时间Column),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“操作时间”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 操作时间 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -374,7 +377,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.操作员Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“操作员”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 操作员 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -387,7 +390,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.删除标志Column),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“删除标志”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 删除标志 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -400,7 +403,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.进货单操作IDColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“进货单操作ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 进货单操作ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set
@@ -413,7 +416,7 @@ Partial Public Class dsVwSpcg
                 Try 
                     Return CType(Me(Me.tableVW_SPXX_SPCG.CO_IDColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("表“VW_SPXX_SPCG”中列“CO_ID”的值为 DBNull。", e)
+                    Throw New Global.System.Data.StrongTypingException("表 VW_SPXX_SPCG 中列 CO_ID 的值为 DBNull。", e)
                 End Try
             End Get
             Set

@@ -1,3 +1,4 @@
+Namespace Global.rptSpxx
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmTJ_XSLR_DAY
     Inherits System.Windows.Forms.Form
@@ -832,3 +833,4 @@ Partial Class frmTJ_XSLR_DAY
     Friend WithEvents Label28 As System.Windows.Forms.Label
 
 End Class
+End Namespace

@@ -1,5 +1,6 @@
 Imports libSpxx
 Imports bizSpxx
+Namespace Global.rptSpxx
 Public Class frmTJ_XSLR_DAY
     Inherits System.Windows.Forms.Form
     ''' <summary>
@@ -75,3 +76,4 @@ Public Class frmTJ_XSLR_DAY
         sBiz.bizEvtDateKindChanged(Me.cbxKind, Me.dtpStart, Me.dtpEnd)
     End Sub
 End Class
+End Namespace

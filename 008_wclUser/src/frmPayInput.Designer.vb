@@ -53,7 +53,7 @@ Partial Class frmPayInput
         Me.lblInfo.Name = "lblInfo"
         Me.lblInfo.Size = New System.Drawing.Size(364, 42)
         Me.lblInfo.TabIndex = 0
-        Me.lblInfo.Text = "请将本机申请码告知客服，付款后取得注册码，在下面输入注册码后点击“注册”。"
+        Me.lblInfo.Text = "请将本机申请码告知客服，付款后取得注册码，在下面输入注册码后点击「注册」。"
         '
         'Label1
         '

@@ -17,7 +17,7 @@ Public Class frmPayInput
     Private Sub frmPayInput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             lblApp.Text = sBiz.AppInfo.strAppName
-            txtSqm.Text = sBiz.bizSoftRegGetSqm()
+            txtSqm.Text = sBiz.sUserMod.sVVUser.GetSQM(sBiz.AppInfo.sAppName, sBiz.AppInfo.sVerType)
             ' A code stored earlier that still passes is shown as the current state.
             Dim strZcm As String = sBiz.sSpxxMod.sCsb.GetGlobalParaMemo(GetZcmKey(), clsTCsb.EffectRange.Pubshared)
             If strZcm.Length > 0 AndAlso sBiz.sUserMod.sVVUser.IsSoftRegByZcmV2(sBiz.AppInfo.sAppName, sBiz.AppInfo.sVerType, strZcm) Then

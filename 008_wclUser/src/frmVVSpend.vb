@@ -23,7 +23,7 @@ Public Class frmVVSpend
                 lblCount.Text = "未连接网络服务器，无法查询消费记录"
                 Exit Sub
             End If
-            Dim dt As DataTable = sBiz.bizUserGetSpendList(gUserId)
+            Dim dt As DataTable = sBiz.sUserMod.sVVUser.GetVVSpendList(gUserId)
             dgvSpend.DataSource = dt
             lblCount.Text = "共 " & dt.Rows.Count & " 条消费记录"
         Catch ex As Exception

@@ -271,7 +271,7 @@ Namespace pub
             Next
             Try
                 If Not rowUser.IsVV_MAILNull AndAlso sMail.IsValidEmail(rowUser.VV_MAIL) Then
-                    sMail.SendMail(rowUser.VV_MAIL, "短信发送日志", sbLog.ToString)
+                    sUserMod.sVVUser.SendMail(rowUser.VV_MAIL, "短信发送日志", sbLog.ToString)
                 End If
             Catch ex As Exception
                 clsTTrace.TraceError(ex)

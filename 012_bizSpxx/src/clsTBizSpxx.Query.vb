@@ -395,6 +395,218 @@ Namespace pub
         End Function
 #End Region
 
+#Region "数据邮件"
+        ''' <summary>The other name a kind of data mail is sent under (出货单 SP_CKKD / 销售单据 T_DM_SpXs, 商品信息 T_DM_Spxx / XQ).</summary>
+        Private Shared Function bizDMailPartner(ByVal tp As libUser.clsTVVReg.DMailType) As libUser.clsTVVReg.DMailType
+            Select Case tp
+                Case libUser.clsTVVReg.DMailType.T_DM_SpXs : Return libUser.clsTVVReg.DMailType.SP_CKKD
+                Case libUser.clsTVVReg.DMailType.SP_CKKD : Return libUser.clsTVVReg.DMailType.T_DM_SpXs
+                Case libUser.clsTVVReg.DMailType.T_DM_Spxx : Return libUser.clsTVVReg.DMailType.XQ
+                Case Else : Return libUser.clsTVVReg.DMailType.T_DM_Spxx
+            End Select
+        End Function
+
+        ''' <summary>收到的数据邮件 of one kind (and of the name it is also sent under) into dsDmailIn.DMAIL; returns the mails.</summary>
+        Public Function bizDMailDoDmailList(ByVal dsDmailIn As libUser.dsDmail, ByVal tp As libUser.clsTVVReg.DMailType, ByVal dgvIn As DataGridView) As Integer
+            Try
+                Dim strVVId As String = bizCurVVId()
+                sUserMod.sVVUser.GetDMailList(dsDmailIn, strVVId, tp)
+                Dim dsOther As New libUser.dsDmail
+                If sUserMod.sVVUser.GetDMailList(dsOther, strVVId, bizDMailPartner(tp)) > 0 Then
+                    dsDmailIn.DMAIL.Merge(dsOther.DMAIL)
+                    dsDmailIn.DMAIL.AcceptChanges()
+                End If
+                If dgvIn IsNot Nothing Then dgvIn.Refresh()
+                Return dsDmailIn.DMAIL.Rows.Count
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                Return -1
+            End Try
+        End Function
+
+        ''' <summary>The mails ticked in the list (IsSelected "True"), after the grid's pending edit is committed.</summary>
+        Private Shared Function bizDMailSelected(ByVal dsDmailIn As libUser.dsDmail, ByVal dgvIn As DataGridView) As List(Of libUser.dsDmail.DMAILRow)
+            If dgvIn IsNot Nothing Then
+                dgvIn.EndEdit()
+                If dgvIn.BindingContext IsNot Nothing AndAlso dgvIn.DataSource IsNot Nothing Then
+                    Try
+                        dgvIn.BindingContext(dgvIn.DataSource, dgvIn.DataMember).EndCurrentEdit()
+                    Catch ex As Exception
+                    End Try
+                End If
+            End If
+            Dim lst As New List(Of libUser.dsDmail.DMAILRow)
+            For Each row As libUser.dsDmail.DMAILRow In dsDmailIn.DMAIL.Rows
+                If row.RowState <> DataRowState.Deleted AndAlso row("IsSelected").ToString = "True" Then lst.Add(row)
+            Next
+            Return lst
+        End Function
+
+        ''' <summary>删除 the ticked mails; returns how many went, the status label says so.</summary>
+        Public Function bizDMailDoDmailDelete(ByVal dsDmailIn As libUser.dsDmail, ByVal dgvIn As DataGridView, ByVal lblIn As ToolStripStatusLabel) As Integer
+            Dim iCount As Integer = 0
+            Try
+                Dim lst As List(Of libUser.dsDmail.DMAILRow) = bizDMailSelected(dsDmailIn, dgvIn)
+                If lst.Count = 0 Then
+                    If lblIn IsNot Nothing Then lblIn.Text = "请选择要删除的数据邮件"
+                    Return 0
+                End If
+                For Each row As libUser.dsDmail.DMAILRow In lst
+                    iCount += sUserMod.sVVUser.DeleteDMail(row.CZID)
+                Next
+                If lblIn IsNot Nothing Then lblIn.Text = "已删除数据邮件" & iCount & "封"
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                If lblIn IsNot Nothing Then lblIn.Text = "删除出错:" & ex.Message
+            End Try
+            Return iCount
+        End Function
+
+        ''' <summary>
+        ''' Goods of a data mail into 商品信息: barcodes already stored are skipped; the sender's goods ID is
+        ''' kept when it is free (so a later 出货单 of the same goods matches). Returns the goods added.
+        ''' </summary>
+        Private Function bizDMailImportSpxx(ByVal dtIn As DataTable) As Integer
+            Dim iAdded As Integer = 0
+            Dim dsLocal As New libSpxx.dsSpxx
+            Dim dsCheck As New libSpxx.dsSpxx
+            For Each rowIn As DataRow In dtIn.Rows
+                Dim strSptm As String = rowIn("商品条码").ToString
+                If strSptm = "" OrElse sSpxxMod.sSpxx.IsExistLocalSpxxFindByBarcode(strSptm) Then Continue For
+                Dim row As libSpxx.dsSpxx.商品信息Row = dsLocal.商品信息.New商品信息Row
+                For Each col As DataColumn In dsLocal.商品信息.Columns
+                    If dtIn.Columns.Contains(col.ColumnName) AndAlso Not rowIn.IsNull(col.ColumnName) Then
+                        Try
+                            row(col.ColumnName) = rowIn(col.ColumnName)
+                        Catch ex As Exception
+                        End Try
+                    End If
+                Next
+                Dim strCzid As String = rowIn("操作ID").ToString
+                If strCzid = "" OrElse sSpxxMod.sSpxx.IsExistLocalSpxxFindByCzid(dsCheck, strCzid) Then strCzid = sSpxxMod.sSpxx.GetCzID("311")
+                row.操作ID = strCzid
+                If row.Is预设售价Null Then row.预设售价 = 0
+                row.操作员 = bizCurVVId()
+                row.操作时间 = Now
+                If sSpxxMod.sSpxx.InsertLocalSpxxByRow(row) > 0 Then iAdded += 1
+            Next
+            Return iAdded
+        End Function
+
+        ''' <summary>
+        ''' A received 出货单 (sale lines of the sender) becomes purchase lines here: one 商品采购 line
+        ''' with its stock movement per sale line, at the sender's discounted price. Returns the lines.
+        ''' </summary>
+        Private Function bizDMailImportSpxs(ByVal dtIn As DataTable) As Integer
+            Dim iAdded As Integer = 0
+            Dim dsCg As New libSpxx.dsSpcg
+            Dim strVVId As String = bizCurVVId()
+            For Each rowIn As DataRow In dtIn.Rows
+                Dim row As libSpxx.dsSpcg.商品采购Row = dsCg.商品采购.New商品采购Row
+                row.操作ID = sSpxxMod.sSpxx.GetCzID("311")
+                row.门市编号 = strVVId
+                row.商品条码 = rowIn("商品操作ID").ToString
+                row.商品操作ID = rowIn("商品操作ID").ToString
+                row.参考进价 = bizToDec(rowIn("折后金额").ToString, 0)
+                row.上次进价 = sSpxxMod.sSpxx.GetLocalSpcgLastPriceBySpCzid(row.商品操作ID)
+                row.数量 = CInt(Math.Abs(bizToDec(rowIn("销售数量").ToString, 0)))
+                row.进货单操作ID = rowIn("销售操作ID").ToString
+                row.删除标志 = 0
+                row.操作员 = strVVId
+                row.操作时间 = Now
+                If sSpxxMod.sSpxx.InsertLocalSpcgByRow(row) > 0 Then iAdded += 1
+            Next
+            Return iAdded
+        End Function
+
+        ''' <summary>
+        ''' 下载 the ticked mails into the local database (goods into 商品信息, 出货单 lines as purchases
+        ''' with stock movements) and removes each mail once its rows are in. Returns the mails taken.
+        ''' </summary>
+        Public Function bizDMailDoDmailDownload(ByVal dsDmailIn As libUser.dsDmail, ByVal dgvIn As DataGridView, ByVal lblIn As ToolStripStatusLabel) As Integer
+            Dim iMails As Integer = 0
+            Dim iRows As Integer = 0
+            Try
+                Dim lst As List(Of libUser.dsDmail.DMAILRow) = bizDMailSelected(dsDmailIn, dgvIn)
+                If lst.Count = 0 Then
+                    If lblIn IsNot Nothing Then lblIn.Text = "请选择要下载的数据邮件"
+                    Return 0
+                End If
+                For Each row As libUser.dsDmail.DMAILRow In lst
+                    Dim ds As DataSet = sUserMod.sVVUser.GetDMailData(row)
+                    Dim iIn As Integer = 0
+                    If ds.Tables.Contains("POS销售商品") Then
+                        iIn = bizDMailImportSpxs(ds.Tables("POS销售商品"))
+                    ElseIf ds.Tables.Contains("商品信息") Then
+                        iIn = bizDMailImportSpxx(ds.Tables("商品信息"))
+                    End If
+                    iRows += iIn
+                    sUserMod.sVVUser.DeleteDMail(row.CZID)
+                    iMails += 1
+                    sLog.AddLog("下载数据邮件:" & row.CZID & ",导入" & iIn & "条", bizCurVVId(), "")
+                Next
+                If lblIn IsNot Nothing Then lblIn.Text = "已下载数据邮件" & iMails & "封,导入" & iRows & "条"
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                If lblIn IsNot Nothing Then lblIn.Text = "下载出错:" & ex.Message
+            End Try
+            Return iMails
+        End Function
+
+        ''' <summary>
+        ''' 寄送商品信息: the goods ticked in the grid (column colSelect), with or without their prices,
+        ''' as a data mail to each VV号 of "101,205,"; the sending is charged once.
+        ''' </summary>
+        Public Function bizDMailSendSpxxToVVUser(ByVal strReceivers As String, ByVal dgvIn As DataGridView, ByVal dsSpxxIn As libSpxx.dsSpxx,
+                                                 ByVal bSendPrice As Boolean, ByVal strMemo As String) As clsTResult.rltDmailSpxx
+            Dim rlt As New clsTResult.rltDmailSpxx
+            Try
+                If strReceivers Is Nothing OrElse strReceivers.Replace(",", "").Trim = "" Then
+                    rlt.iReturn = -1 : rlt.strReturn = "请选择接收人" : Return rlt
+                End If
+                Dim dsSend As New libSpxx.dsSpxx
+                dgvIn.EndEdit()
+                For Each r As DataGridViewRow In dgvIn.Rows
+                    Dim o As Object = Nothing
+                    If dgvIn.Columns.Contains("colSelect") Then o = r.Cells("colSelect").Value
+                    If o Is Nothing OrElse o Is DBNull.Value OrElse o.ToString <> "True" Then Continue For
+                    Dim drv As DataRowView = TryCast(r.DataBoundItem, DataRowView)
+                    If drv IsNot Nothing Then dsSend.商品信息.ImportRow(drv.Row)
+                Next
+                If dsSend.商品信息.Rows.Count = 0 Then
+                    rlt.iReturn = -1 : rlt.strReturn = "请选择要寄送的商品" : Return rlt
+                End If
+                If Not bSendPrice Then
+                    For Each strCol As String In New String() {"预设进价", "预设售价", "上次进货价", "商品成本价", "会员特价", "商品特价"}
+                        If dsSend.商品信息.Columns.Contains(strCol) Then
+                            For Each row As DataRow In dsSend.商品信息.Rows
+                                row(strCol) = DBNull.Value
+                            Next
+                        End If
+                    Next
+                End If
+                dsSend.AcceptChanges()
+                If Not IsDbReady Then
+                    rlt.iReturn = -1 : rlt.strReturn = "无法连接网络服务器,请检查网络状态" : Return rlt
+                End If
+                Dim strVVId As String = bizCurVVId()
+                rlt.iReturn = sUserMod.sVVUser.SendDMail(strVVId, strReceivers, dsSend, libUser.clsTVVReg.DMailType.T_DM_Spxx, strMemo)
+                If rlt.iReturn > 0 Then
+                    sUserMod.sVVUser.AddSpends_DMailSpxx(strVVId, strReceivers)
+                    rlt.strReturn = "成功发送数据邮件" & rlt.iReturn & "封,商品" & dsSend.商品信息.Rows.Count & "条"
+                    sLog.AddLog(rlt.strReturn, strVVId, strReceivers)
+                Else
+                    rlt.strReturn = "发送失败,请检查接收人VV号:" & strReceivers
+                End If
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                rlt.iReturn = -1
+                rlt.strReturn = "出错了:" & ex.Message
+            End Try
+            Return rlt
+        End Function
+#End Region
+
 #Region "查询统计与报表"
         ''' <summary>The day a date text names (the pickers' short date), or dDefault when it names none.</summary>
         Private Shared Function bizParseDay(ByVal strDate As String, ByVal dDefault As Date) As Date

@@ -15,90 +15,40 @@ Namespace pub
 
 #Region "远程数据库"
         ''' <summary>
-        ''' 远程连接串: the VV user centre connection of libUser (connection string
-        ''' "libUser.My.MySettings.sq_jalderixConnectionString" of the program's config).
+        ''' The user centre connection (sVVUser.ConnectionString), with the server chosen at the login
+        ''' (SqlServerAddr of the local config) as its Data Source when one was chosen.
         ''' </summary>
-        Private Function GetRemoteConnString() As String
-            Dim cs As System.Configuration.ConnectionStringSettings = _
-                System.Configuration.ConfigurationManager.ConnectionStrings("libUser.My.MySettings.sq_jalderixConnectionString")
-            If cs Is Nothing OrElse String.IsNullOrEmpty(cs.ConnectionString) Then Return ""
-            Return cs.ConnectionString
-        End Function
-
-        Private Function IsRemoteDbReady() As Boolean
-            Dim strConn As String = GetRemoteConnString()
-            If strConn = "" Then Return False
+        Private Sub InitRemoteConn()
+            Dim strAddr As String = ""
             Try
-                Using cnn As New SqlConnection(strConn)
+                strAddr = sConfig.GetConfigValue("SqlServerAddr").Trim
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+            End Try
+            If strAddr <> "" Then
+                Dim b As New SqlConnectionStringBuilder(sUserMod.sVVUser.ConnectionString)
+                If b.DataSource <> strAddr Then
+                    b.DataSource = strAddr
+                    sUserMod.sVVUser.ConnectionString = b.ConnectionString
+                End If
+            End If
+            sSpxxMod.sGSpxx.init(sUserMod.sVVUser.ConnectionString)
+            sSpxxMod.sGCsb.init(sUserMod.sVVUser.ConnectionString)
+        End Sub
+
+        '''<summary>The user centre answers (tried with a short timeout).</summary>
+        Private Function IsRemoteDbReady() As Boolean
+            Try
+                InitRemoteConn()
+                Dim b As New SqlConnectionStringBuilder(sUserMod.sVVUser.ConnectionString)
+                b.ConnectTimeout = 3
+                Using cnn As New SqlConnection(b.ConnectionString)
                     cnn.Open()
                 End Using
                 Return True
             Catch ex As Exception
                 Return False
             End Try
-        End Function
-
-        Private Function RemoteExecute(ByVal strSql As String, ByVal ParamArray paras() As SqlParameter) As Integer
-            Using cnn As New SqlConnection(GetRemoteConnString())
-                Using cmd As New SqlCommand(strSql, cnn)
-                    cmd.Parameters.AddRange(paras)
-                    cnn.Open()
-                    Return cmd.ExecuteNonQuery()
-                End Using
-            End Using
-        End Function
-
-        Private Function RemoteFill(ByVal dtIn As DataTable, ByVal strSql As String, ByVal ParamArray paras() As SqlParameter) As Integer
-            Using cnn As New SqlConnection(GetRemoteConnString())
-                Using cmd As New SqlCommand(strSql, cnn)
-                    cmd.Parameters.AddRange(paras)
-                    Using da As New SqlDataAdapter(cmd)
-                        Return da.Fill(dtIn)
-                    End Using
-                End Using
-            End Using
-        End Function
-
-        Private Shared Function Para(ByVal strName As String, ByVal tp As SqlDbType, ByVal oValue As Object) As SqlParameter
-            Dim p As New SqlParameter(strName, tp)
-            If oValue Is Nothing Then
-                p.Value = DBNull.Value
-            Else
-                p.Value = oValue
-            End If
-            Return p
-        End Function
-
-        Private Const SQL_VVUSERS As String = "SELECT VV_ID, CZ_ID, VV_NAME, VV_PWD, VV_MOBILE, VV_TEL, VV_MAIL, ADDR1, ADDR2, ADDR3, ADDR4, ADDR5, CONT, ASK1, ANS1, ASK2, ANS2, ASK3, ANS3, STATE, GRADE, REMAIN, GOLDS, LogIp, LogTime, LogVer, USERGROUP, WORKGROUP, MEMO, QRY_PWD, VV_TEACHER FROM VVUSERS"
-
-        ''' <summary>
-        ''' The VVUSERS row of a login name: the VV number, the mobile number or the user name;
-        ''' Nothing when there is none.
-        ''' </summary>
-        Private Function GetVVUserRowByLogin(ByVal strLogin As String) As libUser.dsVVUserInfo.VVUSERSRow
-            Dim ds As New libUser.dsVVUserInfo
-            Dim strSql As String = SQL_VVUSERS & " WHERE VV_NAME=@LOGIN OR VV_MOBILE=@LOGIN"
-            Dim dId As Decimal
-            Dim paras As New List(Of SqlParameter)
-            paras.Add(Para("@LOGIN", SqlDbType.VarChar, strLogin))
-            If strLogin.Length <= 10 AndAlso Decimal.TryParse(strLogin, Globalization.NumberStyles.None, Globalization.CultureInfo.InvariantCulture, dId) Then
-                strSql &= " OR VV_ID=@VVID"
-                paras.Add(Para("@VVID", SqlDbType.Decimal, dId))
-            End If
-            RemoteFill(ds.VVUSERS, strSql, paras.ToArray)
-            If ds.VVUSERS.Count = 0 Then Return Nothing
-            ' The VV number wins over a name or mobile that happens to look the same.
-            For Each row As libUser.dsVVUserInfo.VVUSERSRow In ds.VVUSERS.Rows
-                If row.VV_ID.ToString = strLogin Then Return row
-            Next
-            Return ds.VVUSERS(0)
-        End Function
-
-        Private Function GetVVUserRowByField(ByVal strField As String, ByVal strValue As String) As libUser.dsVVUserInfo.VVUSERSRow
-            Dim ds As New libUser.dsVVUserInfo
-            RemoteFill(ds.VVUSERS, SQL_VVUSERS & " WHERE " & strField & "=@V", Para("@V", SqlDbType.VarChar, strValue))
-            If ds.VVUSERS.Count = 0 Then Return Nothing
-            Return ds.VVUSERS(0)
         End Function
 #End Region
 
@@ -207,21 +157,19 @@ Namespace pub
 
             Dim rowUser As libUser.dsVVUserInfo.VVUSERSRow = Nothing
             Dim strPwdEnc As String = sSafe.EnCrypt(strPwd)
-            Dim bPassed As Boolean = False
-            Dim bOnline As Boolean = IsRemoteDbReady()
+            If Not String.IsNullOrEmpty(strProductVer) Then AppInfo.strProductVer = strProductVer
             Try
-                If bOnline Then
-                    rowUser = GetVVUserRowByLogin(strUserId)
-                    bPassed = Not IsNothing(rowUser) AndAlso rowUser.VV_PWD = strPwdEnc
+                If IsRemoteDbReady() Then
+                    rowUser = sUserMod.sVVUser.CheckVVUserPwd(strUserId, strPwdEnc, AppInfo.strProductVer)
                 Else
-                    rowUser = GetVVUserRowOffline(strUserId)
-                    bPassed = Not IsNothing(rowUser) AndAlso rowUser.VV_PWD = strPwdEnc
+                    rowUser = GetVVUserRowOffline(strUserId, strPwdEnc)
                 End If
             Catch ex As Exception
                 clsTTrace.TraceError(ex)
                 MsgBox("登录出错:" & ex.Message, MsgBoxStyle.Exclamation, "系统提示")
                 Return DialogResult.None
             End Try
+            Dim bPassed As Boolean = Not IsNothing(rowUser)
 
             If Not bPassed Then
                 iRetry += 1
@@ -253,20 +201,6 @@ Namespace pub
 
             AppType = GetAppTypeByLogin(bFront, bFre, bNor, bVip)
             AppInfo.sVerType = GetVerTypeName(AppType)
-            If Not String.IsNullOrEmpty(strProductVer) Then AppInfo.strProductVer = strProductVer
-
-            If bOnline Then
-                Try
-                    Dim host As New PCLASS_C001.pub.clsTHost
-                    RemoteExecute("UPDATE VVUSERS SET LogIp=@IP, LogTime=@TM, LogVer=@VER WHERE VV_ID=@VVID", _
-                                  Para("@IP", SqlDbType.VarChar, host.LocalIp), _
-                                  Para("@TM", SqlDbType.DateTime, Now), _
-                                  Para("@VER", SqlDbType.VarChar, AppInfo.strProductVer), _
-                                  Para("@VVID", SqlDbType.Decimal, rowUser.VV_ID))
-                Catch ex As Exception
-                    clsTTrace.TraceError(ex)
-                End Try
-            End If
 
             ' 保存默认值
             Dim sCsb As libSpxx.clsTCsb = sSpxxMod.sCsb
@@ -288,11 +222,11 @@ Namespace pub
         ''' Offline check: the account info this computer kept at its last online login
         ''' ("VV_ID|VV_NAME|VV_PWD"), as a detached VVUSERS row.
         ''' </summary>
-        Private Function GetVVUserRowOffline(ByVal strUserId As String) As libUser.dsVVUserInfo.VVUSERSRow
+        Private Function GetVVUserRowOffline(ByVal strUserId As String, ByVal strPwdEnc As String) As libUser.dsVVUserInfo.VVUSERSRow
             Dim infos As Hashtable = sSpxxMod.sCsb.GetVVUserInfos()
             If Not infos.ContainsKey(strUserId) Then Return Nothing
             Dim parts() As String = CStr(infos(strUserId)).Split("|"c)
-            If parts.Length < 3 Then Return Nothing
+            If parts.Length < 3 OrElse parts(2) <> strPwdEnc Then Return Nothing
             Dim ds As New libUser.dsVVUserInfo
             Dim row As libUser.dsVVUserInfo.VVUSERSRow = ds.VVUSERS.NewVVUSERSRow
             row.VV_ID = CDec(parts(0))
@@ -355,50 +289,23 @@ Namespace pub
                                            ByVal strQqMsn As String, ByVal strProductVer As String) As clsTResult.rltUserReg
             Dim rlt As New clsTResult.rltUserReg
             Try
-                Dim strPwd As String = NewRandomDigits(8)
-                Dim host As New PCLASS_C001.pub.clsTHost
-                RemoteExecute("INSERT INTO VVUSERS (VV_NAME, VV_PWD, VV_MOBILE, VV_MAIL, CONT, ASK1, ANS1, ASK2, ANS2, ASK3, ANS3, STATE, GRADE, REMAIN, GOLDS, LogIp, LogTime, LogVer) " & _
-                              "VALUES (@VV_NAME, @VV_PWD, @VV_MOBILE, @VV_MAIL, @CONT, '', '', '', '', '', '', 0, 0, 0, 0, @LogIp, @LogTime, @LogVer)", _
-                              Para("@VV_NAME", SqlDbType.VarChar, strName.Trim), _
-                              Para("@VV_PWD", SqlDbType.VarChar, sSafe.EnCrypt(strPwd)), _
-                              Para("@VV_MOBILE", SqlDbType.VarChar, strMobile.Trim), _
-                              Para("@VV_MAIL", SqlDbType.VarChar, strMail.Trim), _
-                              Para("@CONT", SqlDbType.VarChar, strQqMsn), _
-                              Para("@LogIp", SqlDbType.VarChar, host.LocalIp), _
-                              Para("@LogTime", SqlDbType.DateTime, Now), _
-                              Para("@LogVer", SqlDbType.VarChar, strProductVer))
-                Dim row As libUser.dsVVUserInfo.VVUSERSRow = GetVVUserRowByField("VV_NAME", strName.Trim)
-                If IsNothing(row) Then
-                    rlt.strReturn = "注册失败,请稍后再试"
+                Dim strPwd As String = libUser.clsTVVReg.NewDigits(8)
+                Dim strReturn As String = ""
+                Dim dVVId As Decimal = sUserMod.sVVUser.RegVVUser(strName, strMobile, strMail, strQqMsn, strPwd, sSafe.EnCrypt(strPwd), strProductVer, strReturn)
+                If dVVId > 0 Then
+                    rlt.strVVID = dVVId.ToString
+                    rlt.strReturn = "注册成功,VV号:" & rlt.strVVID & ",密码已发送到手机" & strMobile.Trim & " " & strReturn
+                    rlt.bSubmitEnable = False
+                Else
+                    rlt.strReturn = strReturn
                     rlt.bSubmitEnable = True
-                    Return rlt
                 End If
-                rlt.strVVID = row.VV_ID.ToString
-                Dim strSms As String = ""
-                Try
-                    strSms = sUserMod.sVVUser.SendSms("您的VV号:" & rlt.strVVID & ",密码:" & strPwd, strMobile.Trim, row.VV_ID, row.VV_PWD)
-                Catch ex As Exception
-                    clsTTrace.TraceError(ex)
-                End Try
-                rlt.strReturn = "注册成功,VV号:" & rlt.strVVID & ",密码已发送到手机" & strMobile.Trim & " " & strSms
-                rlt.bSubmitEnable = False
             Catch ex As Exception
                 clsTTrace.TraceError(ex)
                 rlt.strReturn = "注册失败:" & ex.Message
                 rlt.bSubmitEnable = True
             End Try
             Return rlt
-        End Function
-
-        Private Shared rnd As New Random
-        Private Shared Function NewRandomDigits(ByVal iLen As Integer) As String
-            Dim sb As New System.Text.StringBuilder
-            SyncLock rnd
-                For i As Integer = 1 To iLen
-                    sb.Append(rnd.Next(0, 10))
-                Next
-            End SyncLock
-            Return sb.ToString
         End Function
 
         ''' <summary>
@@ -439,16 +346,8 @@ Namespace pub
         Public Function bizHelpSendForgetPwdMobile(ByVal strMobile As String, ByRef strCode As String, ByRef strVVId As String) As clsTResult.rltSmsSend
             Dim rlt As New clsTResult.rltSmsSend
             Try
-                Dim row As libUser.dsVVUserInfo.VVUSERSRow = GetVVUserRowByField("VV_MOBILE", strMobile.Trim)
-                If IsNothing(row) Then
-                    rlt.strReturn = "该手机号没有注册"
-                    Return rlt
-                End If
-                strCode = NewRandomDigits(6)
-                strVVId = row.VV_ID.ToString
-                Dim strSms As String = sUserMod.sVVUser.SendSms("您的验证码:" & strCode, strMobile.Trim, row.VV_ID, row.VV_PWD)
-                rlt.iReturn = 1
-                rlt.strReturn = "验证码已发送到手机,请查收 " & strSms
+                rlt.strReturn = sUserMod.sVVUser.SendForgetPwdCodeBySms(strMobile, strCode, strVVId)
+                If Not String.IsNullOrEmpty(strCode) Then rlt.iReturn = 1
             Catch ex As Exception
                 clsTTrace.TraceError(ex)
                 rlt.strReturn = "发送失败:" & ex.Message
@@ -464,22 +363,50 @@ Namespace pub
                     rlt.strReturn = "邮箱格式不正确"
                     Return rlt
                 End If
-                Dim row As libUser.dsVVUserInfo.VVUSERSRow = GetVVUserRowByField("VV_MAIL", strMail.Trim)
-                If IsNothing(row) Then
-                    rlt.strReturn = "该邮箱没有注册"
-                    Return rlt
-                End If
-                strCode = NewRandomDigits(6)
-                strVVId = row.VV_ID.ToString
-                sMail.SendMail(strMail, "找回密码验证码", "VV号:" & strVVId & vbCrLf & "您的验证码:" & strCode)
-                rlt.iReturn = 1
-                rlt.strReturn = "验证码已发送到邮箱,请查收"
+                rlt.strReturn = sUserMod.sVVUser.SendForgetPwdCodeByMail(strMail, strCode, strVVId)
+                If Not String.IsNullOrEmpty(strCode) Then rlt.iReturn = 1
             Catch ex As Exception
                 clsTTrace.TraceError(ex)
                 rlt.strReturn = "发送失败:" & ex.Message
             End Try
             Return rlt
         End Function
+#End Region
+
+#Region "VV消息"
+        ''' <summary>发送消息 from the logged-in user; above 0 when sent (0 when the receiver does not exist).</summary>
+        Public Function bizTalkSendMsg(ByVal strMsg As String, ByVal strToVVId As String) As Integer
+            If String.IsNullOrEmpty(strMsg) OrElse strMsg.Trim = "" Then Return 0
+            Try
+                Return sUserMod.sVVUser.SendVVTalk(sUserMod.gVVUserID, If(strToVVId, "").Trim, strMsg)
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                Return 0
+            End Try
+        End Function
+
+        ''' <summary>
+        ''' 消息记录 of the logged-in user into the box, oldest first: the last strCount messages
+        ''' ("25", "50", "100", "200") or all of them ("所有").
+        ''' </summary>
+        Public Sub bizTalkShowTalkHis(ByVal strCount As String, ByVal txtHis As TextBox)
+            Dim iCount As Integer = 0
+            If Not Integer.TryParse(If(strCount, "").Trim, iCount) Then iCount = 0
+            Try
+                Dim dt As DataTable = sUserMod.sVVUser.GetVVTalkList(sUserMod.gVVUserID, iCount)
+                Dim sb As New System.Text.StringBuilder
+                For i As Integer = dt.Rows.Count - 1 To 0 Step -1
+                    Dim row As DataRow = dt.Rows(i)
+                    sb.AppendLine(CStr(row("VVFROM")) & " -> " & CStr(row("VVTO")) & "  " & CDate(row("CRDATE")).ToString("yyyy-MM-dd HH:mm:ss"))
+                    sb.AppendLine(If(IsDBNull(row("TMSG")), "", CStr(row("TMSG"))))
+                Next
+                txtHis.Text = sb.ToString
+                txtHis.SelectionStart = txtHis.TextLength
+                txtHis.ScrollToCaret()
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+            End Try
+        End Sub
 #End Region
 
     End Class

@@ -70,6 +70,7 @@ Namespace pub
             sUserMod.sVVUser = New libUser.clsTVVReg
             sSpxxMod.sLedShow = New libSpxx.clsTLED
             InitRemoteMods()
+            InitRemoteConn()
             InitLocalMods()
         End Sub
 

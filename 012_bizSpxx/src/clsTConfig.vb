@@ -4,7 +4,7 @@ Namespace pub
 
     ''' <summary>
     ''' 本地配置: the appSettings of the running program's .config file (NConnectionString,
-    ''' SqlServerAddr, mail server ...). Values are written at once, so a new clsTBizSpxx reads them.
+    ''' SqlServerAddr ...). Values are written at once, so a new clsTBizSpxx reads them.
     ''' </summary>
     Public Class clsTConfig
 
@@ -49,34 +49,12 @@ Namespace pub
         End Function
     End Class
 
-    ''' <summary>
-    ''' 邮件: address check and sending through the SMTP server named in the local config
-    ''' (SmtpServer, SmtpPort, SmtpFrom; 127.0.0.1:25 when unset).
-    ''' </summary>
+    ''' <summary>邮件: the address check (mail itself goes through the user centre, sVVUser.SendMail).</summary>
     Public Class clsTMail
-        Private sConfig As New clsTConfig
-
         Public Function IsValidEmail(ByVal strIn As String) As Boolean
             If strIn Is Nothing Then Return False
             Return System.Text.RegularExpressions.Regex.IsMatch(strIn.Trim, "^[\w\.\-\+]+@[\w\-]+(\.[\w\-]+)+$")
         End Function
-
-        ''' <summary>Sends one plain-text mail; throws when the server refuses it.</summary>
-        Public Sub SendMail(ByVal strTo As String, ByVal strSubject As String, ByVal strBody As String)
-            Dim strHost As String = sConfig.GetConfigValue("SmtpServer")
-            If strHost = "" Then strHost = "127.0.0.1"
-            Dim iPort As Integer = 25
-            Integer.TryParse(sConfig.GetConfigValue("SmtpPort"), iPort)
-            If iPort <= 0 Then iPort = 25
-            Dim strFrom As String = sConfig.GetConfigValue("SmtpFrom")
-            If strFrom = "" Then strFrom = "service@localhost"
-            Using msg As New System.Net.Mail.MailMessage(strFrom, strTo.Trim, strSubject, strBody)
-                msg.BodyEncoding = System.Text.Encoding.UTF8
-                msg.SubjectEncoding = System.Text.Encoding.UTF8
-                Dim smtp As New System.Net.Mail.SmtpClient(strHost, iPort)
-                smtp.Send(msg)
-            End Using
-        End Sub
     End Class
 
 End Namespace

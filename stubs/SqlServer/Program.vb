@@ -27,7 +27,13 @@ Imports Mono.Data.Sqlite
             Console.WriteLine("SQL Server stand-in listening on 127.0.0.1:" & port & ", data in " & dataDir)
             While True
                 Dim c = listener.AcceptTcpClient()
-                Dim th As New Thread(Sub() Call New TdsSession(c, dataDir).Run()) With {.IsBackground = True}
+                Dim th As New Thread(Sub()
+                                         Try
+                                             Call New TdsSession(c, dataDir).Run()
+                                         Catch ex As Exception
+                                             Console.Error.WriteLine("session ended: " & ex.Message)
+                                         End Try
+                                     End Sub) With {.IsBackground = True}
                 th.Start()
             End While
             Return 0

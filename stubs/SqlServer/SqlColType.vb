@@ -29,7 +29,7 @@ Imports System.Text.RegularExpressions
             If String.IsNullOrWhiteSpace(text) Then Return Nothing
             Dim s = text.Trim().Replace("[", "").Replace("]", "")
             If s.StartsWith("sql_", StringComparison.OrdinalIgnoreCase) Then s = s.Substring(4)
-            Dim m = Regex.Match(s, "^\s*([A-Za-z_0-9]+)\s*(\(\s*(max|\d+)\s*(,\s*(\d+)\s*)?\))?", RegexOptions.IgnoreCase)
+            Dim m = Regex.Match(s, "^\s*([A-Za-z_0-9]+)\s*(\(\s*(max|-?\d+)\s*(,\s*(\d+)\s*)?\))?", RegexOptions.IgnoreCase)
             If Not m.Success Then Return Nothing
             Dim n = m.Groups(1).Value.ToLowerInvariant()
             If n = "integer" Then n = "int"
@@ -116,6 +116,7 @@ Imports System.Text.RegularExpressions
 
         ''' <summary>The type text written in the SQLite DDL: SQLite picks the right affinity from it and hands it back as the column's declared type.</summary>
         Public Function ToDecl() As String
+            If Length < 0 AndAlso (IsText OrElse IsBinary) AndAlso Name <> "text" AndAlso Name <> "ntext" AndAlso Name <> "image" Then Return "sql_" & Name & "(-1)"
             Return "sql_" & ToSqlServer()
         End Function
 

@@ -206,6 +206,7 @@ Imports System.Text
                             Case "SET" : starts = lead <> "UPDATE" AndAlso lead <> "ALTER"
                             Case "UPDATE", "DELETE" : starts = prev Is Nothing OrElse Not prev.IsWord("ON", "FOR", "AFTER")
                             Case "BEGIN", "COMMIT", "ROLLBACK", "SAVE" : starts = True
+                            Case "IF" : starts = prev Is Nothing OrElse Not prev.IsWord("TABLE", "VIEW", "INDEX", "DATABASE", "PROCEDURE", "TRIGGER")
                             Case Else : starts = True
                         End Select
                     End If

@@ -58,6 +58,10 @@ Imports System.Globalization
                     r.Add(New Tok(TK.Word, "INFORMATION_SCHEMA_" & toks(i + 2).Text.ToUpperInvariant()))
                     i += 3 : Continue While
                 End If
+                If t.IsName AndAlso t.Text.Equals("sys", StringComparison.OrdinalIgnoreCase) AndAlso i + 2 < toks.Count AndAlso toks(i + 1).IsOp(".") AndAlso toks(i + 2).IsName Then
+                    r.Add(New Tok(TK.Word, "sys_" & toks(i + 2).Text.ToLowerInvariant()))
+                    i += 3 : Continue While
+                End If
                 If t.IsWord("WITH") AndAlso i + 1 < toks.Count AndAlso toks(i + 1).IsOp("(") AndAlso i + 2 < toks.Count AndAlso toks(i + 2).IsWord("NOLOCK", "ROWLOCK", "UPDLOCK", "HOLDLOCK", "READPAST", "TABLOCK", "TABLOCKX", "READUNCOMMITTED") Then
                     i = MatchParen(toks, i + 1) + 1 : Continue While
                 End If
@@ -83,9 +87,21 @@ Imports System.Globalization
                 Dim cols = Schema?.GetColumns(t.Text)
                 If cols Is Nothing Then Continue For
                 For Each c In cols
+                    If c.Type Is Nothing Then Continue For
                     Dim old As SqlColType = Nothing
                     If Not d.TryGetValue(c.Name, old) OrElse c.Type.IsDate OrElse c.Type.Name = "bit" Then d(c.Name) = c.Type
                 Next
+            Next
+            ' columns of derived tables: (SELECT ..., max(x) AS y ...) a
+            For i = 0 To toks.Count - 2
+                If toks(i).IsOp("(") AndAlso toks(i + 1).IsWord("SELECT") Then
+                    Dim c = MatchParen(toks, i)
+                    Dim items = SelectItems(toks.GetRange(i + 1, c - i - 1), d)
+                    If items Is Nothing Then Continue For
+                    For Each it In items
+                        If it.Type IsNot Nothing AndAlso it.Name <> "" AndAlso Not d.ContainsKey(it.Name) Then d(it.Name) = it.Type
+                    Next
+                End If
             Next
             Return d
         End Function
@@ -520,6 +536,9 @@ Imports System.Globalization
                             End If
                         Case TK.Str
                             cand = SqlColType.Make("varchar", Math.Max(1, t.Text.Length))
+                        Case TK.Var
+                            cand = If(t.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase), SqlColType.Make("decimal", 0, 38, 0),
+                                   If(t.Text.ToUpperInvariant().StartsWith("@@VERSION") OrElse t.Text.ToUpperInvariant().StartsWith("@@SERVERNAME"), SqlColType.Make("nvarchar", 128), SqlColType.Make("int")))
                         Case TK.Word, TK.Quoted
                             If Not (i + 1 < expr.Count AndAlso expr(i + 1).IsOp(".")) Then cols.TryGetValue(t.Text, cand)
                         Case TK.Op

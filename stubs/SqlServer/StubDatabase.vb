@@ -46,11 +46,10 @@ Imports Mono.Data.Sqlite
         End Function
 
         Public Shared Function Connect(file As String) As SqliteConnection
-            Dim c As New SqliteConnection("Data Source=" & file & ";Version=3;Pooling=False")
+            ' rollback journal (Mono.Data.Sqlite sets the journal mode on each open; it knows no WAL)
+            Dim c As New SqliteConnection("Data Source=" & file & ";Version=3;Pooling=False;Default Timeout=30")
             c.Open()
-            Exec(c, "PRAGMA busy_timeout=15000")
-            Exec(c, "PRAGMA journal_mode=WAL")
-            Exec(c, "PRAGMA synchronous=NORMAL")
+            Exec(c, "PRAGMA busy_timeout=30000")
             Return c
         End Function
 
@@ -133,7 +132,7 @@ Imports Mono.Data.Sqlite
                         Dim lst As List(Of ColumnInfo) = Nothing
                         If Not cache.TryGetValue(tn, lst) Then lst = New List(Of ColumnInfo) : cache(tn) = lst
                         If TypeOf r.GetValue(1) Is DBNull Then Continue While
-                        lst.Add(New ColumnInfo With {.Name = CStr(r.GetValue(1)), .Type = If(SqlColType.Parse(CStr(r.GetValue(2))), SqlColType.Make("nvarchar", 4000)),
+                        lst.Add(New ColumnInfo With {.Name = CStr(r.GetValue(1)), .Type = If(TypeOf r.GetValue(2) Is DBNull, Nothing, SqlColType.Parse(CStr(r.GetValue(2)))),
                             .Nullable = CLng(r.GetValue(3)) <> 0, .Identity = CLng(r.GetValue(4)) <> 0, .Seed = CLng(r.GetValue(5)), .Incr = CLng(r.GetValue(6)),
                             .DefaultSql = If(TypeOf r.GetValue(7) Is DBNull, Nothing, CStr(r.GetValue(7)))})
                     End While
@@ -145,7 +144,29 @@ Imports Mono.Data.Sqlite
         Public Function GetColumns(objName As String) As List(Of ColumnInfo) Implements ISchema.GetColumns
             Dim l As List(Of ColumnInfo) = Nothing
             If cache.TryGetValue(objName, l) Then Return l
+            If SystemViews.TryGetValue(objName, l) Then Return l
             Return Nothing
+        End Function
+
+        ''' <summary>Column types of the catalog views, as SQL Server declares them.</summary>
+        Private Shared ReadOnly SystemViews As Dictionary(Of String, List(Of ColumnInfo)) = BuildSystemViews()
+
+        Private Shared Function BuildSystemViews() As Dictionary(Of String, List(Of ColumnInfo))
+            Dim d As New Dictionary(Of String, List(Of ColumnInfo))(StringComparer.OrdinalIgnoreCase)
+            Dim add = Sub(view As String, spec As String)
+                          d(view) = spec.Split(";"c).Select(Function(x) x.Split(":"c)).Select(Function(x) New ColumnInfo With {.Name = x(0), .Type = SqlColType.Parse(x(1))}).ToList()
+                      End Sub
+            add("sysobjects", "name:nvarchar(128);id:int;xtype:char(2);type:char(2);uid:smallint;parent_obj:int;crdate:datetime;status:int")
+            add("syscolumns", "name:nvarchar(128);id:int;colid:smallint;xtype:tinyint;xusertype:smallint;length:smallint;xprec:tinyint;xscale:tinyint;prec:smallint;scale:int;isnullable:int;typename:nvarchar(128)")
+            add("systypes", "name:nvarchar(128);xtype:tinyint;xusertype:smallint;length:smallint;prec:smallint;scale:tinyint")
+            add("INFORMATION_SCHEMA_TABLES", "TABLE_CATALOG:nvarchar(128);TABLE_SCHEMA:nvarchar(128);TABLE_NAME:nvarchar(128);TABLE_TYPE:varchar(10)")
+            add("INFORMATION_SCHEMA_VIEWS", "TABLE_CATALOG:nvarchar(128);TABLE_SCHEMA:nvarchar(128);TABLE_NAME:nvarchar(128)")
+            add("INFORMATION_SCHEMA_COLUMNS", "TABLE_CATALOG:nvarchar(128);TABLE_SCHEMA:nvarchar(128);TABLE_NAME:nvarchar(128);COLUMN_NAME:nvarchar(128);ORDINAL_POSITION:int;COLUMN_DEFAULT:nvarchar(4000);IS_NULLABLE:varchar(3);DATA_TYPE:nvarchar(128);CHARACTER_MAXIMUM_LENGTH:int;NUMERIC_PRECISION:tinyint;NUMERIC_SCALE:int")
+            add("sys_objects", "name:nvarchar(128);object_id:int;type:char(2);type_desc:nvarchar(60);schema_id:int;create_date:datetime")
+            add("sys_tables", "name:nvarchar(128);object_id:int;type:char(2);schema_id:int")
+            add("sys_views", "name:nvarchar(128);object_id:int;type:char(2);schema_id:int")
+            add("sys_columns", "object_id:int;name:nvarchar(128);column_id:int;system_type_id:tinyint;max_length:smallint;precision:tinyint;scale:tinyint;is_nullable:bit;is_identity:bit")
+            Return d
         End Function
 
         Private Function ObjectType(objName As String) As String
@@ -236,7 +257,7 @@ Imports Mono.Data.Sqlite
                     BackupRestore(toks, w, sink)
                 Case "BEGIN"
                     If w1 = "TRAN" OrElse w1 = "TRANSACTION" OrElse toks.Count = 1 Then
-                        If Tr.TranCount = 0 Then Exec("BEGIN")
+                        If Tr.TranCount = 0 Then Exec("BEGIN IMMEDIATE")
                         Tr.TranCount += 1
                     End If
                     sink.StatementDone(0, False)
@@ -367,7 +388,12 @@ Imports Mono.Data.Sqlite
                     sawBlob = True
                 End If
             Next
-            If sawText Then Return SqlColType.Make("nvarchar", 4000)
+            If sawText Then
+                ' text that is all sortable date text came from a datetime column
+                Dim allDates = rows.All(Function(r) Not TypeOf r(k) Is String OrElse Text.RegularExpressions.Regex.IsMatch(CStr(r(k)), "^\d{4}-\d{2}-\d{2} \d{2}:\d{2}:\d{2}\.\d{3}$"))
+                If allDates AndAlso Not sawInt AndAlso Not sawReal Then Return SqlColType.Make("datetime")
+                Return SqlColType.Make("nvarchar", 4000)
+            End If
             If sawBlob Then Return SqlColType.Make("varbinary", 8000)
             If sawReal Then Return SqlColType.Make("float")
             If big Then Return SqlColType.Make("bigint")
@@ -402,7 +428,7 @@ Imports Mono.Data.Sqlite
                 i += ins.Count
             End If
             If tcols IsNot Nothing AndAlso i < toks.Count AndAlso toks(i).IsWord("VALUES") Then
-                Dim byName = tcols.ToDictionary(Function(x) x.Name, Function(x) x.Type, StringComparer.OrdinalIgnoreCase)
+                Dim byName = tcols.Where(Function(x) x.Type IsNot Nothing).ToDictionary(Function(x) x.Name, Function(x) x.Type, StringComparer.OrdinalIgnoreCase)
                 Dim j = i + 1
                 While j < toks.Count AndAlso toks(j).IsOp("(")
                     Dim c = MatchParen(toks, j)
@@ -657,10 +683,10 @@ Imports Mono.Data.Sqlite
             Dim id = 0
             For Each c In cols
                 id += 1
-                Dim t = c.Type
+                Dim t = If(c.Type, SqlColType.Make("nvarchar", 4000))
                 Using cmd = Conn.CreateCommand()
                     cmd.CommandText = "INSERT INTO __columns VALUES(@t,@n,@id,@ty,@tn,@xt,@len,@cl,@pr,@sc,@nu,@ide,@se,@inc,@df)"
-                    Dim vals As Object() = {name, c.Name, id, t.ToSqlServer(), t.Name, t.XType(), t.ByteLength(), If(t.IsText, CObj(t.Length), DBNull.Value),
+                    Dim vals As Object() = {name, c.Name, id, If(c.Type Is Nothing, CObj(DBNull.Value), t.ToSqlServer()), If(c.Type Is Nothing, "sql_variant", t.Name), t.XType(), t.ByteLength(), If(t.IsText, CObj(t.Length), DBNull.Value),
                         If(t.IsText, 0, t.Precision), t.Scale, If(c.Nullable, 1, 0), If(c.Identity, 1, 0), c.Seed, c.Incr, If(c.DefaultSql, CObj(DBNull.Value))}
                     Dim pn As String() = {"@t", "@n", "@id", "@ty", "@tn", "@xt", "@len", "@cl", "@pr", "@sc", "@nu", "@ide", "@se", "@inc", "@df"}
                     For q = 0 To pn.Length - 1
@@ -727,6 +753,7 @@ Imports Mono.Data.Sqlite
             Dim pk = CurrentPk(name, pkName)
             Dim uniques As New List(Of List(Of String))
             Dim j = 3
+            If j + 1 < toks.Count AndAlso toks(j).IsWord("WITH") AndAlso toks(j + 1).IsWord("CHECK", "NOCHECK") Then j += 2
             If j >= toks.Count Then Throw New StubSqlException(102, "Incorrect syntax near '" & name & "'.", 15)
             If toks(j).IsWord("ALTER") AndAlso j + 1 < toks.Count AndAlso toks(j + 1).IsWord("COLUMN") Then
                 Dim def = toks.GetRange(j + 2, toks.Count - j - 2)
@@ -742,10 +769,13 @@ Imports Mono.Data.Sqlite
                 If rest.Count > 0 AndAlso rest(0).IsWord("COLUMN") Then rest.RemoveAt(0)
                 For Each def In SplitCommas(rest)
                     If def.Count = 0 Then Continue For
-                    If def(0).IsWord("CONSTRAINT") AndAlso def.Count > 2 AndAlso def(2).IsWord("DEFAULT") Then
+                    Dim dfAt = If(def(0).IsWord("DEFAULT"), 0, If(def(0).IsWord("CONSTRAINT") AndAlso def.Count > 2 AndAlso def(2).IsWord("DEFAULT"), 2, -1))
+                    If dfAt >= 0 Then
                         Dim forAt = def.FindIndex(Function(x) x.IsWord("FOR"))
+                        If forAt < 0 Then Throw New StubSqlException(102, "Incorrect syntax near 'DEFAULT'.", 15)
                         Dim target = cols.FirstOrDefault(Function(c) c.Name.Equals(def(forAt + 1).Text, StringComparison.OrdinalIgnoreCase))
-                        If target IsNot Nothing Then target.DefaultSql = DefaultSql(def.GetRange(3, forAt - 3))
+                        If target Is Nothing Then Throw New StubSqlException(1752, "Column '" & def(forAt + 1).Text & "' in table '" & name & "' is invalid for creating a default constraint.")
+                        target.DefaultSql = DefaultSql(def.GetRange(dfAt + 1, forAt - dfAt - 1))
                         Continue For
                     End If
                     If ParseTableConstraint(def, pk, pkName, uniques) Then Continue For
@@ -807,7 +837,7 @@ Imports Mono.Data.Sqlite
                         Dim t = SqlColType.Parse(If(TypeOf r.GetValue(2) Is DBNull, "", CStr(r.GetValue(2))))
                         If t Is Nothing AndAlso items IsNot Nothing AndAlso k < items.Count Then t = items(k).Type
                         If t Is Nothing Then ct.TryGetValue(nm, t)
-                        cols.Add(New ColumnInfo With {.Name = nm, .Type = If(t, SqlColType.Make("nvarchar", 4000))})
+                        cols.Add(New ColumnInfo With {.Name = nm, .Type = t})
                         k += 1
                     End While
                 End Using
@@ -849,7 +879,9 @@ Imports Mono.Data.Sqlite
         Public Function MapDiskPath(p As String) As String
             Dim s = p.Trim()
             If s.Length >= 2 AndAlso s(1) = ":"c AndAlso Char.IsLetter(s(0)) Then
+                ' a Windows drive path: kept under the data folder (disk_c/...)
                 s = Path.Combine(DataDir, "disk_" & Char.ToLowerInvariant(s(0)), s.Substring(2).Replace("\"c, "/"c).TrimStart("/"c))
+                Directory.CreateDirectory(Path.GetDirectoryName(s))
             Else
                 s = s.Replace("\"c, "/"c)
                 If Not Path.IsPathRooted(s) Then s = Path.Combine(DataDir, s)

@@ -36,8 +36,8 @@ Imports System.Text
                     Dim payload = ReadMessage(type, status)
                     If payload Is Nothing Then Exit While
                     BeginReply()
-                    If (status And &H8) <> 0 OrElse (status And &H10) <> 0 Then ResetSession()
                     Try
+                        If (status And &H8) <> 0 OrElse (status And &H10) <> 0 Then ResetSession()
                         Select Case type
                             Case 18 : PreLogin()
                             Case 16 : Login(payload)
@@ -47,18 +47,16 @@ Imports System.Text
                             Case 6 : WriteDone(&HFD, &H20, 0, 0)
                             Case Else : WriteDone(&HFD, 0, 0, 0)
                         End Select
-                    Catch ex As StubSqlException
-                        WriteError(ex.Number, ex.Class, ex.Message)
-                        WriteDone(If(inProc, &HFE, &HFD), &H2, 0, 0)
-                    Catch ex As Exception When Not TypeOf ex Is IOException
+                    Catch ex As Exception
+                        ' every failure of a request goes back as an error token; the session stays open
                         Dim e = StubDatabase.MapError(ex)
                         WriteError(e.Number, e.Class, e.Message)
                         WriteDone(If(inProc, &HFE, &HFD), &H2, 0, 0)
                     End Try
                     SendReply(If(type = 18, CByte(18), CByte(4)))
                 End While
-            Catch ex As IOException
-            Catch ex As ObjectDisposedException
+            Catch ex As Exception
+                ' the client went away (or the socket failed): end this session only
             Finally
                 db.Close()
                 client.Close()
@@ -310,7 +308,7 @@ Imports System.Text
                       End Sub
             Select Case req
                 Case 5 ' begin
-                    If db.Tr.TranCount = 0 Then run("BEGIN")
+                    If db.Tr.TranCount = 0 Then run("BEGIN IMMEDIATE")
                     db.Tr.TranCount += 1
                     tranId += 1
                     WriteEnvChange(8, BitConverter.GetBytes(tranId), New Byte() {})

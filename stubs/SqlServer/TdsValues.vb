@@ -165,10 +165,10 @@ Imports System.Text
                 Case "datetime", "date" : w.Write(CByte(&H6F)) : w.Write(CByte(8))
                 Case "smalldatetime" : w.Write(CByte(&H6F)) : w.Write(CByte(4))
                 Case "varbinary", "binary", "image"
-                    w.Write(CByte(&HA5)) : w.Write(CUShort(If(t.Length < 0 OrElse t.Length > 8000, 8000, t.Length)))
+                    w.Write(CByte(&HA5)) : w.Write(CUShort(If(t.Length < 0, &HFFFF, Math.Min(8000, t.Length))))
                 Case Else
                     w.Write(CByte(&HE7))
-                    w.Write(CUShort(If(t.Length < 0 OrElse t.Length > 4000, 8000, Math.Max(1, t.Length) * 2)))
+                    w.Write(CUShort(If(t.Length < 0, &HFFFF, If(t.Length > 4000, 8000, Math.Max(1, t.Length) * 2))))
                     w.Write(coll)
             End Select
         End Sub
@@ -234,18 +234,21 @@ Imports System.Text
                         Dim d = SqlFuncs.RoundForType(CDate(v), True)
                         w.Write(CByte(4)) : w.Write(CUShort((d.Date - Epoch).TotalDays)) : w.Write(CUShort(d.TimeOfDay.TotalMinutes))
                     End If
-                Case "varbinary", "binary", "image"
-                    If isNull Then
-                        w.Write(CUShort(&HFFFF))
-                    Else
-                        Dim b = CType(v, Byte())
-                        w.Write(CUShort(b.Length)) : w.Write(b)
-                    End If
                 Case Else
-                    If isNull Then
+                    Dim b As Byte() = Nothing
+                    If Not isNull Then b = If(t.IsBinary, CType(v, Byte()), Encoding.Unicode.GetBytes(CStr(v)))
+                    If t.Length < 0 Then
+                        ' PLP: total length, one chunk, terminator
+                        If isNull Then
+                            w.Write(&HFFFFFFFFFFFFFFFFUL)
+                        Else
+                            w.Write(CULng(b.Length))
+                            If b.Length > 0 Then w.Write(CUInt(b.Length)) : w.Write(b)
+                            w.Write(0UI)
+                        End If
+                    ElseIf isNull Then
                         w.Write(CUShort(&HFFFF))
                     Else
-                        Dim b = Encoding.Unicode.GetBytes(CStr(v))
                         w.Write(CUShort(Math.Min(b.Length, 65534))) : w.Write(b, 0, Math.Min(b.Length, 65534))
                     End If
             End Select

@@ -1,4 +1,5 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class SalesDailyReportForm
+Namespace Global.rptSpxx
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class frmTJ_XSXX_DAY
     Inherits System.Windows.Forms.Form
 
     'Form 重写 Dispose，以清理组件列表。
@@ -20,7 +21,7 @@
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SalesDailyReportForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmTJ_XSXX_DAY))
         Me.dsSpxsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.cbxKind = New System.Windows.Forms.ComboBox
         Me.Panel1 = New System.Windows.Forms.Panel
@@ -224,7 +225,7 @@
         Me.Panel2.Size = New System.Drawing.Size(673, 335)
         Me.Panel2.TabIndex = 5
         '
-        'SalesDailyReportForm
+        'frmTJ_XSXX_DAY
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -261,3 +262,4 @@
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
     Friend WithEvents dsSpxsBindingSource As System.Windows.Forms.BindingSource
 End Class
+End Namespace

@@ -1,15 +1,16 @@
-Public Class SalesDailyReportForm
+Namespace Global.rptSpxx
+Public Class frmTJ_XSXX_DAY
     ''' <summary>
     ''' Must be assigned before the form is shown, since Load already calls into it.
     ''' </summary>
-    Public Business As bizSpxx.pub.clsTBizSpxx
+    Public sBiz As bizSpxx.pub.clsTBizSpxx
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Me.Close()
     End Sub
 
     Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmit.Click
-        Business.bizGetTjXsxxDay(dtpStart.Text, dtpEnd.Text, dsSpxsBindingSource)
+        sBiz.bizGetTjXsxxDay(dtpStart.Text, dtpEnd.Text, dsSpxsBindingSource)
         ReportViewer1.RefreshReport()
     End Sub
 
@@ -21,6 +22,7 @@ Public Class SalesDailyReportForm
     End Sub
 
     Private Sub cbxKind_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxKind.SelectedIndexChanged
-        Business.bizEvtDateKindChanged(cbxKind, dtpStart, dtpEnd)
+        sBiz.bizEvtDateKindChanged(cbxKind, dtpStart, dtpEnd)
     End Sub
 End Class
+End Namespace

@@ -1,5 +1,6 @@
+Namespace Global.rptSpxx
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class SalesRankingForm
+Partial Class frmTJ_XSXX_TOP
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -21,7 +22,7 @@ Partial Class SalesRankingForm
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SalesRankingForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmTJ_XSXX_TOP))
         Me.dsSpxsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.btnHelp = New System.Windows.Forms.Button()
         Me.btnSubmit = New System.Windows.Forms.Button()
@@ -254,3 +255,4 @@ Partial Class SalesRankingForm
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
     Friend WithEvents dsSpxsBindingSource As System.Windows.Forms.BindingSource
 End Class
+End Namespace
