@@ -15,10 +15,13 @@ if [ ${#pkgs[@]} -gt 0 ]; then
 fi
 
 export MONO_IOMAP=all
+# The LED display stand-in (stubs/api_com), a native library that Mono loads for api_com.dll.
+mkdir -p stubs/api_com/bin
+gcc -shared -fPIC -O2 -o stubs/api_com/bin/libapi_com.so stubs/api_com/api_com.c
 dotnet build JALDERIX.sln -nologo -v q
 log=$(mktemp)
 set +e
-xvfb-run -a dotnet test tests/Tests.vbproj --no-build -nologo 2>&1 | tee "$log"
+timeout 1800 xvfb-run -a dotnet test tests/Tests.vbproj --no-build -nologo -- RunConfiguration.DisableAppDomain=true 2>&1 | tee "$log"
 rc=${PIPESTATUS[0]}
 set -e
 # One plain closing line: "N passed, N failed".

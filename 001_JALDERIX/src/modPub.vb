@@ -42,7 +42,12 @@ Module modPub
                     xoAppSpxx = Nothing
 
                 Case "SSMAdm"
-
+                    Dim xiDbType As PCLASS_B001.pub.EnumDbType = PCLASS_B001.pub.EnumDbType.Lx_Ncc
+                    Dim xoAppSpxx As New appSpxx.pub.clsTAppSpxx(xiDbType)
+                    fw.lblHelp.Text = "正在准备登陆..."
+                    fw.lblHelp.Refresh()
+                    xoAppSpxx.appShowAdmLogin(xiDbType, fw)
+                    xoAppSpxx = Nothing
             End Select
         Catch ex As Exception
             ' Errors are only traced, never shown; the splash form still closes below.

@@ -232,6 +232,34 @@ Public Class clsTAppSpxx
         End If
 
     End Sub
+
+    Public Sub appShowAdmLogin(dtMe As EnumDbType, ByRef frmWelcome As Form)
+        If Not IsDbConnectReady(dtMe) Then Exit Sub
+
+        Dim frmLogin As New WAdmLogin
+        frmLogin.sBiz = sBiz
+
+        frmWelcome.Close()
+
+        Dim Result = frmLogin.ShowDialog()
+
+        If Result = Windows.Forms.DialogResult.OK Then
+            frmLogin.Hide()
+
+            sBiz.bizDbDataCreateDb()
+
+            If Not sBiz.bizIsUserRightPassed() Then
+                Exit Sub
+            End If
+
+            ShowMainForm()
+
+            frmLogin.Close()
+            clsTTrace.TraceInformation("登陆", sBiz.sUserMod.gVvUserInfo.VV_ID.ToString, "用户退出")
+        ElseIf Result = Windows.Forms.DialogResult.Cancel Then
+            clsTTrace.TraceInformation("登陆", "未知用户", "用户取消登陆")
+        End If
+    End Sub
 #End Region
 
 End Class

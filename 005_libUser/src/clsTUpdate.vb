@@ -30,7 +30,7 @@ Public Class clsTUpdate
             End If
 
             Console.WriteLine("正在连接远程服务器...")
-            myWebClient.DownloadFile("http://update.example/down/WIS/UpdateVER.TXT", "UpdateVER.TXT")
+            myWebClient.DownloadFile(My.Settings.UpdateDownUrl & "WIS/UpdateVER.TXT", "UpdateVER.TXT")
             Console.WriteLine("正在获取远程文件时间...")
             If Not System.IO.File.Exists("UpdateVER.TXT") Then
                 Console.WriteLine("很抱歉,网络文件下载失败")
@@ -86,7 +86,7 @@ Public Class clsTUpdate
             End If
 
             Console.WriteLine("正在连接远程服务器...")
-            myWebClient.DownloadFile("http://update.example/down/WIS/POSVER.TXT", "POSVER.TXT")
+            myWebClient.DownloadFile(My.Settings.UpdateDownUrl & "WIS/POSVER.TXT", "POSVER.TXT")
             Console.WriteLine("正在获取远程文件时间...")
             If Not System.IO.File.Exists("POSVER.TXT") Then
                 Console.WriteLine("很抱歉,网络文件下载失败")
@@ -131,7 +131,7 @@ Public Class clsTUpdate
             If Not IsUnderCurrentDirectory(strFileIn) Then
                 Throw New ArgumentException("文件路径无效:" & strFileIn)
             End If
-            myWebClient.DownloadFile("http://update.example/down/" & strFileIn, strFileIn)
+            myWebClient.DownloadFile(My.Settings.UpdateDownUrl & strFileIn, strFileIn)
             Console.WriteLine("完成文件下载:" & strFileIn)
         Catch eDog5 As Exception
             pub.clsTTrace.TraceError(eDog5)
@@ -154,7 +154,7 @@ Public Class clsTUpdate
 
         Console.WriteLine(msg)
         Try
-            myWebClient.DownloadFile("http://update.example/down/" & strFileIn, strFileLocal)
+            myWebClient.DownloadFile(My.Settings.UpdateDownUrl & strFileIn, strFileLocal)
             Console.WriteLine("完成文件下载:" & strFileIn)
         Catch eDog5 As Exception
             pub.clsTTrace.TraceError(eDog5)

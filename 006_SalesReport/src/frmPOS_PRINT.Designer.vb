@@ -80,7 +80,7 @@ Partial Class frmPOS_PRINT
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents dsSpxsBindingSource As System.Windows.Forms.BindingSource
+    Public WithEvents dsSpxsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents lblTitle As System.Windows.Forms.Label
     Friend WithEvents lblTail As System.Windows.Forms.Label
     Friend WithEvents btnExit As System.Windows.Forms.Button

@@ -36,6 +36,7 @@ Partial Class DisKeep
         Me.dgMain.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.dgMain.Location = New System.Drawing.Point(12, 12)
         Me.dgMain.Name = "dgMain"
+        Me.dgMain.PreferredColumnWidth = 130
         Me.dgMain.ReadOnly = True
         Me.dgMain.Size = New System.Drawing.Size(500, 220)
         Me.dgMain.TabIndex = 0

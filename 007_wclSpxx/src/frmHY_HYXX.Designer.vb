@@ -74,6 +74,8 @@ Partial Class frmHY_HYXX
         Me.GroupBox2.SuspendLayout()
         Me.BindingNavigator1.SuspendLayout()
         Me.SuspendLayout()
+        CType(Me.dsCardType, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dtCardType, System.ComponentModel.ISupportInitialize).BeginInit()
         '
         'Label1
         '
@@ -494,6 +496,8 @@ Partial Class frmHY_HYXX
         Me.GroupBox2.PerformLayout()
         Me.BindingNavigator1.ResumeLayout(False)
         Me.BindingNavigator1.PerformLayout()
+        CType(Me.dsCardType, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dtCardType, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

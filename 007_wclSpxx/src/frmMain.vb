@@ -192,7 +192,7 @@ Partial Public Class frmMain
         sForm.actXt_DB_InitDb(sender, e)
     End Sub
 
-    Private Sub actSp_Spxx_Pos(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem155.Click, MenuItem286.Click, MenuItem211.Click, MenuItem148.Click, MenuItem95.Click, MenuItem46.Click, MenuItem23.Click, ToolStripButton39.Click, MenuItem17.Click, MenuItem350.Click, MenuItem38.Click
+    Private Sub actSp_Spxx_Pos(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem155.Click, MenuItem286.Click, MenuItem211.Click, MenuItem148.Click, MenuItem95.Click, MenuItem46.Click, MenuItem23.Click, ToolStripButton39.Click, MenuItem17.Click, MenuItem350.Click, MenuItem38.Click, MenuItem185.Click, MenuItem258.Click, MenuItem192.Click, MenuItem265.Click
         sForm.actSp_Spxx_Pos(sender, e)
     End Sub
 
@@ -200,24 +200,24 @@ Partial Public Class frmMain
         sForm.actSp_Spxx_PosTh(sender, e)
     End Sub
 
-    Private Sub actSp_Jhxx_Jh(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem154.Click, MenuItem90.Click, MenuItem45.Click, MenuItem206.Click, MenuItem281.Click, ToolStripButton38.Click, MenuItem16.Click, MenuItem345.Click
+    Private Sub actSp_Jhxx_Jh(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem154.Click, MenuItem90.Click, MenuItem45.Click, MenuItem206.Click, MenuItem281.Click, ToolStripButton38.Click, MenuItem16.Click, MenuItem345.Click, MenuItem191.Click, MenuItem264.Click
         sForm.actSp_Jhxx_Jh(sender, e)
     End Sub
-    Private Sub actCx_Spxx_Spxs(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem69.Click, MenuItem223.Click, MenuItem289.Click, MenuItem304.Click, ToolStripButton42.Click, MenuItem25.Click, MenuItem368.Click, MenuItem39.Click
+    Private Sub actCx_Spxx_Spxs(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem69.Click, MenuItem223.Click, MenuItem289.Click, MenuItem304.Click, ToolStripButton42.Click, MenuItem25.Click, MenuItem368.Click, MenuItem39.Click, MenuItem196.Click, MenuItem269.Click
         sForm.actCx_Spxx_Spxs(sender, e)
     End Sub
-    Private Sub actCx_Kcxx_Kccx(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem77.Click, MenuItem224.Click, ToolStripButton43.Click, MenuItem26.Click, MenuItem369.Click
+    Private Sub actCx_Kcxx_Kccx(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem77.Click, MenuItem224.Click, ToolStripButton43.Click, MenuItem26.Click, MenuItem369.Click, MenuItem197.Click, MenuItem270.Click
         sForm.actCx_Kcxx_Kccx(sender, e)
     End Sub
 
-    Private Sub actSp_Spxx_Add(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem152.Click, MenuItem201.Click, MenuItem83.Click, MenuItem40.Click, MenuItem274.Click, ToolStripButton36.Click, MenuItem13.Click, MenuItem340.Click
+    Private Sub actSp_Spxx_Add(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem152.Click, MenuItem201.Click, MenuItem83.Click, MenuItem40.Click, MenuItem274.Click, ToolStripButton36.Click, MenuItem13.Click, MenuItem340.Click, MenuItem189.Click, MenuItem262.Click
         sForm.actSp_Spxx_Add(sender, e)
     End Sub
-    Private Sub actSp_Spxx_bdjg(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem153.Click, MenuItem147.Click, MenuItem84.Click, MenuItem41.Click, MenuItem22.Click, MenuItem202.Click, MenuItem275.Click, ToolStripButton37.Click, MenuItem15.Click, MenuItem37.Click, MenuItem341.Click
+    Private Sub actSp_Spxx_bdjg(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem153.Click, MenuItem147.Click, MenuItem84.Click, MenuItem41.Click, MenuItem22.Click, MenuItem202.Click, MenuItem275.Click, ToolStripButton37.Click, MenuItem15.Click, MenuItem37.Click, MenuItem341.Click, MenuItem184.Click, MenuItem257.Click, MenuItem190.Click, MenuItem263.Click
         sForm.actSp_Spxx_bdjg(sender, e)
     End Sub
 
-    Private Sub actSp_Kcxx_Bsby(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem156.Click, MenuItem105.Click, MenuItem295.Click, MenuItem47.Click, MenuItem215.Click, ToolStripButton40.Click, MenuItem18.Click, MenuItem357.Click
+    Private Sub actSp_Kcxx_Bsby(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem156.Click, MenuItem105.Click, MenuItem295.Click, MenuItem47.Click, MenuItem215.Click, ToolStripButton40.Click, MenuItem18.Click, MenuItem357.Click, MenuItem193.Click, MenuItem266.Click
         sForm.actSp_Kcxx_Bsby(sender, e)
     End Sub
     Private Sub actSp_Pdxx_Mobile(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem296.Click, MenuItem106.Click, MenuItem216.Click, ToolStripButton45.Click
@@ -236,7 +236,7 @@ Partial Public Class frmMain
     Private Sub actSp_Spxs(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem98.Click, MenuItem213.Click, MenuItem353.Click
         sForm.actSp_Spxs(sender, e)
     End Sub
-    Private Sub actSp_Spxx_Spxz(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem27.Click, MenuItem151.Click, MenuItem273.Click, MenuItem200.Click, MenuItem49.Click, MenuItem146.Click, MenuItem82.Click, MenuItem19.Click, MenuItem3.Click, ToolStripButton24.Click
+    Private Sub actSp_Spxx_Spxz(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem27.Click, MenuItem151.Click, MenuItem273.Click, MenuItem200.Click, MenuItem49.Click, MenuItem146.Click, MenuItem82.Click, MenuItem19.Click, MenuItem3.Click, ToolStripButton24.Click, MenuItem183.Click, MenuItem256.Click, MenuItem188.Click, MenuItem261.Click
         sForm.actSp_Spxx_Spxz(sender, e)
     End Sub
 
@@ -249,7 +249,7 @@ Partial Public Class frmMain
         sForm.actHy_Jfdh(sender, e)
     End Sub
 
-    Private Sub actTj_Xsxx_Day(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem372.Click, MenuItem118.Click, MenuItem12.Click, MenuItem226.Click, MenuItem149.Click, MenuItem159.Click, MenuItem308.Click
+    Private Sub actTj_Xsxx_Day(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem372.Click, MenuItem118.Click, MenuItem12.Click, MenuItem226.Click, MenuItem149.Click, MenuItem159.Click, MenuItem308.Click, MenuItem186.Click, MenuItem259.Click
         sForm.actTj_Xsxx_Day(sender, e)
     End Sub
     Private Sub actTj_Xslr_Day(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem119.Click, MenuItem227.Click, MenuItem373.Click, ToolStripButton20.Click, MenuItem309.Click
@@ -268,7 +268,7 @@ Partial Public Class frmMain
     Private Sub actCx_Jhxx_Jhdcx(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem116.Click, MenuItem306.Click, MenuItem370.Click
         sForm.actCx_Jhxx_Jhdcx(sender, e)
     End Sub
-    Private Sub actCx_Jhxx_Jhcx(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem113.Click, MenuItem303.Click, MenuItem222.Click, MenuItem68.Click, ToolStripButton41.Click, MenuItem21.Click, MenuItem367.Click
+    Private Sub actCx_Jhxx_Jhcx(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem113.Click, MenuItem303.Click, MenuItem222.Click, MenuItem68.Click, ToolStripButton41.Click, MenuItem21.Click, MenuItem367.Click, MenuItem195.Click, MenuItem268.Click
         sForm.actCx_Jhxx_Jhcx(sender, e)
     End Sub
 
@@ -280,23 +280,23 @@ Partial Public Class frmMain
         sForm.actDMail_Get(sender, e)
     End Sub
 
-    Private Sub actDMail_Get_Sale(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem92.Click, MenuItem208.Click, MenuItem347.Click
+    Private Sub actDMail_Get_Sale(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem92.Click, MenuItem208.Click, MenuItem347.Click, MenuItem283.Click
         sForm.actDMail_Get_Sale(sender, e)
     End Sub
 
-    Private Sub actForm_Cascade(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem174.Click, MenuItem328.Click, MenuItem29.Click
+    Private Sub actForm_Cascade(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem174.Click, MenuItem328.Click, MenuItem29.Click, MenuItem136.Click, MenuItem245.Click
         Me.LayoutMdi(MdiLayout.Cascade)
     End Sub
 
-    Private Sub actForm_Arrange(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem175.Click, MenuItem30.Click, MenuItem329.Click
+    Private Sub actForm_Arrange(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem175.Click, MenuItem30.Click, MenuItem329.Click, MenuItem137.Click, MenuItem246.Click
         Me.LayoutMdi(MdiLayout.ArrangeIcons)
     End Sub
 
-    Private Sub actForm_TileHor(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem176.Click, MenuItem330.Click, MenuItem31.Click
+    Private Sub actForm_TileHor(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem176.Click, MenuItem330.Click, MenuItem31.Click, MenuItem138.Click, MenuItem247.Click
         Me.LayoutMdi(MdiLayout.TileHorizontal)
     End Sub
 
-    Private Sub actForm_TileVer(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem177.Click, MenuItem331.Click, MenuItem32.Click
+    Private Sub actForm_TileVer(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem177.Click, MenuItem331.Click, MenuItem32.Click, MenuItem139.Click, MenuItem248.Click
         Me.LayoutMdi(MdiLayout.TileVertical)
     End Sub
 
@@ -323,7 +323,7 @@ Partial Public Class frmMain
         sForm.actVV_User_SendSms(sender, e)
     End Sub
 
-    Private Sub actReg_Soft_Reg(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbSoftReg.Click, MenuItem335.Click, MenuItem252.Click, MenuItem324.Click, MenuItem2.Click, MenuItem143.Click
+    Private Sub actReg_Soft_Reg(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbSoftReg.Click, MenuItem335.Click, MenuItem252.Click, MenuItem324.Click, MenuItem2.Click, MenuItem143.Click, MenuItem50.Click, MenuItem51.Click
         sForm.actReg_Soft_Reg(sender, e)
     End Sub
 

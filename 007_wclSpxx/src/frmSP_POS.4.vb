@@ -229,6 +229,7 @@ Partial Public Class frmSP_POS
 
             bSaleState = False
             sPrint = New clsTPosPrint
+            sPrint.strPort = sBiz.sSpxxMod.sCsb.GetGlobalParaMemo("cbxPrint.Text", clsTCsb.EffectRange.optHandId)
             Me.DsSpxs1 = New dsSpxs()
             Call ShowUserInfo()
             sBiz.bizSpPosInitLedShow()
@@ -508,6 +509,7 @@ Partial Public Class frmSP_POS
         frm.txtPay.Text = Math.Round(dSpSum, 1).ToString("N2")
         frm.txtPay.Focus()
         frm.txtPay.SelectAll()
+        If sBiz.sSpxxMod.sLedShow.bEnable Then sBiz.sSpxxMod.sLedShow.ShowLEDCurry(Math.Round(dSpSum, 1).ToString) : sBiz.sSpxxMod.sLedShow.ShowLEDState(clsTLED.LEDState.stTotle)
 
         If frm.ShowDialog = DialogResult.OK Then
             sbpStatus.Text = "待销售状态"
@@ -516,8 +518,11 @@ Partial Public Class frmSP_POS
             bSaleState = False
             Dim rltIn As New clsTResult.rltSpxxPosSave
             rltIn = sBiz.bizSpPosSaveSpxs(DsSpxs1, lblJe.Text, frm.txtBz.Text, dtpSale.Value, frm.cbxPrintType.Text, lblHYCARD.Text, iSalesCount)
+            If rltIn.iReturn > 0 AndAlso sBiz.sSpxxMod.sCsb.GetGlobalParaMemo("cbkOpenBox.Checked", clsTCsb.EffectRange.optHandId) = "True" Then sPrint.OpenMoneyBox()
             If rltIn.bPrintBig Then
                 PosPrintBig(DsSpxs1)
+            ElseIf rltIn.iReturn > 0 AndAlso frm.cbxPrintType.Text = "打印小票" Then
+                sPrint.PrintStr(GetPrintStrs(DsSpxs1).ToString)
             End If
             sbpHelp.Text = rltIn.strReturn
             Me.InitFaceData()
@@ -723,7 +728,8 @@ Partial Public Class frmSP_POS
         ' Totals and the grid position change only when the result's iReturn is above 0. The
         ' status text always updates. Quantity goes back to 1 so the next scan counts one.
         If rltIn.iReturn > 0 Then
-
+            ' Mono's read-only DataGrid keeps its row list until the binding is refreshed
+            CType(dgMain.BindingContext(dgMain.DataSource, dgMain.DataMember), CurrencyManager).Refresh()
             dgMain.Select(rltIn.iCurrentRowIndex)
             dgMain.CurrentRowIndex = rltIn.iCurrentRowIndex
             dSpSum = rltIn.dSpSum

@@ -54,7 +54,7 @@ Partial Public Class frmSP_POS
             frmPosModi.Top = dgMain.Parent.Top + 200
         End If
         ' With no current row (-1) nothing is shown. The product code box is still cleared.
-        If dgMain.CurrentRowIndex >= 0 Then
+        If dgMain.CurrentRowIndex >= 0 AndAlso dgMain.CurrentRowIndex < DsSpxs1.POS销售商品.Count Then
             rowSpxs_d = DsSpxs1.POS销售商品(dgMain.CurrentRowIndex)
             frmPosModi.lblSpmc.Text = rowSpxs_d.商品名称
             frmPosModi.lblSpsl.Text = rowSpxs_d.销售数量.ToString
@@ -269,14 +269,15 @@ Partial Public Class frmSP_POS
             ' The settings are read after the dialog closes so that changes made in it take effect
             ' at once. They are stored as text and compared with "True".
             If sBiz.sSpxxMod.sCsb.GetGlobalParaMemo("cbkShowLED.Checked", clsTCsb.EffectRange.Pubshared) = "True" Then
-                If sBiz.sSpxxMod.sCsb.GetGlobalParaMemo("rdbCOM1.Checked", clsTCsb.EffectRange.Pubshared) = "True" Then
+                If sBiz.sSpxxMod.sCsb.GetGlobalParaMemo("cbxScreen.Text", clsTCsb.EffectRange.Pubshared) = "COM1" Then
                     sBiz.sSpxxMod.sLedShow.Init(1)
                     sBiz.sSpxxMod.sLedShow.bEnable = True
                 Else
                     sBiz.sSpxxMod.sLedShow.Init(2)
-                    sBiz.sSpxxMod.sLedShow.bEnable = False
+                    sBiz.sSpxxMod.sLedShow.bEnable = True
                 End If
             End If
+            sPrint.strPort = sBiz.sSpxxMod.sCsb.GetGlobalParaMemo("cbxPrint.Text", clsTCsb.EffectRange.optHandId)
         Catch ex As Exception
             PCLASS_B001.pub.clsTTrace.TraceError(ex)
         End Try
@@ -318,7 +319,7 @@ Partial Public Class frmSP_POS
     Private Sub actDelSpxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click, btnDel.Click
         ' The delete is ignored while the quantity box has focus, so the shortcut does not remove
         ' a row while a quantity is being typed.
-        If dgMain.CurrentRowIndex >= 0 And Not txtSl.Focused Then
+        If dgMain.CurrentRowIndex >= 0 And dgMain.CurrentRowIndex < DsSpxs1.POS销售商品.Count And Not txtSl.Focused Then
 
             rowSpxs_d = DsSpxs1.POS销售商品(dgMain.CurrentRowIndex)
             ' The row total is subtracted before the row is removed, while its values can still be

@@ -25,6 +25,16 @@ Public Class frmVVSpend
             End If
             Dim dt As DataTable = sBiz.sUserMod.sVVUser.GetVVSpendList(gUserId)
             dgvSpend.DataSource = dt
+            For Each col As DataGridViewColumn In dgvSpend.Columns
+                Select Case col.DataPropertyName
+                    Case "CZID" : col.HeaderText = "单号"
+                    Case "VV_ID" : col.HeaderText = "VV号"
+                    Case "CRDATE" : col.HeaderText = "消费时间"
+                    Case "SPTYPE" : col.HeaderText = "消费类型"
+                    Case "SPCOUNT" : col.HeaderText = "数量"
+                    Case "SPMEMO" : col.HeaderText = "说明"
+                End Select
+            Next
             lblCount.Text = "共 " & dt.Rows.Count & " 条消费记录"
         Catch ex As Exception
             PCLASS_B001.pub.clsTTrace.TraceError(ex)

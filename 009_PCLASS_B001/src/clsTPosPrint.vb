@@ -5,10 +5,10 @@ Imports Microsoft.Win32.SafeHandles
 Namespace pub
 
     ''' <summary>
-    ''' 小票打印机: the cash drawer behind the receipt printer. OpenMoneyBox sends the ESC/POS drawer
-    ''' kick (ESC p 0 25 250) to the printer port named by the appSettings key "PosPrintPort" of the
-    ''' program's config (default LPT1). COMn is a serial port; LPTn opens the Windows device; any
-    ''' other name is a file the code is appended to.
+    ''' 小票打印机: the receipt printer and the cash drawer behind it. OpenMoneyBox sends the ESC/POS
+    ''' drawer kick (ESC p 0 25 250), PrintStr the receipt text (GBK), to the printer port strPort,
+    ''' which the POS sets from the options screen's cbxPrint ("cbxPrint.Text"; default LPT1). COMn is
+    ''' a serial port; LPTn opens the Windows device; any other name is a file the data is appended to.
     ''' </summary>
     Public Class clsTPosPrint
 
@@ -21,13 +21,12 @@ Namespace pub
         Public Sub New()
         End Sub
 
+        ''' <summary>The printer port (Config's cbxPrint); empty means LPT1.</summary>
+        Public strPort As String = ""
+
         Private ReadOnly Property PortName() As String
             Get
-                Dim s As String = Nothing
-                Try
-                    s = System.Configuration.ConfigurationManager.AppSettings("PosPrintPort")
-                Catch
-                End Try
+                Dim s As String = strPort
                 If String.IsNullOrEmpty(s) Then s = "LPT1"
                 Return s.Trim
             End Get
@@ -37,6 +36,15 @@ Namespace pub
         Public Sub OpenMoneyBox()
             Try
                 WriteToPort(PortName, DrawerKick)
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+            End Try
+        End Sub
+
+        ''' <summary>Prints the receipt text. A port that cannot be written is traced.</summary>
+        Public Sub PrintStr(ByVal strText As String)
+            Try
+                WriteToPort(PortName, System.Text.Encoding.GetEncoding(936).GetBytes(strText))
             Catch ex As Exception
                 clsTTrace.TraceError(ex)
             End Try

@@ -1,4 +1,5 @@
 -- 远程商品库 (libGSpxx) on the remote database: goods library, category dictionary, global parameters.
+-- modGDb.EnsureGDb runs each statement (ended by a semicolon) whose table or view does not exist yet.
 CREATE TABLE GSPXX (
   操作ID varchar(24) NOT NULL PRIMARY KEY,
   商品条码 varchar(50) NOT NULL,

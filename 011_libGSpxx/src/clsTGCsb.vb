@@ -21,6 +21,7 @@ Namespace pub
         Public Function GetDbConnectDefine(ByVal strName As String) As String
             Try
                 If strConn = "" Then Return ""
+                EnsureGDb(strConn)
                 Using cnn As New SqlConnection(strConn)
                     Using cmd As New SqlCommand("select CS_Memo from GCSB where CS_ParaCode=@CODE", cnn)
                         cmd.Parameters.Add("@CODE", SqlDbType.VarChar, 50).Value = strName

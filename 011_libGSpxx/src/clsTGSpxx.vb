@@ -5,7 +5,7 @@ Namespace Gspxx
     ''' <summary>
     ''' 远程商品库: categories, per-category counts and goods (with their download counts) of the
     ''' shared goods library on the remote database (tables GSPXX, DICT_SPLB; views VW_SPXX,
-    ''' VW_GSPXX_CLICK, VW_GSPXX_LBTJ; schema in GSpxx.sql). The connection string is the remote
+    ''' VW_GSPXX_CLICK, VW_GSPXX_LBTJ; schema in GSpxx.sql, created on first use). The connection string is the remote
     ''' one the business layer hands to init.
     ''' </summary>
     Public Class clsTGSpxx
@@ -19,6 +19,7 @@ Namespace Gspxx
         ''' <summary>Fills tableName of dsIn from a parameterised query (the table is emptied first).</summary>
         Private Function FillTable(ByVal dsIn As DataSet, ByVal strTable As String, ByVal strSql As String, ByVal ParamArray paras() As SqlParameter) As Integer
             dsIn.Tables(strTable).Clear()
+            EnsureGDb(strConn)
             Using cnn As New SqlConnection(strConn)
                 Using cmd As New SqlCommand(strSql, cnn)
                     For Each p As SqlParameter In paras
@@ -86,6 +87,7 @@ Namespace Gspxx
         ''' <summary>Counts one more download of each goods row given (by barcode).</summary>
         Public Function AddGSpxxClick(ByVal dsIn As dsGSpxx) As Integer
             Dim iRet As Integer = 0
+            EnsureGDb(strConn)
             Using cnn As New SqlConnection(strConn)
                 cnn.Open()
                 For Each row As dsGSpxx.VW_SPXXRow In dsIn.VW_SPXX.Rows

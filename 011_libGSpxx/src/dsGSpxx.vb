@@ -91,6 +91,12 @@ Public Class dsGSpxx
             Next
         End Sub
 
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Rows.Count
+            End Get
+        End Property
+
         Default Public ReadOnly Property Item(ByVal index As Integer) As VW_SPXXRow
             Get
                 Return CType(Rows(index), VW_SPXXRow)

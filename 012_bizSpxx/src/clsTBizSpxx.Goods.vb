@@ -754,8 +754,8 @@ Namespace pub
                 row.操作时间 = Now
                 row.应付金额 = 0
                 row.实付金额 = 0
-                row.CO_ID = CDec(sSpxxMod.sSpxx.gVvCoId)
-                row.VV_ID = CDec(sSpxxMod.sSpxx.gVvUserId)
+                row.CO_ID = bizToDec(sSpxxMod.sSpxx.gVvCoId, 0)
+                row.VV_ID = bizToDec(sSpxxMod.sSpxx.gVvUserId, 0)
                 dsSpxsIn.POS销售单.AddPOS销售单Row(row)
             Catch ex As Exception
                 clsTTrace.TraceError(ex)
@@ -857,6 +857,7 @@ Namespace pub
                 row.销售操作ID = strCzid
                 row.商品操作ID = rowSpxx.操作ID
                 row.商品名称 = rowSpxx.商品名称
+                If dsSpxsIn.POS销售商品.Columns.Contains("商品条码") Then row("商品条码") = rowSpxx("商品条码")
                 row.销售单价 = dPrice
                 row.打折率 = 1
                 row.折后金额 = dPrice
@@ -866,8 +867,8 @@ Namespace pub
                 row.操作时间 = Now
                 row.删除标志 = 0
                 row.是否不积分 = (Not rowSpxx.Is是否不积分Null) AndAlso rowSpxx.是否不积分
-                row.CO_ID = CDec(sSpxxMod.sSpxx.gVvCoId)
-                row.VV_ID = CDec(sSpxxMod.sSpxx.gVvUserId)
+                row.CO_ID = bizToDec(sSpxxMod.sSpxx.gVvCoId, 0)
+                row.VV_ID = bizToDec(sSpxxMod.sSpxx.gVvUserId, 0)
                 dsSpxsIn.POS销售商品.AddPOS销售商品Row(row)
                 rlt.iReturn = 1
                 rlt.iCurrentRowIndex = dsSpxsIn.POS销售商品.Rows.Count - 1
@@ -875,7 +876,7 @@ Namespace pub
                 rlt.dSpSum = dSpSum + row.销售总金额
                 rlt.strSaleStatus = "销售状态:" & rowSpxx.商品名称 & " " & dPrice.ToString("0.00") & "×" & dSl.ToString
                 Try
-                    If sSpxxMod.sLedShow IsNot Nothing AndAlso sSpxxMod.sLedShow.bEnable Then sSpxxMod.sLedShow.ShowLEDCurry(dPrice.ToString)
+                    If sSpxxMod.sLedShow IsNot Nothing AndAlso sSpxxMod.sLedShow.bEnable Then sSpxxMod.sLedShow.ShowLEDCurry(dPrice.ToString) : sSpxxMod.sLedShow.ShowLEDState(libSpxx.clsTLED.LEDState.stPrice)
                 Catch ex As Exception
                     clsTTrace.TraceError(ex)
                 End Try
@@ -998,17 +999,17 @@ Namespace pub
 
         ''' <summary>
         ''' 顾客显示屏: opens the LED on COM1 or COM2 as the POS settings say (cbkShowLED.Checked,
-        ''' rdbCOM1.Checked), the same way the POS does after its settings dialog. Never throws.
+        ''' cbxScreen.Text), the same way the POS does after its settings dialog. Never throws.
         ''' </summary>
         Public Sub bizSpPosInitLedShow()
             Try
                 If sSpxxMod.sCsb.GetGlobalParaMemo("cbkShowLED.Checked", libSpxx.clsTCsb.EffectRange.Pubshared) = "True" Then
-                    If sSpxxMod.sCsb.GetGlobalParaMemo("rdbCOM1.Checked", libSpxx.clsTCsb.EffectRange.Pubshared) = "True" Then
+                    If sSpxxMod.sCsb.GetGlobalParaMemo("cbxScreen.Text", libSpxx.clsTCsb.EffectRange.Pubshared) = "COM1" Then
                         sSpxxMod.sLedShow.Init(1)
                         sSpxxMod.sLedShow.bEnable = True
                     Else
                         sSpxxMod.sLedShow.Init(2)
-                        sSpxxMod.sLedShow.bEnable = False
+                        sSpxxMod.sLedShow.bEnable = True
                     End If
                 End If
             Catch ex As Exception

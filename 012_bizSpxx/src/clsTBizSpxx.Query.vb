@@ -649,7 +649,7 @@ Namespace pub
         Public Function bizGetCxSpcgDay(ByVal dsIn As DataSet, ByVal strStart As String, ByVal strEnd As String, ByVal strSplb As String, ByVal strKey As String) As Integer
             Try
                 Dim lst As List(Of SqlParameter) = bizDayParas(strStart, strEnd)
-                lst.Add(bizPara("@co", SqlDbType.Decimal, CDec(sSpxxMod.sSpxx.gVvCoId)))
+                lst.Add(bizPara("@co", SqlDbType.Decimal, bizToDec(sSpxxMod.sSpxx.gVvCoId, 0)))
                 Dim strSql As String = "select a.操作ID,b.商品条码,b.商品名称,a.参考进价,a.数量,a.上次进价,a.参考进价*a.数量 as 进货金额,a.操作时间,a.操作员" &
                     " from 商品采购 a,商品信息 b where a.商品操作ID=b.操作ID and a.操作时间>=@d1 and a.操作时间<@d2 and a.CO_ID=@co" &
                     " and (a.删除标志 is null or a.删除标志=0)" & bizSpxxFilterSql(strSplb, strKey, lst) & " order by a.操作时间,a.操作ID"
@@ -664,7 +664,7 @@ Namespace pub
         Public Function bizGetCxSpcgDayTj(ByVal dsIn As DataSet, ByVal strStart As String, ByVal strEnd As String, ByVal strSplb As String, ByVal strKey As String) As Integer
             Try
                 Dim lst As List(Of SqlParameter) = bizDayParas(strStart, strEnd)
-                lst.Add(bizPara("@co", SqlDbType.Decimal, CDec(sSpxxMod.sSpxx.gVvCoId)))
+                lst.Add(bizPara("@co", SqlDbType.Decimal, bizToDec(sSpxxMod.sSpxx.gVvCoId, 0)))
                 Dim strSql As String = "select b.操作ID,b.所属类别,b.商品名称,b.商品条码,b.商品简码,b.商品单位,b.规格型号,b.商品颜色,sum(a.数量) as 采购数量,sum(a.数量*a.参考进价) as 采购金额" &
                     " from 商品采购 a,商品信息 b where a.商品操作ID=b.操作ID and a.操作时间>=@d1 and a.操作时间<@d2 and a.CO_ID=@co" &
                     " and (a.删除标志 is null or a.删除标志=0)" & bizSpxxFilterSql(strSplb, strKey, lst) &

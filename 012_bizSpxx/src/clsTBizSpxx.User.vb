@@ -36,7 +36,7 @@ Namespace pub
             sSpxxMod.sGCsb.init(sUserMod.sVVUser.ConnectionString)
         End Sub
 
-        '''<summary>The user centre answers (tried with a short timeout).</summary>
+        ''' <summary>The user centre answers (tried with a short timeout).</summary>
         Private Function IsRemoteDbReady() As Boolean
             Try
                 InitRemoteConn()
@@ -184,6 +184,13 @@ Namespace pub
             ' 登录成功
             iRetry = 0
             Dim strVVId As String = rowUser.VV_ID.ToString
+            If bAdmin Then
+                If sSpxxMod.sSpxx.IsExistVVAdmin() AndAlso Not sSpxxMod.sSpxx.CheckVVAdminRightByVVId(strVVId) Then
+                    MsgBox("该用户没有管理员权限", MsgBoxStyle.Exclamation, "系统提示")
+                    Return DialogResult.None
+                End If
+            End If
+
             sUserMod.gVvUserInfo = rowUser
             sUserMod.gVVUserID = strVVId
             sUserMod.gVvCoId = strCoId
@@ -192,15 +199,9 @@ Namespace pub
             sSpxxMod.sCsb.gVvCoId = strCoId
             sSpxxMod.sCsb.gVvId = strVVId
 
-            If bAdmin Then
-                If sSpxxMod.sSpxx.IsExistVVAdmin() AndAlso Not sSpxxMod.sSpxx.CheckVVAdminRightByVVId(strVVId) Then
-                    MsgBox("该用户没有管理员权限", MsgBoxStyle.Exclamation, "系统提示")
-                    Return DialogResult.None
-                End If
-            End If
-
             AppType = GetAppTypeByLogin(bFront, bFre, bNor, bVip)
             AppInfo.sVerType = GetVerTypeName(AppType)
+            CountMessages()
 
             ' 保存默认值
             Dim sCsb As libSpxx.clsTCsb = sSpxxMod.sCsb
@@ -217,6 +218,21 @@ Namespace pub
             clsTTrace.TraceInformation("登陆", strVVId, "用户登陆:" & AppType.ToString)
             Return DialogResult.OK
         End Function
+
+        ''' <summary>未读消息与数据邮件 of the logged-in user, shown by the POS (AppInfo.iTalkCount, iMsgCount).</summary>
+        Private Sub CountMessages()
+            Try
+                If Not IsRemoteDbReady() Then Exit Sub
+                AppInfo.iTalkCount = sUserMod.sVVUser.GetVVTalkCount(sUserMod.gVVUserID)
+                Dim iMsg As Integer = 0
+                For Each tp As libUser.clsTVVReg.DMailType In [Enum].GetValues(GetType(libUser.clsTVVReg.DMailType))
+                    iMsg += sUserMod.sVVUser.GetDMailList(New libUser.dsDmail, sUserMod.gVVUserID, tp)
+                Next
+                AppInfo.iMsgCount = iMsg
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+            End Try
+        End Sub
 
         ''' <summary>
         ''' Offline check: the account info this computer kept at its last online login

@@ -121,6 +121,15 @@ Namespace My
                 Return CType(Me("SmtpFrom"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8732/down/")>  _
+        Public ReadOnly Property UpdateDownUrl() As String
+            Get
+                Return CType(Me("UpdateDownUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

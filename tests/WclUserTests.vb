@@ -13,8 +13,10 @@ Imports Xunit
 ''' boxes filled, its buttons clicked) with a business object over the SQL Server stand-in (a local
 ''' database and a user-centre database of the test's own), the SOAP (SMS) stand-in and the SMTP sink.
 ''' Message boxes the forms and the business layer raise are closed by MsgBoxCatcher, which keeps
-''' their texts.
+''' their texts. The class shares the collection of the other tests that write the test assembly's
+''' .config (NConnectionString, SqlServerAddr), so those never run at the same time.
 ''' </summary>
+<Collection("bizSpxx")>
 Public Class WclUserTests
 
 #Region "helpers"
@@ -164,14 +166,37 @@ Public Class WclUserTests
             Click(f, "OK_Button")
             Assert.Equal(DialogResult.OK, f.DialogResult)
         End Using
-        ' The tested connection is the one a new business object now opens, and the fields are kept.
-        Dim sBiz2 As New clsTBizSpxx(EnumDbType.Lx_Local)
-        Assert.True(sBiz2.bizIsDbConnectReady())
+        ' The tested connection is stored for the next start, the business object now works on that
+        ' database, and the dialog's fields are kept there.
         Assert.Contains(strDb, sBiz.sEncry.DecryptString(sBiz.sConfig.GetConfigValue("NConnectionString")))
-        Assert.Equal(TestServers.SqlServer, sBiz2.sSpxxMod.sCsb.GetGlobalParaMemo("DBSERVER"))
-        Using f = Show(Of frmDBSetup)(sBiz2)
+        Using cnn As New SqlClient.SqlConnection(TestServers.ConnectionString(strDb))
+            cnn.Open()
+            Dim cmd As New SqlClient.SqlCommand("SELECT COUNT(*) FROM 参数表 WHERE CS_Memo=@M", cnn)
+            cmd.Parameters.AddWithValue("@M", strDb)
+            Assert.True(CInt(cmd.ExecuteScalar()) > 0)
+        End Using
+        Using f = Show(Of frmDBSetup)(sBiz)
+            Assert.Equal(TestServers.SqlServer, Member(Of Control)(f, "txtServer").Text)
             Assert.Equal(strDb, Member(Of Control)(f, "txtDbName").Text)
         End Using
+
+        ' 使用测试数据中心: the connection predefined as NSSMTESTDB in the remote parameters is stored as it is.
+        Dim strTestConn = sBiz.sEncry.EncryptString(TestServers.ConnectionString(TestServers.NewDatabaseName("tdc")))
+        Using cnn As New SqlClient.SqlConnection(sBiz.sUserMod.sVVUser.ConnectionString)
+            cnn.Open()
+            Call New SqlClient.SqlCommand("CREATE TABLE GCSB (CS_ParaCode varchar(50) NOT NULL PRIMARY KEY, CS_Memo varchar(2000) NULL)", cnn).ExecuteNonQuery()
+            Dim cmd As New SqlClient.SqlCommand("INSERT INTO GCSB (CS_ParaCode, CS_Memo) VALUES ('NSSMTESTDB', @M)", cnn)
+            cmd.Parameters.AddWithValue("@M", strTestConn)
+            cmd.ExecuteNonQuery()
+        End Using
+        Assert.True(sBiz.IsDbReady)
+        Using mc As New MsgBoxCatcher, f = Show(Of frmDBSetup)(sBiz)
+            Member(Of CheckBox)(f, "CheckBox1").Checked = True
+            Assert.False(Member(Of Control)(f, "txtServer").Enabled)
+            Click(f, "OK_Button")
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal(strTestConn, sBiz.sConfig.GetConfigValue("NConnectionString"))
     End Sub
 
     <Fact>
@@ -337,7 +362,7 @@ Public Class WclUserTests
             Dim strCode As String = ""
             Dim deadline = Now.AddSeconds(10)
             Do While strCode = "" AndAlso Now < deadline
-                strCode = MailTexts().Where(Function(t) t.Contains(u.Id)).Select(Function(t) Regex.Match(t, "验证码:(\d+)").Groups(1).Value).FirstOrDefault()
+                strCode = MailTexts().Where(Function(t) t.Contains(u.Mail)).Select(Function(t) Regex.Match(t, "验证码:(\d+)").Groups(1).Value).FirstOrDefault(Function(c) c <> "")
                 If strCode Is Nothing Then strCode = ""
                 If strCode = "" Then Threading.Thread.Sleep(100)
             Loop
@@ -375,6 +400,9 @@ Public Class WclUserTests
             Click(f, "btnSend")
             Assert.Equal("丢失", Member(Of Control)(f, "txtSend").Text)
 
+            ' 删除昨日以前 keeps today's messages; 删除所有消息 removes them.
+            Click(f, "删除昨日以前ToolStripMenuItem")
+            Assert.Contains("你好,明天到货", Member(Of Control)(f, "txtHis").Text)
             Click(f, "删除所有消息ToolStripMenuItem")
             Assert.Equal("", Member(Of Control)(f, "txtHis").Text.Trim)
         End Using

@@ -1,0 +1,202 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports bizSpxx.pub
+Imports PCLASS_B001.pub
+Imports wclSpxx
+Imports Xunit
+
+''' <summary>
+''' wclSpxx main window and POS (issue 10): the screens are built from their designers, .resx and
+''' settings, given a business object over a fresh database of the SQL Server stand-in, and driven
+''' through their own buttons and handlers; dialogs they open are answered by a timer.
+''' </summary>
+<Collection("bizSpxx")>
+Public Class WclSpxxTests
+
+    Private Const bf As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    ''' <summary>A business object as after a login: the local database and the VV user 10001.</summary>
+    Private Shared Function NewBiz(ByRef strConn As String) As clsTBizSpxx
+        Dim biz = BizTestSetup.NewBiz(strConn)
+        Dim ds As New libUser.dsVVUserInfo
+        Dim r = ds.VVUSERS.NewVVUSERSRow
+        For Each c As DataColumn In ds.VVUSERS.Columns
+            If Not c.AllowDBNull Then r(c) = If(c.DataType Is GetType(String), CObj(""), If(c.DataType Is GetType(Date), CObj(Now), CObj(0)))
+        Next
+        r.VV_ID = CDec(BizTestSetup.VvId)
+        ds.VVUSERS.AddVVUSERSRow(r)
+        biz.sUserMod.gVvUserInfo = r
+        biz.sSpxxMod.sCsb.InsertGlobalParaMemo("TRAINED", "True", libSpxx.clsTCsb.EffectRange.LocalComputer)
+        Return biz
+    End Function
+
+    ''' <summary>A control, field or WithEvents member of a form, by name.</summary>
+    Private Shared Function M(Of T)(o As Object, strName As String) As T
+        Dim p = o.GetType.GetProperty(strName, bf)
+        If p IsNot Nothing Then Return CType(p.GetValue(o), T)
+        Return CType(o.GetType.GetField(strName, bf).GetValue(o), T)
+    End Function
+
+    Private Shared Sub Run(o As Object, strName As String, ParamArray args() As Object)
+        o.GetType.GetMethod(strName, bf).Invoke(o, args)
+    End Sub
+
+    ''' <summary>Runs act; every modal dialog it opens is confirmed (OK button) when its type is in okTypes, else cancelled. Returns the dialog types seen.</summary>
+    Private Shared Function Dialogs(act As Action, ParamArray okTypes() As String) As List(Of String)
+        Dim seen As New List(Of String)
+        Using tm As New Timer With {.Interval = 200}
+            AddHandler tm.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        If Not f.Modal Then Continue For
+                                        seen.Add(f.GetType.Name)
+                                        Dim ok = f.Controls.Find("btnOK", True)
+                                        If okTypes.Contains(f.GetType.Name) AndAlso ok.Length > 0 Then
+                                            CType(ok(0), Button).PerformClick()
+                                        Else
+                                            f.DialogResult = DialogResult.Cancel
+                                        End If
+                                    Next
+                                End Sub
+            tm.Start()
+            act()
+            Application.DoEvents()
+        End Using
+        Return seen
+    End Function
+
+    Private Shared Function NewPos(biz As clsTBizSpxx) As frmSP_POS
+        Dim f As New frmSP_POS With {.sBiz = biz}
+        Dialogs(Sub() f.Show())
+        ' the function buttons sit on the "||" page of the help panel
+        M(Of TabControl)(f, "tcHelp").SelectedIndex = 1
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub Scan(f As frmSP_POS, strCode As String)
+        M(Of TextBox)(f, "txtSpbm").Text = strCode
+        Dialogs(Sub() Run(f, "txtSpbm_KeyDown", f, New KeyEventArgs(Keys.Enter)))
+    End Sub
+
+    <Fact>
+    Public Sub MainWindow_EachEditionShowsItsMenuAndItsFlowItemsOpenScreensAsTabs()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        For Each kv In {New KeyValuePair(Of EnumAppType, String)(EnumAppType.sfWssm, "mnuWssm"),
+                        New KeyValuePair(Of EnumAppType, String)(EnumAppType.sfNssm, "mnuNssm"),
+                        New KeyValuePair(Of EnumAppType, String)(EnumAppType.sfSssmNor, "mnuSssmNor"),
+                        New KeyValuePair(Of EnumAppType, String)(EnumAppType.sfSssmVip, "mnuSssmVip"),
+                        New KeyValuePair(Of EnumAppType, String)(EnumAppType.sfSssmFre, "mnuSssmFre")}
+            biz.AppType = kv.Key
+            Using f As New frmMain
+                f.initMainForm(biz)
+                Dialogs(Sub() f.Show())
+                Assert.Same(M(Of MainMenu)(f, kv.Value), f.Menu)
+                If kv.Key = EnumAppType.sfSssmNor Then
+                    ' 初级流程 > 第二步:商品信息 of this edition
+                    Dim tc = M(Of TabControl)(f, "tcMainForm")
+                    Dialogs(Sub() M(Of MenuItem)(f, "MenuItem184").PerformClick())
+                    Assert.True(tc.SelectedTab.Controls.OfType(Of frmSP_BDJG).Any)
+                End If
+                f.Hide()
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub FlowHelpPage_ShowsTheHelpTextOfTheChosenStep()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        Using f As New frmHelp_Mid(biz, Nothing, New TabControl)
+            f.Show()
+            Dim tv = M(Of TreeView)(f, "TreeView")
+            tv.SelectedNode = tv.Nodes.Find("HLP_SP_POS", True)(0)
+            Assert.Contains("POS", M(Of RichTextBox)(f, "RichTextBox1").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseQuery_TakesItsLayoutAndTextsFromItsResourcesAndSettings()
+        Using f As New frmCX_JHXX
+            Assert.Equal("进货信息查询统计", f.Text)
+            Assert.Equal(DockStyle.Top, M(Of Panel)(f, "Panel1").Dock)
+            Assert.Equal("开始日期:", M(Of Label)(f, "Label1").Text)
+            Assert.Equal("统计(&T)", M(Of Button)(f, "btnSubmit").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Pos_SaleWithHoldAndResumeIsPaidThroughItsButtonsAndSaved()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        BizTestSetup.AddGoods(biz, "99001", "测试商品一", "食品", "12.5")
+        BizTestSetup.AddGoods(biz, "99002", "测试商品二", "食品", "3")
+        Dim f = NewPos(biz)
+        Dim ds = M(Of libSpxx.dsSpxs)(f, "DsSpxs1")
+        Scan(f, "99001")
+        Scan(f, "99002")
+        Assert.Equal(2, ds.POS销售商品.Count)
+        Assert.Equal(15.5D, CDec(M(Of Label)(f, "lblJe").Text))
+        Dim strCzid = M(Of Label)(f, "lblCzid").Text
+
+        Assert.Contains("Keep", Dialogs(Sub() M(Of Button)(f, "btnHang").PerformClick(), "Keep"))
+        Assert.Equal(0, ds.POS销售商品.Count)
+        Assert.Contains("DisKeep", Dialogs(Sub() M(Of Button)(f, "btnResume").PerformClick(), "DisKeep"))
+        Assert.Equal(2, ds.POS销售商品.Count)
+        Assert.Equal(strCzid, M(Of Label)(f, "lblCzid").Text)
+
+        Assert.Contains("frmSP_POS_Pay", Dialogs(Sub() M(Of Button)(f, "btnPay").PerformClick(), "frmSP_POS_Pay"))
+        Assert.Equal(0, ds.POS销售商品.Count)
+        Assert.Equal(15.5D, CDec(BizTestSetup.Scalar(conn, "select 应付金额 from POS销售单 where 操作ID=@id", "@id", strCzid)))
+        Assert.Equal(2, CInt(BizTestSetup.Scalar(conn, "select count(*) from POS销售商品 where 销售操作ID=@id", "@id", strCzid)))
+        ' the shift slip (交接单) sums today's sales of this VV user
+        Dim strJjd = CStr(f.GetType.GetMethod("GetJjdStr", bf).Invoke(f, Nothing))
+        Assert.Contains("今日销售件数:2", strJjd)
+        Assert.Contains("今日销售金额:15.50", strJjd)
+        f.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub Pos_PanelButtonsOpenTheirDialogs()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        Dim f = NewPos(biz)
+        ' on an empty sale, edit and delete of the current line do nothing
+        Assert.Empty(Dialogs(Sub() M(Of Button)(f, "btnModi").PerformClick()))
+        M(Of Button)(f, "btnDel").PerformClick()
+        For Each kv In {New KeyValuePair(Of String, String)("btnVip", "frmSP_POS_HY"),
+                        New KeyValuePair(Of String, String)("btnCount", "frmSP_TJ_POS"),
+                        New KeyValuePair(Of String, String)("btnSetup", "Config"),
+                        New KeyValuePair(Of String, String)("btnQuery", "frmSP_POS_Qry")}
+            Assert.Contains(kv.Value, Dialogs(Sub() M(Of Button)(f, kv.Key).PerformClick()))
+        Next
+        f.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub Pos_ChosenHelpPanelIsRestoredAndAFutureSaleDateIsRefused()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        Dim f = NewPos(biz)
+        M(Of TabControl)(f, "tcHelp").SelectedIndex = 2
+        Dim f2 As New frmSP_POS With {.sBiz = biz}
+        Dialogs(Sub() f2.Show())
+        Assert.Equal(2, M(Of TabControl)(f2, "tcHelp").SelectedIndex)
+
+        Dim dtp = M(Of DateTimePicker)(f, "dtpSale")
+        dtp.Value = Today.AddDays(3)
+        Dialogs(Sub() Run(f, "dtpSale_Leave", dtp, EventArgs.Empty))
+        Assert.Equal(Today, dtp.Value.Date)
+        f.Hide() : f2.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub Members_NavigatorAddButtonOpensTheAddMemberDialog()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        Using f As New frmHY_HYXX With {.sBiz = biz}
+            Dialogs(Sub() f.Show())
+            Assert.Contains("frmHY_HYXX_ADD", Dialogs(Sub() M(Of ToolStripButton)(f, "BindingNavigatorAddNewItem").PerformClick()))
+        End Using
+    End Sub
+End Class
