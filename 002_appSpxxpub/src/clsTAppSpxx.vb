@@ -40,6 +40,8 @@ Public Class clsTAppSpxx
 
             '可能已经调整
             sBiz = New clsTBizSpxx(dtMeIn)
+            ' Editions whose dialog does not save the connection use the tested one (strConn) for this session.
+            If Not sBiz.bizIsDbConnectReady() Then sBiz.bizInitLocalConn(frmDB.strConn)
             ' The business object was rebuilt above because the setup dialog may have changed the
             ' connection settings the old instance was built with.
             Return True

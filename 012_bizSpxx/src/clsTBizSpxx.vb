@@ -129,8 +129,19 @@ Namespace pub
             sSpxxMod.sGCsb = New libGSpxx.pub.clsTGCsb
         End Sub
 
-        ''' <summary>本地连接串: NConnectionString of the local config, stored encrypted.</summary>
+        ''' <summary>
+        ''' The connection the DB-setup dialog tested (its strConn), for this session of an edition whose
+        ''' dialog does not save it; the launcher hands it on.
+        ''' </summary>
+        Public Sub bizInitLocalConn(ByVal strConn As String)
+            strLocalConnSession = strConn
+            InitLocalMods()
+        End Sub
+        Private strLocalConnSession As String = ""
+
+        ''' <summary>本地连接串: NConnectionString of the local config, stored encrypted (or the one handed on for this session).</summary>
         Private Function GetLocalConnString() As String
+            If strLocalConnSession <> "" Then Return strLocalConnSession
             Dim strEnc As String = ""
             Try
                 strEnc = sConfig.GetConfigValue("NConnectionString")
