@@ -66,6 +66,20 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ProfitSummary_CountsTheSalesOfTheChosenDates()
+        Dim f As New rptSpxx.frmTJ_XSLR_DAY
+        f.sBiz = data.Value
+        f.Show()
+        Application.DoEvents()
+        Assert.Equal("销售单数:3", Ctl(Of Label)(f, "Label14").Text)
+        Ctl(Of DateTimePicker)(f, "dtpStart").Value = Today.AddDays(-20)
+        Ctl(Of DateTimePicker)(f, "dtpEnd").Value = Today.AddDays(-10)
+        Ctl(Of Button)(f, "btnSubmit").PerformClick()
+        Assert.Equal("销售单数:0", Ctl(Of Label)(f, "Label14").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ProfitAndStockMovement_ShowTheStockMovementsOfThePeriod()
         For Each f As Form In {New rptSpxx.frmTJ_XSLR_DAY, New rptSpxx.frmTJ_KCXX_DAY}
             Dim iPast As Integer

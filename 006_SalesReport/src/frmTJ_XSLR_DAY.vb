@@ -20,10 +20,10 @@ Public Class frmTJ_XSLR_DAY
 
         Dim endDate As String
         Dim beginDate As String
-        ' The summary range runs from 100 years back to tomorrow, whatever dates the pickers hold.
+        ' The summary covers the dates the pickers hold, up to the start of the day after the end date.
         ' The strings use the current culture's date format.
-        beginDate = Today.AddYears(-100).ToString
-        endDate = Today.AddDays(1).ToString
+        beginDate = Me.dtpStart.Value.Date.ToString
+        endDate = Me.dtpEnd.Value.Date.AddDays(1).ToString
         Const isPart As Integer = 1
         RecordCount = sBiz.bizGetTjXslrDetail(Rlr, beginDate, endDate)
         ' The labels are updated only when the call returns exactly 1. Any other count leaves the
