@@ -10,7 +10,7 @@ if [ ! -f "$bin/JALDERIX.exe" ]; then
     exit 1
 fi
 run=$PWD/run
-mkdir -p "$run/mail"
+mkdir -p "$run/mail/tmp" "$run/mail/new" "$run/mail/cur"   # the SMTP sink writes a Maildir
 pids=()
 trap 'kill "${pids[@]}" 2>/dev/null || true' EXIT
 mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe --port 1433 --data "$run/sqldata" & pids+=($!)

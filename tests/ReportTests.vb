@@ -80,6 +80,20 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ProfitSummary_CountsThePurchaseDocumentsOfThePeriod()
+        Dim jhd = New libSpxx.dsJhd().进货单.New进货单Row
+        jhd.操作ID = "JHDR" & Now.Ticks : jhd.进货日期 = Today.ToString("yyyy-MM-dd") : jhd.应付金额 = 600 : jhd.实付金额 = 600
+        jhd.操作员 = "1" : jhd.操作时间 = Now : jhd.删除标志 = 0
+        Assert.Equal(1, data.Value.sSpxxMod.sSpxx.InsertJhd(jhd))
+        Dim f As New rptSpxx.frmTJ_XSLR_DAY
+        f.sBiz = data.Value
+        f.Show()
+        Application.DoEvents()
+        Assert.Equal("采购单数:1", Ctl(Of Label)(f, "lblCgds").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ProfitAndStockMovement_ShowTheStockMovementsOfThePeriod()
         For Each f As Form In {New rptSpxx.frmTJ_XSLR_DAY, New rptSpxx.frmTJ_KCXX_DAY}
             Dim iPast As Integer

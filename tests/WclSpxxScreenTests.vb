@@ -230,7 +230,7 @@ Public Class WclSpxxScreenTests
         Dim b = BizTestSetup.AddGoods(biz, "69" & t & "82", "饼干", "食品", "5")
         BizTestSetup.Exec(conn, "update 商品信息 set 库存下限=10")
         Purchase(biz, a, "2")
-        Purchase(biz, b, "20")
+        Purchase(biz, b, "6") : Purchase(biz, b, "6")
         Dim f = Show(New wclSpxx.frmYJ_KCSL With {.sBiz = biz})
         Dim dg = Ctl(Of DataGridView)(f, "dgKcyj")
         Assert.Equal(1, dg.Rows.Count)

@@ -104,6 +104,27 @@ Public Class WclSpxxTests
     End Sub
 
     <Fact>
+    Public Sub MainWindow_AfterAScreenClosesItselfTheNextMenuScreenStillOpensAsTab()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        biz.AppType = EnumAppType.sfWssm
+        Using f As New frmMain
+            f.initMainForm(biz)
+            Dialogs(Sub() f.Show())
+            Dim tc = M(Of TabControl)(f, "tcMainForm")
+            Dialogs(Sub() M(Of MenuItem)(f, "MenuItem28").PerformClick()) ' 系统管理 > 操作日志
+            Dim btnClose = M(Of Button)(tc.SelectedTab.Controls.OfType(Of frmViewLog).Single, "btnClose")
+            f.Activate()
+            btnClose.Focus()
+            Application.DoEvents()
+            btnClose.PerformClick()
+            Dialogs(Sub() M(Of MenuItem)(f, "MenuItem6").PerformClick()) ' 帮助 > 关于
+            Assert.True(tc.SelectedTab.Controls.OfType(Of frmAbout).Any)
+            f.Hide()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FlowHelpPage_ShowsTheHelpTextOfTheChosenStep()
         Dim conn As String = ""
         Dim biz = NewBiz(conn)
@@ -136,6 +157,8 @@ Public Class WclSpxxTests
         Scan(f, "99001")
         Scan(f, "99002")
         Assert.Equal(2, ds.POS销售商品.Count)
+        ' the sale grid keeps the columns of its table style once Load binds it to the new sale
+        Assert.True(M(Of DataGrid)(f, "dgMain").TableStyles("POS销售商品").GridColumnStyles.Contains("商品条码"))
         Assert.Equal(15.5D, CDec(M(Of Label)(f, "lblJe").Text))
         Dim strCzid = M(Of Label)(f, "lblCzid").Text
 

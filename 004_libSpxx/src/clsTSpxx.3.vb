@@ -547,7 +547,7 @@ Partial Public Class clsTSpxx
             strSql = strSql & " where a.商品操作ID=b.操作ID "
         End If
         strSql = strSql & " group by b.操作ID,b.商品条码,b.商品名称,B.所属类别"
-        strSql = strSql & " having(sum(a.变动数量) < sum(b.库存下限))"
+        strSql = strSql & " having(sum(a.变动数量) < max(b.库存下限))"
         dsKcxxIn.Clear()
 
 

@@ -29,7 +29,8 @@ Public Class clsTVVReg
     End Enum
 
     ''' <summary>User-centre database (TableAdapters and clsTSql).</summary>
-    Public Property ConnectionString As String = My.Settings.sq_jalderixConnectionString
+    ' The .config entry first: Mono's settings provider does not read <connectionStrings>.
+    Public Property ConnectionString As String = If(Configuration.ConfigurationManager.ConnectionStrings("libUser.My.MySettings.sq_jalderixConnectionString")?.ConnectionString, My.Settings.sq_jalderixConnectionString)
     ''' <summary>SMS web service (s_Sms.asmx).</summary>
     Public Property SmsUrl As String = My.Settings.libUser_srvSms_S_SMS
     Public Property SmtpServer As String = My.Settings.SmtpServer

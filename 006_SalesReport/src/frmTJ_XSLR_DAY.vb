@@ -21,9 +21,9 @@ Public Class frmTJ_XSLR_DAY
         Dim endDate As String
         Dim beginDate As String
         ' The summary covers the dates the pickers hold, up to the start of the day after the end date.
-        ' The strings use the current culture's date format.
-        beginDate = Me.dtpStart.Value.Date.ToString
-        endDate = Me.dtpEnd.Value.Date.AddDays(1).ToString
+        ' The strings are yyyy-MM-dd, the form 进货单.进货日期 is stored in (it is compared as text).
+        beginDate = Me.dtpStart.Value.Date.ToString("yyyy-MM-dd")
+        endDate = Me.dtpEnd.Value.Date.AddDays(1).ToString("yyyy-MM-dd")
         Const isPart As Integer = 1
         RecordCount = sBiz.bizGetTjXslrDetail(Rlr, beginDate, endDate)
         ' The labels are updated only when the call returns exactly 1. Any other count leaves the

@@ -245,7 +245,7 @@ Partial Public Class frmSP_POS
 
 
             '设置表格数据来源
-            dgMain.DataSource = DsSpxs1
+            dgMain.SetDataBinding(DsSpxs1, "POS销售商品") ' Mono drops the table style's columns when DataSource is swapped alone
             ' This name must match the table in dsSpxs that holds the sale lines.
             dgMain.DataMember = "POS销售商品"
 

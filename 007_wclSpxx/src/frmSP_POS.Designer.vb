@@ -1188,6 +1188,7 @@ Partial Class frmSP_POS
         Me.dgMain.DataSource = Me.DsSpxs1
         Me.dgMain.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgMain.Font = New System.Drawing.Font("宋体", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.dgMain.ForeColor = System.Drawing.SystemColors.HighlightText
         Me.dgMain.GridLineColor = System.Drawing.Color.Black
         Me.dgMain.HeaderBackColor = System.Drawing.Color.Black
         Me.dgMain.HeaderFont = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))

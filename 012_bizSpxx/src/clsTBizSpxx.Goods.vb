@@ -1077,7 +1077,7 @@ Namespace pub
                 Dim row As libSpxx.dsSpcg.商品采购Row = dsSpcgIn.商品采购.New商品采购Row
                 row.操作ID = sSpxxMod.sSpxx.GetCzID("311")
                 row.门市编号 = bizCurVVId()
-                row.商品条码 = strSpCzid
+                row.商品条码 = bizSpxxGetSpxxBySpCzid(strSpCzid).strSptm
                 row.商品操作ID = strSpCzid
                 row.参考进价 = dPrice
                 row.上次进价 = sSpxxMod.sSpxx.GetLocalSpcgLastPriceBySpCzid(strSpCzid)

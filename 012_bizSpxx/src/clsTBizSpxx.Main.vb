@@ -66,6 +66,9 @@ Namespace pub
         ''' with it and selects it.
         ''' </summary>
         Public Sub bizMainFormAddChildForm(ByVal tcMain As TabControl, ByVal frmChild As Form)
+            ' Focus first: the main window's GotFocus clean-up (removing a tab whose screen closed)
+            ' then runs here, not inside the SelectedTab change below (Mono raises it there).
+            tcMain.Focus()
             Dim tp As New TabPage(frmChild.Text)
             tcMain.TabPages.Add(tp)
             PutFormInTab(tp, frmChild)

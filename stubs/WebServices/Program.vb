@@ -1,5 +1,5 @@
 ' Stand-in for the SOAP web services of the program (stubs/WebServices). The real SMS service
-' (s_Sms.asmx, namespace http://evletec.cn/, called through libUser.srvSms.S_SMS) cannot be had here, so
+' (s_Sms.asmx, called through the proxy libUser.srvSms.S_SMS, in its namespace) cannot be had here, so
 ' this small console program listens on 127.0.0.1 and answers its one operation the program calls:
 '   SendSms(strVVID, strVVPWD, strSendTo, strMsg) -> String
 ' Each receiver in strSendTo ("," or ";" separated) gets one line in the outbox file:
