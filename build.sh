@@ -24,6 +24,9 @@ set +e
 timeout 1800 xvfb-run -a dotnet test tests/Tests.vbproj --no-build -nologo -- RunConfiguration.DisableAppDomain=true 2>&1 | tee "$log"
 rc=${PIPESTATUS[0]}
 set -e
+# The stand-ins the tests started on free ports end with the test run.
+pkill -f "$PWD/stubs/(SqlServer|WebServices)/bin/" || true
+pkill -f "aiosmtpd.handlers.Mailbox .*/webstub-" || true
 # One plain closing line: "N passed, N failed".
 line=$(grep -E '(Passed|Failed)!' "$log" | tail -n 1)
 passed=$(sed -E 's/.*Passed: *([0-9]+).*/\1/' <<<"$line")
