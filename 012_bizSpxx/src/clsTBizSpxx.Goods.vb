@@ -509,6 +509,40 @@ Namespace pub
             Return CStr(row(strCol)).Trim
         End Function
 
+        ''' <summary>An import template: the header line alone, in a file the user picks when none is given (Nothing when cancelled or failed).</summary>
+        Private Function bizCsvTemplate(ByVal strFile As String, ByVal strDefault As String, ByVal strFields() As String, ByVal strTitle As String) As String
+            Try
+                If String.IsNullOrEmpty(strFile) Then strFile = bizAskSaveCsv(strDefault)
+                If String.IsNullOrEmpty(strFile) Then Return Nothing
+                Dim lst As New List(Of String())
+                lst.Add(strFields)
+                bizWriteCsv(strFile, lst)
+                Return strFile
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                MsgBox("导出模板出错:" & ex.Message, MsgBoxStyle.Exclamation, strTitle)
+                Return Nothing
+            End Try
+        End Function
+
+        ''' <summary>Reads an import CSV into table strTable of dsIn; a missing file name opens the file dialog and is handed back.</summary>
+        Private Function bizCsvOpen(ByRef strFile As String, ByVal dsIn As DataSet, ByVal strTable As String, ByVal strTitle As String) As Integer
+            Try
+                If String.IsNullOrEmpty(strFile) OrElse Not IO.File.Exists(strFile) Then
+                    Using dlg As New OpenFileDialog
+                        dlg.Filter = "CSV文件(*.csv)|*.csv|所有文件(*.*)|*.*"
+                        If dlg.ShowDialog <> DialogResult.OK Then Return 0
+                        strFile = dlg.FileName
+                    End Using
+                End If
+                Return bizReadCsv(strFile, dsIn, strTable)
+            Catch ex As Exception
+                clsTTrace.TraceError(ex)
+                MsgBox("读取文件出错:" & ex.Message, MsgBoxStyle.Exclamation, strTitle)
+                Return -1
+            End Try
+        End Function
+
         Private Shared Sub bizLogLine(ByVal rtbIn As RichTextBox, ByVal strLine As String)
             If rtbIn IsNot Nothing Then rtbIn.AppendText(strLine & vbCrLf)
         End Sub
@@ -518,18 +552,7 @@ Namespace pub
         ''' the user picks one; returns the file written (Nothing when cancelled or failed).
         ''' </summary>
         Public Function bizSpxxExportSpxxMbForCsv(Optional ByVal strFile As String = "") As String
-            Try
-                If String.IsNullOrEmpty(strFile) Then strFile = bizAskSaveCsv("商品信息导入模板.csv")
-                If String.IsNullOrEmpty(strFile) Then Return Nothing
-                Dim lst As New List(Of String())
-                lst.Add(strSpxxCsvFields)
-                bizWriteCsv(strFile, lst)
-                Return strFile
-            Catch ex As Exception
-                clsTTrace.TraceError(ex)
-                MsgBox("导出模板出错:" & ex.Message, MsgBoxStyle.Exclamation, "商品信息")
-                Return Nothing
-            End Try
+            Return bizCsvTemplate(strFile, "商品信息导入模板.csv", strSpxxCsvFields, "商品信息")
         End Function
 
         ''' <summary>
@@ -537,20 +560,7 @@ Namespace pub
         ''' opens the file dialog and hands the chosen name back. Returns the rows read.
         ''' </summary>
         Public Function bizSpxxImportSpxxFromCsv(ByRef strFile As String, ByVal dsIn As DataSet) As Integer
-            Try
-                If String.IsNullOrEmpty(strFile) OrElse Not IO.File.Exists(strFile) Then
-                    Using dlg As New OpenFileDialog
-                        dlg.Filter = "CSV文件(*.csv)|*.csv|所有文件(*.*)|*.*"
-                        If dlg.ShowDialog <> DialogResult.OK Then Return 0
-                        strFile = dlg.FileName
-                    End Using
-                End If
-                Return bizReadCsv(strFile, dsIn, "商品信息")
-            Catch ex As Exception
-                clsTTrace.TraceError(ex)
-                MsgBox("读取文件出错:" & ex.Message, MsgBoxStyle.Exclamation, "商品信息")
-                Return -1
-            End Try
+            Return bizCsvOpen(strFile, dsIn, "商品信息", "商品信息")
         End Function
 
         ''' <summary>字段对应: fills the eight mapping combos from the loaded file's columns.</summary>

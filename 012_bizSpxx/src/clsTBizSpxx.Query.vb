@@ -283,36 +283,12 @@ Namespace pub
 
         ''' <summary>导出联系人导入模板 (header line only); returns the file written.</summary>
         Public Function bizFriendExportContactMbForCsv(Optional ByVal strFile As String = "") As String
-            Try
-                If String.IsNullOrEmpty(strFile) Then strFile = bizAskSaveCsv("联系人导入模板.csv")
-                If String.IsNullOrEmpty(strFile) Then Return Nothing
-                Dim lst As New List(Of String())
-                lst.Add(strVVCsvFields)
-                bizWriteCsv(strFile, lst)
-                Return strFile
-            Catch ex As Exception
-                clsTTrace.TraceError(ex)
-                MsgBox("导出模板出错:" & ex.Message, MsgBoxStyle.Exclamation, "联系人")
-                Return Nothing
-            End Try
+            Return bizCsvTemplate(strFile, "联系人导入模板.csv", strVVCsvFields, "联系人")
         End Function
 
         ''' <summary>读取要导入的联系人CSV (a missing file name opens the file dialog); returns the rows read.</summary>
         Public Function bizFriendImportContactFromCsv(ByRef strFile As String, ByVal dsIn As DataSet) As Integer
-            Try
-                If String.IsNullOrEmpty(strFile) OrElse Not IO.File.Exists(strFile) Then
-                    Using dlg As New OpenFileDialog
-                        dlg.Filter = "CSV文件(*.csv)|*.csv|所有文件(*.*)|*.*"
-                        If dlg.ShowDialog <> DialogResult.OK Then Return 0
-                        strFile = dlg.FileName
-                    End Using
-                End If
-                Return bizReadCsv(strFile, dsIn, "VVINFO")
-            Catch ex As Exception
-                clsTTrace.TraceError(ex)
-                MsgBox("读取文件出错:" & ex.Message, MsgBoxStyle.Exclamation, "联系人")
-                Return -1
-            End Try
+            Return bizCsvOpen(strFile, dsIn, "VVINFO", "联系人")
         End Function
 
         ''' <summary>字段对应 of the contact import: fills the seven mapping combos.</summary>
