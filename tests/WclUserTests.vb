@@ -99,6 +99,38 @@ Public Class WclUserTests
         Assert.Equal(DialogResult.OK, sBiz.bizUserIsPwdChkPassed(Nothing, Nothing, "0", u.Name, u.Pwd, False, False, False, False, iRetry, "1.0"))
     End Sub
 
+    ''' <summary>
+    ''' Shows a login modally, as the launcher does, then (after setup) types the user and a wrong password and
+    ''' clicks OK, then the right password and OK. Returns the dialog's result; bStayedOpen tells whether the
+    ''' dialog was still open after the wrong password.
+    ''' </summary>
+    Private Shared Function WrongThenRight(f As Form, sBiz As clsTBizSpxx, strUser As String, strPwd As String, ByRef bStayedOpen As Boolean, Optional setup As Action = Nothing) As DialogResult
+        ' One step a tick (the modal loop closes the dialog between ticks), none while a message box is open.
+        Dim tmr As New Timer With {.Interval = 300}, bOpen As Boolean, iStep As Integer
+        AddHandler tmr.Tick, Sub()
+                                 tmr.Stop()
+                                 iStep += 1
+                                 If iStep = 1 Then
+                                     If setup IsNot Nothing Then setup()
+                                     SetText(f, "cbxUser", strUser)
+                                     SetText(f, "txtPass", "wrong")
+                                     Click(f, "btnOK")
+                                 ElseIf iStep = 2 Then
+                                     bOpen = f.Visible
+                                     SetText(f, "txtPass", strPwd)
+                                     Click(f, "btnOK")
+                                 Else
+                                     If f.Visible Then f.DialogResult = DialogResult.Abort
+                                     Return
+                                 End If
+                                 tmr.Start()
+                             End Sub
+        f.GetType.GetField("sBiz").SetValue(f, sBiz)
+        tmr.Start()
+        WrongThenRight = f.ShowDialog()
+        bStayedOpen = bOpen
+    End Function
+
     Private Shared Function StoredPwd(sBiz As clsTBizSpxx, u As TUser) As String
         Return sBiz.sUserMod.sVVUser.GetVVUserInfoByVVId(Nothing, u.Id).VVUSERS(0).VV_PWD
     End Function
@@ -214,12 +246,11 @@ Public Class WclUserTests
     Public Sub SLogin_EditionChoiceSetsAppTypeAndIsRemembered()
         Dim sBiz = NewBiz(EnumDbType.Lx_Ssn)
         Dim u = AddUser(sBiz)
-        Using mc As New MsgBoxCatcher, f = Show(Of SLogin)(sBiz)
-            SetText(f, "cbxUser", u.Id)
-            SetText(f, "txtPass", u.Pwd)
-            Member(Of RadioButton)(f, "rbtVIP").Checked = True
-            Click(f, "btnOK")
-            Assert.Equal(DialogResult.OK, f.DialogResult)
+        Dim bOpen As Boolean
+        Using mc As New MsgBoxCatcher, f As New SLogin
+            Assert.Equal(DialogResult.OK, WrongThenRight(f, sBiz, u.Id, u.Pwd, bOpen, Sub() Member(Of RadioButton)(f, "rbtVIP").Checked = True))
+            Assert.True(bOpen)
+            Assert.True(mc.Has("还可以重试2次"))
         End Using
         Assert.Equal(EnumAppType.sfSssmVip, sBiz.AppType)
         Using f = Show(Of SLogin)(sBiz)
@@ -233,16 +264,19 @@ Public Class WclUserTests
         Dim sBiz = NewBiz(EnumDbType.Lx_Local)
         Dim u = AddUser(sBiz)
         Try
-            Using mc As New MsgBoxCatcher, f = Show(Of WAdmLogin)(sBiz)
+            Dim bOpen As Boolean, strNet As String = "", bOK As Boolean
+            Using mc As New MsgBoxCatcher, f As New WAdmLogin
                 Dim cbx = Member(Of ComboBox)(f, "cbxSrvType")
+                Assert.Equal(DialogResult.OK, WrongThenRight(f, sBiz, u.Name, u.Pwd, bOpen, Sub()
+                                                                                                cbx.SelectedItem = TestServers.SqlServer
+                                                                                                strNet = Member(Of Control)(f, "lblNetState").Text
+                                                                                                bOK = Member(Of Control)(f, "btnOK").Enabled
+                                                                                            End Sub))
                 Assert.Contains(TestServers.SqlServer, cbx.Items.Cast(Of Object).Select(Function(o) o.ToString))
-                cbx.SelectedItem = TestServers.SqlServer
-                Assert.Equal("网络状态:正常", Member(Of Control)(f, "lblNetState").Text)
-                Assert.True(Member(Of Control)(f, "btnOK").Enabled)
-                SetText(f, "cbxUser", u.Name)
-                SetText(f, "txtPass", u.Pwd)
-                Click(f, "btnOK")
-                Assert.Equal(DialogResult.OK, f.DialogResult)
+                Assert.Equal("网络状态:正常", strNet)
+                Assert.True(bOK)
+                Assert.True(bOpen)
+                Assert.True(mc.Has("还可以重试2次"))
             End Using
         Finally
             sBiz.sConfig.SetConfigValue("SqlServerAddr", "")

@@ -131,7 +131,6 @@ Partial Class SLogin
         'btnOK
         '
         Me.btnOK.BackColor = System.Drawing.SystemColors.Control
-        Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOK.ForeColor = System.Drawing.SystemColors.ControlText
         Me.btnOK.Location = New System.Drawing.Point(60, 163)
         Me.btnOK.Name = "btnOK"

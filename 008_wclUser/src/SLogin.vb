@@ -27,8 +27,8 @@ Public Class SLogin
 #Region "VV登录"
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
-        ' The returned value becomes the dialog result and overrides the OK set on the button, so
-        ' a result other than None closes the modal form.
+        ' The returned value becomes the dialog result, so a result other than None closes the
+        ' modal form and None keeps it open for another try.
         DialogResult = sBiz.bizUserIsPwdChkPassed(Nothing, cbxUser.Items, "0", cbxUser.Text, txtPass.Text, _
                                                    rbtFront.Checked, rbtFRE.Checked, rbtNOR.Checked, rbtVIP.Checked, iRetryCount, ProductVersion)
 

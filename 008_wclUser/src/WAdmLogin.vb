@@ -11,8 +11,8 @@ Public Class WAdmLogin
     '''     确定按钮(即登录),调用业务处理密码检测函数,并对返回的结果进行处理
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' Button.OnClick sets the form's DialogResult from btnOK before this handler runs, so the
-        ' value returned by the check replaces it.
+        ' The value returned by the check becomes the dialog result; None keeps the dialog open
+        ' for another try.
         DialogResult = sBiz.bizUserIsPwdChkAdmPassed(Nothing, cbxUser.Items, "0", cbxUser.Text, txtPass.Text, False, False, False, False, iRetryCount, Me.ProductVersion)
     End Sub
     ''' <summary>
