@@ -96,7 +96,10 @@ Public Class WclSpxxTests
                     ' 初级流程 > 第二步:商品信息 of this edition
                     Dim tc = M(Of TabControl)(f, "tcMainForm")
                     Dialogs(Sub() M(Of MenuItem)(f, "MenuItem184").PerformClick())
-                    Assert.True(tc.SelectedTab.Controls.OfType(Of frmSP_BDJG).Any)
+                    ' the screen keeps its own font, not the main window's
+                    Using own As New frmSP_BDJG
+                        Assert.Equal(own.Font, tc.SelectedTab.Controls.OfType(Of frmSP_BDJG).Single.Font)
+                    End Using
                 End If
                 f.Hide()
             End Using

@@ -100,6 +100,8 @@ Namespace pub
         End Sub
 
         Private Sub PutFormInTab(ByVal tp As TabPage, ByVal frmChild As Form)
+            ' The screen keeps its own font: in the main window's 宋体 Mono draws no button captions.
+            frmChild.Font = frmChild.Font
             frmChild.TopLevel = False
             frmChild.FormBorderStyle = FormBorderStyle.None
             frmChild.Dock = DockStyle.Fill
