@@ -341,6 +341,7 @@ Public Class BizQueryTests
         Dim bsLr = ReportSource(GetType(libSpxx.dsKcxx), "库存信息")
         Assert.Equal(4, biz.bizGetTjXslrDay(strToday, strToday, bsLr))
         Assert.Equal(4, bsLr.Count)
+        Assert.Equal("69" & t & "22", CType(bsLr(0), DataRowView)("商品条码")) ' the purchase, under the goods' barcode
 
         Dim rlr As New libSpxx.clsTSpxx.rltLrfx
         Assert.Equal(1, biz.bizGetTjXslrDetail(rlr, Today.AddYears(-100).ToString, Today.AddDays(1).ToString))

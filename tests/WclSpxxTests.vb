@@ -183,6 +183,26 @@ Public Class WclSpxxTests
     End Sub
 
     <Fact>
+    Public Sub Wholesale_SaleOfTwoGoodsStoresItsLines()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        BizTestSetup.AddGoods(biz, "99011", "饼干", "食品", "5")
+        BizTestSetup.AddGoods(biz, "99012", "牛奶", "食品", "4.5")
+        Using f As New frmSP_SPXS With {.sBiz = biz}
+            Dialogs(Sub() f.Show())
+            For Each x In {Tuple.Create("99011", "4"), Tuple.Create("99012", "2")}
+                M(Of TextBox)(f, "txtSl").Text = x.Item2
+                M(Of TextBox)(f, "txtSpbm").Text = x.Item1
+                Dialogs(Sub() f.txtSpbm_KeyDown(f, New KeyEventArgs(Keys.Enter)))
+            Next
+            Dim strCzid = M(Of TextBox)(f, "lblCzid").Text
+            Assert.Contains("frmSP_POS_Pay", Dialogs(Sub() M(Of Button)(f, "btnSale").PerformClick(), "frmSP_POS_Pay"))
+            Assert.Equal(29D, CDec(BizTestSetup.Scalar(conn, "select 应付金额 from POS销售单 where 操作ID=@id", "@id", strCzid)))
+            Assert.Equal(29D, CDec(BizTestSetup.Scalar(conn, "select sum(销售总金额) from POS销售商品 where 销售操作ID=@id and VV_ID=10001", "@id", strCzid)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Pos_PanelButtonsOpenTheirDialogs()
         Dim conn As String = ""
         Dim biz = NewBiz(conn)

@@ -914,6 +914,9 @@ Namespace pub
                 Dim dSum As Decimal = 0
                 Dim dJf As Decimal = 0
                 For Each line As libSpxx.dsSpxs.POS销售商品Row In dsSpxsIn.POS销售商品.Rows
+                    ' lines of the wholesale screen come without company and user: the session's, as at the POS
+                    If line.IsCO_IDNull Then line.CO_ID = bizToDec(sSpxxMod.sSpxx.gVvCoId, 0)
+                    If line.IsVV_IDNull Then line.VV_ID = bizToDec(sSpxxMod.sSpxx.gVvUserId, 0)
                     dSum += line.销售总金额
                     If line.Is是否不积分Null OrElse Not line.是否不积分 Then dJf += line.销售总金额
                 Next

@@ -767,11 +767,16 @@ Namespace pub
             End Try
         End Function
 
-        ''' <summary>销售利润统计(图表): the stock movements (库存信息: reason, quantity, price) of the date range.</summary>
+        ''' <summary>
+        ''' 销售利润统计(图表), 库存变动报表: the stock movements (库存信息: reason, quantity, price) of the date range,
+        ''' with the goods' barcode (库存信息.商品条码 holds the goods' 操作ID, as the stock queries join it).
+        ''' </summary>
         Public Function bizGetTjXslrDay(ByVal strStart As String, ByVal strEnd As String, ByVal bsIn As BindingSource) As Integer
             Try
                 Dim ds As New libSpxx.dsKcxx
-                Dim iCount As Integer = bizLocalFill(ds, "库存信息", "select * from 库存信息 where 操作时间>=@d1 and 操作时间<@d2 order by 操作时间,操作ID",
+                Dim iCount As Integer = bizLocalFill(ds, "库存信息", "select a.操作ID,a.门市编号,isnull(b.商品条码,a.商品条码) as 商品条码,a.原有库存,a.变动原因,a.变动数量,a.库存数量," &
+                                                     "a.预设售价,a.操作员,a.操作时间,a.删除标志,a.CO_ID,a.VV_ID,a.商品操作ID from 库存信息 a left outer join 商品信息 b on a.商品操作ID=b.操作ID" &
+                                                     " where a.操作时间>=@d1 and a.操作时间<@d2 order by a.操作时间,a.操作ID",
                                                      bizDayParas(strStart, strEnd).ToArray)
                 bizBindReport(bsIn, ds, "库存信息")
                 Return iCount
