@@ -136,7 +136,7 @@ Public Class LibUserTests
         Dim other = Register(reg, "")
         Dim sql As New clsTSql
         sql.ConnToSQLServer(reg.ConnectionString)
-        sql.ExecuteSQL("insert into VVUSERINFO (VV_ID, VV_CITY, VV_SEX, VV_PROTECT) values (" & dId & ", N'杭州', N'男', 0)")
+        sql.ExecuteSQL("update VVUSERINFO set VV_CITY=N'杭州', VV_SEX=N'男', VV_PROTECT=0 where VV_ID=" & dId)
         sql.ExecuteSQL("insert into VVCOINFO (VV_ID, IS_SUPPLIER, CO_NAME) values (" & dId & ", 1, N'示例商行')")
         Dim ds = reg.GetVVUserInfoByVVId(New dsVVUserInfo, dId.ToString)
         Assert.Equal(1, ds.VVUSERS.Count)
@@ -147,7 +147,10 @@ Public Class LibUserTests
         ' the same DataSet read again for another user holds only that user
         reg.GetVVUserInfoByVVId(ds, other.ToString)
         Assert.Equal(other, ds.VVUSERS(0).VV_ID)
-        Assert.Equal(0, ds.VVUSERINFO.Count + ds.VVCOINFO.Count)
+        ' registration gave it its own VVUSERINFO row, protected (VV_PROTECT unset) as before
+        Assert.Equal(other, ds.VVUSERINFO.Single.VV_ID)
+        Assert.True(ds.VVUSERINFO(0).IsVV_PROTECTNull)
+        Assert.Equal(0, ds.VVCOINFO.Count)
     End Sub
 
     <Fact>

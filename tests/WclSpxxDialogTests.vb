@@ -431,10 +431,12 @@ Public Class WclSpxxDialogTests
     End Sub
 
     <Fact>
-    Public Sub SmUser_AddTheFoundVVUserAsCashier()
+    Public Sub SmUser_FirstOpeningAddsTheAdministrator_AddsTheFoundVVUserAsCashier_SavesATick()
         Dim sBiz = NewBiz()
         Dim u = AddUser(sBiz)
         Using mc As New MsgBoxCatcher, f = Shown(New frmSM_User, sBiz)
+            Dim dsAdm = sBiz.sSpxxMod.sSpxx.GetVVRightByVVId(New libSpxx.dsVVRight, sBiz.sUserMod.gVVUserID)
+            Assert.Equal(CByte(1), dsAdm.VVRIGHT(0).RIGHT0)
             Using d As New DialogDriver(Of frmSM_Find)(Sub(dlg)
                                                            SetText(dlg, "txtFind", "nosuch" & u.Name)
                                                            Click(Ctl(dlg, "btnFind"))
@@ -453,6 +455,22 @@ Public Class WclSpxxDialogTests
         Dim ds = sBiz.sSpxxMod.sSpxx.GetVVRightByVVId(New libSpxx.dsVVRight, u.Id)
         Assert.Equal(CByte(0), ds.VVRIGHT(0).RIGHT0)
         Assert.Equal(CByte(1), ds.VVRIGHT(0).RIGHT1)
+
+        ' 管理员 ticked in the grid for the new user, saved, and shown ticked on the next opening
+        For i = 1 To 2
+            Using mc As New MsgBoxCatcher, f = Shown(New frmSM_User, sBiz)
+                CType(Ctl(f, "ckbEnable"), CheckBox).Checked = True
+                Dim dg = CType(Ctl(f, "dgSpxx"), DataGridView)
+                Dim cell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = u.Id).Cells(2)
+                If i = 2 Then Assert.Equal(CObj(True), cell.FormattedValue) : Exit For
+                dg.CurrentCell = cell
+                dg.BeginEdit(False)
+                CType(cell, IDataGridViewEditingCell).EditingCellFormattedValue = True
+                dg.EndEdit()
+                Click(Ctl(f, "btnSave"))
+            End Using
+        Next
+        Assert.Equal(CByte(1), sBiz.sSpxxMod.sSpxx.GetVVRightByVVId(New libSpxx.dsVVRight, u.Id).VVRIGHT(0).RIGHT0)
     End Sub
 #End Region
 
@@ -462,6 +480,8 @@ Public Class WclSpxxDialogTests
         Dim sBiz = NewBiz()
         Dim u = AddUser(sBiz)
         Using mc As New MsgBoxCatcher, f = Shown(New frmWH_CoInfo, sBiz)
+            ' the find box keeps its width: 查找 comes after it
+            Assert.True(CType(Ctl(f, "tsbFind"), ToolStripItem).Bounds.Left >= CType(Ctl(f, "txtKeyword"), ToolStripItem).Bounds.Left + 150)
             Using d As New DialogDriver(Of frmVVFind)(Sub(dlg)
                                                           SetText(dlg, "txtFind", u.Mobile)
                                                           Click(Ctl(dlg, "btnFind"))
@@ -480,6 +500,23 @@ Public Class WclSpxxDialogTests
         Dim dsFriend As New libSpxx.dsVVInfo
         sBiz.bizFriendGetDsVVInfoByNodeName("VV_FRIEND", dsFriend)
         Assert.Equal(1, dsFriend.VVINFO.Rows.Count)
+
+        ' at the POS, 发送信息 to the contact chosen in the tree opens the talk window with it as recipient
+        Using mc As New MsgBoxCatcher, pos = Shown(New frmSP_POS, sBiz)
+            Dim tp = CType(Ctl(pos, "tpVV"), TabPage)
+            CType(tp.Parent, TabControl).SelectedTab = tp
+            Application.DoEvents()
+            Dim tv = CType(Ctl(pos, "tvVVInfo"), TreeView)
+            Dim nodeFriends = tv.Nodes.Find("VV_FRIEND", False)(0)
+            tv.SelectedNode = nodeFriends
+            tv.SelectedNode = nodeFriends.Nodes(0)
+            Dim strTo As String = ""
+            Using d As New DialogDriver(Of wclUser.frmVVTalk)(Sub(dlg) strTo = CType(Ctl(dlg, "ddlVVlist"), ToolStripComboBox).Text)
+                Click(Ctl(pos, "发送信息MToolStripMenuItem"))
+                Assert.Equal(1, d.Ran)
+            End Using
+            Assert.Equal(u.Id, strTo)
+        End Using
     End Sub
 
     <Fact>

@@ -197,6 +197,8 @@ Public Class clsTVVReg
             If dt.Count = 0 Then strReturn = "注册失败" : Return 0
             row = dt(0)
         End If
+        ' The user's profile row (VV_PROTECT unset: the mobile stays hidden from others).
+        ExecSql("INSERT INTO dbo.VVUSERINFO (VV_ID) VALUES (@ID)", "@ID", row.VV_ID)
         strReturn = SendSms("您的VV号:" & row.VV_ID.ToString & ",登陆密码:" & strPwd, strMobile, row.VV_ID, strPwdEnc)
         Return row.VV_ID
     End Function

@@ -192,12 +192,18 @@ Partial Class frmSM_User
         'RIGHT0DataGridViewCheckBoxColumn
         '
         Me.RIGHT0DataGridViewCheckBoxColumn.DataPropertyName = "RIGHT0"
+        Me.RIGHT0DataGridViewCheckBoxColumn.CellTemplate = New RightCheckBoxCell
+        Me.RIGHT0DataGridViewCheckBoxColumn.FalseValue = CByte(0)
+        Me.RIGHT0DataGridViewCheckBoxColumn.TrueValue = CByte(1)
         Me.RIGHT0DataGridViewCheckBoxColumn.HeaderText = "管理员"
         Me.RIGHT0DataGridViewCheckBoxColumn.Name = "RIGHT0DataGridViewCheckBoxColumn"
         '
         'RIGHT1DataGridViewCheckBoxColumn
         '
         Me.RIGHT1DataGridViewCheckBoxColumn.DataPropertyName = "RIGHT1"
+        Me.RIGHT1DataGridViewCheckBoxColumn.CellTemplate = New RightCheckBoxCell
+        Me.RIGHT1DataGridViewCheckBoxColumn.FalseValue = CByte(0)
+        Me.RIGHT1DataGridViewCheckBoxColumn.TrueValue = CByte(1)
         Me.RIGHT1DataGridViewCheckBoxColumn.HeaderText = "收银员"
         Me.RIGHT1DataGridViewCheckBoxColumn.Name = "RIGHT1DataGridViewCheckBoxColumn"
         '

@@ -37,7 +37,7 @@ Public Class frmSM_User
             DsRight1 = sBiz.sSpxxMod.sSpxx.GetVVRight(DsRight1, "")
 
             '-------如果vv_right表为空,添加上管理员自己,并设管理员标记=1-------
-            If sBiz.sSpxxMod.sSpxx.IsNotRowNull(DsRight1) Then
+            If Not sBiz.sSpxxMod.sSpxx.IsNotRowNull(DsRight1) Then
                 ' The current user is added only when no row with their VV_ID exists.
                 If Not sBiz.sSpxxMod.sSpxx.IsExistVVRightByVVId(CStr(sBiz.sUserMod.gVvUserInfo.VV_ID)) Then
 
@@ -210,4 +210,16 @@ Public Class frmSM_User
         End If
 
     End Sub
+    ''' <summary>
+    ''' 管理员/收银员 cell: the rights are tinyint (1/0), and Mono's check box cell draws and toggles
+    ''' only Boolean values, so the cell hands its value over as one.
+    ''' </summary>
+    Private Class RightCheckBoxCell
+        Inherits DataGridViewCheckBoxCell
+        Protected Overrides Function GetValue(ByVal rowIndex As Integer) As Object
+            Dim o As Object = MyBase.GetValue(rowIndex)
+            If TypeOf o Is Byte Then Return CByte(o) <> 0
+            Return o
+        End Function
+    End Class
 End Class

@@ -220,6 +220,7 @@ Partial Class frmWH_CoInfo
         '
         Me.txtKeyword.Name = "txtKeyword"
         Me.txtKeyword.Size = New System.Drawing.Size(150, 30)
+        Me.txtKeyword.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         Me.txtKeyword.ToolTipText = "输入关键字:VVID,手机,用户名,邮箱,联系方式"
         '
         'tsbFind
