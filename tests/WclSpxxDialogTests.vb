@@ -224,14 +224,14 @@ Public Class WclSpxxDialogTests
             End Using
             Assert.Equal(1, Lines(pos).Rows.Count)
             Assert.Equal("香蕉", Lines(pos)(0).商品名称)
-            ' The kept dialog is shown again with text no goods match: OK is refused, Cancel adds nothing.
+            ' The kept dialog is shown again with text no goods match (a quote in it): OK is refused, Cancel adds nothing.
             Using d As New DialogDriver(Of frmSP_POS_Qry)(Sub(dlg)
                                                               Assert.Equal(0, CType(Ctl(dlg, "dgvSpxx"), DataGridView).Rows.Count)
                                                               Click(Ctl(dlg, "btnOK"))
                                                               Assert.True(dlg.Visible)
                                                               Click(Ctl(dlg, "btnCancel"))
                                                           End Sub)
-                Run(pos, "ShowPosQry", "qxqz")
+                Run(pos, "ShowPosQry", "q'xz")
                 Assert.Equal(1, d.Ran)
             End Using
             Assert.True(mc.Has("请选择商品"))

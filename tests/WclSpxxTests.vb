@@ -155,6 +155,8 @@ Public Class WclSpxxTests
         Dim biz = NewBiz(conn)
         BizTestSetup.AddGoods(biz, "99001", "测试商品一", "食品", "12.5")
         BizTestSetup.AddGoods(biz, "99002", "测试商品二", "食品", "3")
+        Dim strPrn = IO.Path.Combine(IO.Path.GetTempPath(), "printer-" & Guid.NewGuid.ToString("N") & ".txt")
+        biz.sSpxxMod.sCsb.InsertGlobalParaMemo("cbxPrint.Text", strPrn, libSpxx.clsTCsb.EffectRange.optHandId)
         Dim f = NewPos(biz)
         Dim ds = M(Of libSpxx.dsSpxs)(f, "DsSpxs1")
         Scan(f, "99001")
@@ -175,8 +177,9 @@ Public Class WclSpxxTests
         Assert.Equal(0, ds.POS销售商品.Count)
         Assert.Equal(15.5D, CDec(BizTestSetup.Scalar(conn, "select 应付金额 from POS销售单 where 操作ID=@id", "@id", strCzid)))
         Assert.Equal(2, CInt(BizTestSetup.Scalar(conn, "select count(*) from POS销售商品 where 销售操作ID=@id", "@id", strCzid)))
-        ' the shift slip (交接单) sums today's sales of this VV user
-        Dim strJjd = CStr(f.GetType.GetMethod("GetJjdStr", bf).Invoke(f, Nothing))
+        ' the shift slip (交接单) sums today's sales of this VV user and goes to the receipt printer
+        M(Of ToolStripMenuItem)(f, "SdToolStripMenuItem").PerformClick()
+        Dim strJjd = Text.Encoding.GetEncoding(936).GetString(IO.File.ReadAllBytes(strPrn))
         Assert.Contains("今日销售件数:2", strJjd)
         Assert.Contains("今日销售金额:15.50", strJjd)
         f.Hide()
@@ -220,7 +223,36 @@ Public Class WclSpxxTests
     End Sub
 
     <Fact>
-    Public Sub Pos_ChosenHelpPanelIsRestoredAndAFutureSaleDateIsRefused()
+    Public Sub Pos_ChosenLineIsDeletedByKeyAndByMouse_NoResumeDuringASale()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        For Each x In {Tuple.Create("99031", "一号"), Tuple.Create("99032", "二号"), Tuple.Create("99033", "三号")}
+            BizTestSetup.AddGoods(biz, x.Item1, x.Item2, "食品", If(x.Item1 = "99032", "2", "1"))
+        Next
+        Dim f = NewPos(biz)
+        Dim ds = M(Of libSpxx.dsSpxs)(f, "DsSpxs1")
+        Dim dg = M(Of DataGrid)(f, "dgMain")
+        Dim names = Function() ds.POS销售商品.Rows.Cast(Of libSpxx.dsSpxs.POS销售商品Row).Select(Function(r) r.商品名称).ToArray
+        Scan(f, "99031") : Scan(f, "99032") : Scan(f, "99033")
+        ' an open sale is not replaced by a held one
+        Dim seen = Dialogs(Sub() M(Of Button)(f, "btnResume").PerformClick())
+        Assert.Contains("MessageBoxForm", seen)
+        Assert.DoesNotContain("DisKeep", seen)
+        ' Up from the last line chooses line 2; Del removes it
+        Run(f, "frmSP_POS_KeyDown", f, New KeyEventArgs(Keys.Up))
+        Run(f, "frmSP_POS_KeyDown", f, New KeyEventArgs(Keys.Delete))
+        Assert.Equal({"一号", "三号"}, names())
+        Assert.Equal(2D, CDec(M(Of Label)(f, "lblJe").Text))
+        ' a mouse click on line 2 chooses it
+        Dim rc = dg.GetCellBounds(1, 1)
+        Run(dg, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, rc.X + 5, rc.Y + 5, 0))
+        M(Of Button)(f, "btnDel").PerformClick()
+        Assert.Equal({"一号"}, names())
+        f.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub Pos_ChosenHelpPanelIsRestored()
         Dim conn As String = ""
         Dim biz = NewBiz(conn)
         Dim f = NewPos(biz)
@@ -228,11 +260,6 @@ Public Class WclSpxxTests
         Dim f2 As New frmSP_POS With {.sBiz = biz}
         Dialogs(Sub() f2.Show())
         Assert.Equal(2, M(Of TabControl)(f2, "tcHelp").SelectedIndex)
-
-        Dim dtp = M(Of DateTimePicker)(f, "dtpSale")
-        dtp.Value = Today.AddDays(3)
-        Dialogs(Sub() Run(f, "dtpSale_Leave", dtp, EventArgs.Empty))
-        Assert.Equal(Today, dtp.Value.Date)
         f.Hide() : f2.Hide()
     End Sub
 

@@ -248,6 +248,8 @@ Partial Public Class frmSP_POS
             dgMain.SetDataBinding(DsSpxs1, "POS销售商品") ' Mono drops the table style's columns when DataSource is swapped alone
             ' This name must match the table in dsSpxs that holds the sale lines.
             dgMain.DataMember = "POS销售商品"
+            ' Lines come only from the code; a list that takes no new rows also lets Mono's grid take focus on an empty sale
+            CType(CType(dgMain.BindingContext(DsSpxs1, "POS销售商品"), CurrencyManager).List, DataView).AllowNew = False
 
             Dim rltIn As New clsTResult.rltSoftReg
             rltIn = sBiz.bizSoftRegCheckPosReg
@@ -711,7 +713,7 @@ Partial Public Class frmSP_POS
             iReturn = sBiz.bizSpPosGetGdsp(DsSpxs1, strTmp, iSpCount, dSpSum)
             ' Row 0 is selected directly, so the recalled sale must have at least one line.
             dgMain.Select(0)
-            dgMain.CurrentRowIndex = 0
+            iCurLine = 0
             Me.lblJe.Text = dSpSum.ToString
             Me.txtSl.Text = "1"
         Else
@@ -731,7 +733,8 @@ Partial Public Class frmSP_POS
             ' Mono's read-only DataGrid keeps its row list until the binding is refreshed
             CType(dgMain.BindingContext(dgMain.DataSource, dgMain.DataMember), CurrencyManager).Refresh()
             dgMain.Select(rltIn.iCurrentRowIndex)
-            dgMain.CurrentRowIndex = rltIn.iCurrentRowIndex
+            iCurLine = rltIn.iCurrentRowIndex
+            bSaleState = True   ' a line was added: the sale is open until it is paid, held or cleared
             dSpSum = rltIn.dSpSum
             iSpCount = rltIn.iSpSl
             lblJe.Text = rltIn.dSpSum

@@ -18,7 +18,7 @@ Partial Public Class frmSP_POS
             DsSpxs1.POS销售单.Rows.Clear()
             ' -1 means no current row. The edit and delete handlers check for this before indexing
             ' the table.
-            dgMain.CurrentRowIndex = -1
+            iCurLine = -1
             lblJe.Text = dSpSum.ToString
             ' The sale ID must be fetched before bizSpPosAddNewXsxx below, because that call reads
             ' it back from lblCzid.Text.
@@ -45,7 +45,7 @@ Partial Public Class frmSP_POS
     Private Sub ModiSpxx()
         ' For example, with Parent.Top 100, row 2 and PreferredRowHeight 16, the dialog top is 100
         ' + 90 + 2 * 22 = 234.
-        frmPosModi.Top = dgMain.Parent.Top + 90 + dgMain.CurrentRowIndex * (dgMain.PreferredRowHeight + 6)
+        frmPosModi.Top = dgMain.Parent.Top + 90 + iCurLine * (dgMain.PreferredRowHeight + 6)
         frmPosModi.Left = 360
         frmPosModi.Height = 200
         ' If the dialog would reach past the bottom of the grid, it is pinned to a fixed offset
@@ -54,8 +54,8 @@ Partial Public Class frmSP_POS
             frmPosModi.Top = dgMain.Parent.Top + 200
         End If
         ' With no current row (-1) nothing is shown. The product code box is still cleared.
-        If dgMain.CurrentRowIndex >= 0 AndAlso dgMain.CurrentRowIndex < DsSpxs1.POS销售商品.Count Then
-            rowSpxs_d = DsSpxs1.POS销售商品(dgMain.CurrentRowIndex)
+        If iCurLine >= 0 AndAlso iCurLine < DsSpxs1.POS销售商品.Count Then
+            rowSpxs_d = DsSpxs1.POS销售商品(iCurLine)
             frmPosModi.lblSpmc.Text = rowSpxs_d.商品名称
             frmPosModi.lblSpsl.Text = rowSpxs_d.销售数量.ToString
             frmPosModi.txtNewSpsl.Text = rowSpxs_d.销售数量.ToString
@@ -319,35 +319,35 @@ Partial Public Class frmSP_POS
     Private Sub actDelSpxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click, btnDel.Click
         ' The delete is ignored while the quantity box has focus, so the shortcut does not remove
         ' a row while a quantity is being typed.
-        If dgMain.CurrentRowIndex >= 0 And dgMain.CurrentRowIndex < DsSpxs1.POS销售商品.Count And Not txtSl.Focused Then
+        If iCurLine >= 0 And iCurLine < DsSpxs1.POS销售商品.Count And Not txtSl.Focused Then
 
-            rowSpxs_d = DsSpxs1.POS销售商品(dgMain.CurrentRowIndex)
+            rowSpxs_d = DsSpxs1.POS销售商品(iCurLine)
             ' The row total is subtracted before the row is removed, while its values can still be
             ' read.
             dSpSum = dSpSum - rowSpxs_d.销售总金额
             iSpCount = iSpCount - 1
             DsSpxs1.POS销售商品.Rows.Remove(rowSpxs_d)
             ' The cursor moves to the last remaining row. This is -1 when the sale is now empty.
-            dgMain.CurrentRowIndex = DsSpxs1.POS销售商品.Count - 1
+            iCurLine = DsSpxs1.POS销售商品.Count - 1
             lblJe.Text = dSpSum.ToString
         End If
     End Sub
 
     Private Sub actGoPreSpxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 转到上一条商品ToolStripMenuItem.Click
         ' Stops at the first row.
-        If dgMain.CurrentRowIndex > 0 Then
-            dgMain.UnSelect(dgMain.CurrentRowIndex)
-            dgMain.CurrentRowIndex = dgMain.CurrentRowIndex - 1
-            dgMain.Select(dgMain.CurrentRowIndex)
+        If iCurLine > 0 Then
+            dgMain.UnSelect(iCurLine)
+            iCurLine = iCurLine - 1
+            dgMain.Select(iCurLine)
         End If
     End Sub
 
     Private Sub actGoNextSpxx(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 转到下一条商品ToolStripMenuItem.Click
         ' Stops at the last row.
-        If dgMain.CurrentRowIndex < DsSpxs1.POS销售商品.Rows.Count - 1 Then
-            dgMain.UnSelect(dgMain.CurrentRowIndex)
-            dgMain.CurrentRowIndex = dgMain.CurrentRowIndex + 1
-            dgMain.Select(dgMain.CurrentRowIndex)
+        If iCurLine < DsSpxs1.POS销售商品.Rows.Count - 1 Then
+            dgMain.UnSelect(iCurLine)
+            iCurLine = iCurLine + 1
+            dgMain.Select(iCurLine)
         End If
     End Sub
 
@@ -660,9 +660,11 @@ Partial Public Class frmSP_POS
     '交接单:当前VV号今天的销售件数和金额
     Private Function GetJjdStr() As String
         Dim dSl As Double = 0, dJe As Decimal = 0, row As DataRow
-        Dim ds As DataSet = sBiz.sSpxxMod.sSpxx.GetQryTjSpxsByVvId(New DataSet, " and a.VV_ID=" & sBiz.sUserMod.gVvUserInfo.VV_ID.ToString & " and a.操作时间>='" & Today.ToString("yyyy-MM-dd") & "'")
+        Dim ds As New DataSet
+        sBiz.bizGetCxSpxsDay(ds, Today.ToShortDateString, Today.ToShortDateString, "", "")
         If ds.Tables.Contains("POS销售商品") Then
             For Each row In ds.Tables("POS销售商品").Rows
+                If row("操作员").ToString <> sBiz.sUserMod.gVvUserInfo.VV_ID.ToString Then Continue For
                 If Not IsDBNull(row("销售数量")) Then dSl += CDbl(row("销售数量"))
                 If Not IsDBNull(row("销售总金额")) Then dJe += CDec(row("销售总金额"))
             Next
@@ -675,7 +677,7 @@ Partial Public Class frmSP_POS
         Try
             Dim strJjd As String = GetJjdStr()
             Me.sBiz.sLog.AddLog("打印交接单", Me.sBiz.sUserMod.gVvUserInfo.VV_ID.ToString, "")
-            MsgBox(strJjd, MsgBoxStyle.Information, "交接单")
+            sPrint.PrintStr(strJjd)
         Catch ex As Exception
             PCLASS_B001.pub.clsTTrace.TraceError(ex)
         End Try
@@ -699,14 +701,31 @@ Partial Public Class frmSP_POS
         End Try
     End Sub
 
-    '销售日期不能晚于今天;离开后回到条码框
+    '离开销售日期后回到条码框
     Private Sub dtpSale_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpSale.Leave
-        If dtpSale.Value.Date > Today Then
-            dtpSale.Value = Today
-            MsgBox("销售日期不能晚于今天", MsgBoxStyle.Information, "提示")
-        End If
         txtSpbm.Focus()
         txtSpbm.SelectAll()
+    End Sub
+
+    '当前商品行,记在表格的 CurrencyManager 里:Mono 的 DataGrid(无新增行)在空表加入第一行后不再跟随
+    'CurrentRowIndex 和鼠标,修改、删除、上下移动都按这里的行
+    Private Property iCurLine() As Integer
+        Get
+            Return dgMain.BindingContext(dgMain.DataSource, dgMain.DataMember).Position
+        End Get
+        Set(ByVal value As Integer)
+            dgMain.BindingContext(dgMain.DataSource, dgMain.DataMember).Position = value
+        End Set
+    End Property
+
+    '鼠标点中的商品行成为当前行
+    Private Sub dgMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgMain.MouseUp
+        Dim iRow As Integer = dgMain.HitTest(e.X, e.Y).Row
+        If iRow >= 0 AndAlso iRow < DsSpxs1.POS销售商品.Count Then
+            dgMain.UnSelect(iCurLine)
+            iCurLine = iRow
+            dgMain.Select(iRow)
+        End If
     End Sub
 
     '恢复上次选择的帮助方式(<< 文字, || 按钮, >> 排行)

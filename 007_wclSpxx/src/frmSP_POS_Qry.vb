@@ -22,22 +22,11 @@ Public Class frmSP_POS_Qry
     End Sub
 
     ''' <summary>
-    ''' Lists the goods whose short code or name contains the text (names may be stored in the
-    ''' product-name cipher, so the enciphered text is matched too); empty text lists the first goods.
+    ''' Lists the goods whose barcode ends with the text or whose short code or name contains it (the
+    ''' business layer's keyword search); empty text lists the first goods.
     ''' </summary>
     Public Sub QrySpxx()
-        Dim strKey As String = txtQry.Text.Trim
-        Dim strWhere As String = ""
-        If strKey <> "" Then
-            Dim strEsc As String = strKey.Replace("'", "''")
-            strWhere = "(商品简码 like '%" & strEsc.ToUpper & "%' or 商品名称 like '%" & strEsc & "%'"
-            If Not IsNothing(sBiz.sEncry) Then
-                strWhere &= " or 商品名称 like '%" & sBiz.sEncry.EncryptString(strKey).Replace("'", "''") & "%'"
-            End If
-            strWhere &= ")"
-        End If
-        dsQry.Clear()
-        dsQry = sBiz.sSpxxMod.sSpxx.GetQryLocalSpxx(dsQry, strWhere)
+        sBiz.bizSpxxGetSpxxFilterByKeyword(txtQry.Text, dsQry)
         dgvSpxx.AutoGenerateColumns = False
         dgvSpxx.DataSource = dsQry
         dgvSpxx.DataMember = "商品信息"
