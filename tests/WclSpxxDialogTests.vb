@@ -329,6 +329,24 @@ Public Class WclSpxxDialogTests
     End Sub
 
     <Fact>
+    Public Sub Pos_ResumeWithNothingHeld_SaysSoAndReturnsToTheSale()
+        Dim sBiz = NewBiz()
+        Dim strPath = bizSpxx.pub.clsTBizSpxx.bizSpPosGetGdspPath()
+        If IO.Directory.Exists(strPath) Then IO.Directory.Delete(strPath, True)
+        Using mc As New MsgBoxCatcher, pos = Shown(New frmSP_POS, sBiz)
+            Using d As New DialogDriver(Of DisKeep)(Sub(dlg)
+                                                        Assert.Equal("没有挂单", CType(Ctl(dlg, "lblHelp"), Label).Text)
+                                                        CType(Ctl(dlg, "dgMain"), DataGrid).Focus()
+                                                        Click(Ctl(dlg, "btnCancel"))
+                                                    End Sub)
+                Assert.Equal(-1, CInt(Run(pos, "GetGdSpxx")))
+                Assert.Equal(1, d.Ran)
+            End Using
+            Assert.Equal(0, Lines(pos).Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PosTree_AddSupplier_AndShowItsDetails()
         Dim sBiz = NewBiz()
         Using mc As New MsgBoxCatcher, pos = Shown(New frmSP_POS, sBiz)
@@ -466,8 +484,7 @@ Public Class WclSpxxDialogTests
                 dg.CurrentCell = cell
                 dg.BeginEdit(False)
                 CType(cell, IDataGridViewEditingCell).EditingCellFormattedValue = True
-                dg.EndEdit()
-                Click(Ctl(f, "btnSave"))
+                Click(Ctl(f, "btnSave"))   ' 保存 ends the edit of the row being edited
             End Using
         Next
         Assert.Equal(CByte(1), sBiz.sSpxxMod.sSpxx.GetVVRightByVVId(New libSpxx.dsVVRight, u.Id).VVRIGHT(0).RIGHT0)

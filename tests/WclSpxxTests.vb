@@ -172,6 +172,8 @@ Public Class WclSpxxTests
         Assert.Contains("DisKeep", Dialogs(Sub() M(Of Button)(f, "btnResume").PerformClick(), "DisKeep"))
         Assert.Equal(2, ds.POS销售商品.Count)
         Assert.Equal(strCzid, M(Of Label)(f, "lblCzid").Text)
+        ' the resumed sale is open: it is not replaced by a held one
+        Assert.DoesNotContain("DisKeep", Dialogs(Sub() M(Of Button)(f, "btnResume").PerformClick()))
 
         Assert.Contains("frmSP_POS_Pay", Dialogs(Sub() M(Of Button)(f, "btnPay").PerformClick(), "frmSP_POS_Pay"))
         Assert.Equal(0, ds.POS销售商品.Count)
@@ -243,9 +245,11 @@ Public Class WclSpxxTests
         Run(f, "frmSP_POS_KeyDown", f, New KeyEventArgs(Keys.Delete))
         Assert.Equal({"一号", "三号"}, names())
         Assert.Equal(2D, CDec(M(Of Label)(f, "lblJe").Text))
-        ' a mouse click on line 2 chooses it
+        ' a mouse click on line 2 chooses it and hands the till's keys back to the barcode box
         Dim rc = dg.GetCellBounds(1, 1)
+        dg.Focus()
         Run(dg, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, rc.X + 5, rc.Y + 5, 0))
+        Assert.True(M(Of TextBox)(f, "txtSpbm").Focused)
         M(Of Button)(f, "btnDel").PerformClick()
         Assert.Equal({"一号"}, names())
         f.Hide()

@@ -47,6 +47,7 @@ Public Class DisKeep
             PCLASS_B001.pub.clsTTrace.TraceError(ex)
         End Try
         dtGdxx.DefaultView.Sort = "挂单时间"
+        dtGdxx.DefaultView.AllowNew = False   ' a list only: Mono's DataGrid throws entering an empty view that takes new rows
         dgMain.DataSource = dtGdxx.DefaultView
         If dtGdxx.Rows.Count > 0 Then
             dgMain.CurrentRowIndex = 0

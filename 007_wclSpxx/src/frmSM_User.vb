@@ -128,6 +128,9 @@ Public Class frmSM_User
         Dim _li As DataGridViewRow
         Dim rtncode As Integer = 0
         Try
+            '正在编辑的行先结束编辑,才成为 Modified
+            dgSpxx.EndEdit()
+            Me.BindingContext(DsRight1, "VVRIGHT").EndCurrentEdit()
             For Each _row In DsRight1.VVRIGHT.Rows
                 ' Only Modified rows are written here; Deleted rows are already removed in
                 ' btnDel_Click.

@@ -716,6 +716,7 @@ Partial Public Class frmSP_POS
             iCurLine = 0
             Me.lblJe.Text = dSpSum.ToString
             Me.txtSl.Text = "1"
+            bSaleState = True   ' the resumed sale is open until it is paid, held or cleared
         Else
             iReturn = -1
             Return iReturn

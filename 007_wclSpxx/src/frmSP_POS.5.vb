@@ -726,6 +726,7 @@ Partial Public Class frmSP_POS
             iCurLine = iRow
             dgMain.Select(iRow)
         End If
+        txtSpbm.Focus()   ' the till's keys (Del, Up/Down, F4) act from the barcode box
     End Sub
 
     '恢复上次选择的帮助方式(<< 文字, || 按钮, >> 排行)
