@@ -10,6 +10,7 @@ command -v xauth >/dev/null 2>&1 || pkgs+=(xauth)
 /usr/bin/python3 -c "import aiosmtpd" >/dev/null 2>&1 || pkgs+=(python3-aiosmtpd)
 command -v gcc >/dev/null 2>&1 || pkgs+=(gcc)
 dpkg -s fonts-arphic-uming >/dev/null 2>&1 || pkgs+=(fonts-arphic-uming)
+dpkg -s fonts-urw-base35 >/dev/null 2>&1 || pkgs+=(fonts-urw-base35)
 if [ ${#pkgs[@]} -gt 0 ]; then
     apt-get update -qq
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${pkgs[@]}"
