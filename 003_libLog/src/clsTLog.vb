@@ -50,7 +50,7 @@ Public Class clsTLog
             Return dsLogIn
         Catch ex As Exception
             PCLASS_B001.pub.clsTTrace.TraceError(ex)
-            Return dsLogIn
+            Throw
         End Try
 
     End Function
