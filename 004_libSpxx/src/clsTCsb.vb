@@ -43,6 +43,7 @@ Public Class clsTCsb
             Return newgVvCoId
         End Get
         Set(ByVal Value As String)
+            If Value <> newgVvCoId Then newdsCsb = New dsCsb
             newgVvCoId = Value
         End Set
     End Property
@@ -51,6 +52,7 @@ Public Class clsTCsb
             Return newgVvId
         End Get
         Set(ByVal Value As String)
+            If Value <> newgVvId Then newdsCsb = New dsCsb
             newgVvId = Value
         End Set
     End Property
@@ -131,7 +133,7 @@ Public Class clsTCsb
                 ' Loads every type-20 row that matches the current company OR this workstation OR
                 ' the current version, whatever erIn is. erIn is only recorded in erCurrent. The
                 ' cache is reloaded only when empty, so later reads reuse these rows until
-                ' GetLocalGlobalCsbRefresh clears them.
+                ' GetLocalGlobalCsbRefresh clears them or gVvCoId or gVvId changes.
                 strSql = "select * from 参数表 where CS_TypeCode='20' and ((CO_ID=" & gVvCoId & ") or (CS_ParaName='" & SqlStr(gPcCode) & "') or (VV_ID=" & gVvId & "))"
 
                 newdsCsb = New dsCsb
@@ -467,10 +469,11 @@ Public Class clsTCsb
             Return ""
         End If
     End Function
-    Private Function GetParaMemoByPcCode(ByVal strParaCode As String) As String
+    Private Function GetParaMemoByPcCode(ByVal strParaCode As String, Optional ByVal strPcCode As String = "") As String
+        If strPcCode = "" Then strPcCode = gPcCode
         If GetLocalGlobalCsb(EffectRange.ByPcId) > 0 Then
             Dim dsr() As DataRow
-            dsr = dsGCsb.参数表.Select("CS_ParaCode='" & strParaCode & "' and CS_ParaName='" & gPcCode & "'")
+            dsr = dsGCsb.参数表.Select("CS_ParaCode='" & strParaCode & "' and CS_ParaName='" & strPcCode & "'")
 
             If dsr.Length > 0 Then
                 Return dsr(0)("CS_Memo")
@@ -595,14 +598,14 @@ Public Class clsTCsb
 #Region "全局参数（ByVVId）"
     Public Function InsertGlobalParaMemo(ByVal strParaCode As String, ByVal strParaMemo As String, Optional ByVal erIn As EffectRange = EffectRange.ByPcId) As integer
         If erIn = EffectRange.ByCoId Then
-            InsertGlobalParaMemoByCoId(strParaCode, strParaMemo)
+            Return InsertGlobalParaMemoByCoId(strParaCode, strParaMemo)
 
         ElseIf erIn = EffectRange.ByPcId Then
             return InsertGlobalParaMemoByPcCode(strParaCode, strParaMemo)
 
 
         ElseIf erIn = EffectRange.ByVvId Then
-            InsertGlobalParaMemoByVVId(strParaCode, strParaMemo)
+            Return InsertGlobalParaMemoByVVId(strParaCode, strParaMemo)
 
         End If
     End Function
@@ -710,7 +713,7 @@ Public Class clsTCsb
         '选择PC
         For Each strTempId In gPcCodes
             paraCode = strTempId & "_VVUserID"
-            strTempUser = GetGlobalParaMemoByPcCode(paraCode)
+            strTempUser = GetParaMemoByPcCode(paraCode, strTempId)
             If strTempUser <> "" Then
                 Return strTempUser
             End If
@@ -743,7 +746,7 @@ Public Class clsTCsb
         '选择PC
         For Each strTempId In gPcCodes
             paraCode = strTempId & "_VVUserList"
-            strTempUser = GetGlobalParaMemoByPcCode(paraCode)
+            strTempUser = GetParaMemoByPcCode(paraCode, strTempId)
             If strTempUser.Length > 0 Then
                 Return strTempUser
             End If
@@ -772,7 +775,7 @@ Public Class clsTCsb
         For Each strTempId In gPcCodes
             For Each id In ids
                 paraCode = strTempId & "_" & id & "Info"
-                strTempInfo = GetGlobalParaMemoByPcCode(paraCode)
+                strTempInfo = GetParaMemoByPcCode(paraCode, strTempId)
                 If strTempInfo <> "" Then
                     ' Hashtable.Add throws if the same id has info under more than one client id.
                     ' Nothing in this method catches it.
@@ -814,9 +817,9 @@ Public Class clsTCsb
             If strVVUserID <> "" Then
                 strVVUserList = GetVVUserList()
                 strVVUserList2 = gPcCode & "_VVUserList"
-                ' Membership is a substring test on the whole list. With a list of ",12", id "1"
-                ' counts as present and is not appended.
-                If Not strVVUserList.Contains(strVVUserID) Then
+                ' Membership is tested on whole comma-separated entries. With a list of ",12",
+                ' id "1" is not present and is appended.
+                If Not ("," & strVVUserList & ",").Contains("," & strVVUserID & ",") Then
                     ' The list is built as ",a,b". The leading comma comes from appending to an
                     ' empty list and is stripped again by GetVVUserRange.
                     strVVUserList = strVVUserList & "," & strVVUserID
@@ -843,7 +846,7 @@ Public Class clsTCsb
         '选择PC
         For Each strTempId In gPcCodes
             paraCode = strTempId & "_VVCoID"
-            strTempCoId = GetGlobalParaMemoByPcCode(paraCode)
+            strTempCoId = GetParaMemoByPcCode(paraCode, strTempId)
             ' Both "0" and empty are treated as "no default" and skipped. "0" is also the initial
             ' value of gVvCoId.
             If Not String.IsNullOrEmpty(strTempCoId) Then
@@ -862,7 +865,7 @@ Public Class clsTCsb
 
         For Each strTempId In gPcCodes
             paraCode = strTempId & "_VVCoList"
-            strTempCo = GetGlobalParaMemoByPcCode(paraCode)
+            strTempCo = GetParaMemoByPcCode(paraCode, strTempId)
             If strTempCo.Length > 0 Then
                 Return strTempCo
             End If
@@ -891,7 +894,7 @@ Public Class clsTCsb
                 ' Company info keys have the same "<client>_<id>Info" shape as user info keys, so
                 ' a company id equal to a user id reads the same row.
                 paraCode = strTempId & "_" & id & "Info"
-                strTempInfo = GetGlobalParaMemoByPcCode(paraCode)
+                strTempInfo = GetParaMemoByPcCode(paraCode, strTempId)
                 If strTempInfo <> "" Then
                     dic.Add(id, strTempInfo)
                 End If
@@ -920,9 +923,9 @@ Public Class clsTCsb
             If strVVCoID <> "" Then
                 strVVCoList = GetVVCoList()
                 strVVCoList2 = gPcCode & "_VVCoList"
-                ' This uses the same substring membership test as the user list. With ",25", id
-                ' "5" is not appended.
-                If Not strVVCoList.Contains(strVVCoID) Then
+                ' This uses the same whole-entry membership test as the user list. With ",25", id
+                ' "5" is appended.
+                If Not ("," & strVVCoList & ",").Contains("," & strVVCoID & ",") Then
                     strVVCoList = strVVCoList & "," & strVVCoID
                     InsertGlobalParaMemoByPcCode(strVVCoList2, strVVCoList)
                 End If
