@@ -124,9 +124,9 @@ Public Class DeviceTests
         pos.Hide()
         Dim strShown = File.ReadAllText(strLog)
         Assert.StartsWith("INIT COM1 2400", strShown)
-        Assert.Contains("<1B>QA12.50<0D>" & vbLf & "SEND <1B>sstPrice", strShown)
-        Assert.Contains("<1B>QA3.00<0D>" & vbLf & "SEND <1B>sstPrice", strShown)
-        Assert.Contains("<1B>QA15.50<0D>" & vbLf & "SEND <1B>sstTotle", strShown)
+        Assert.Contains("<1B>QA12.50<0D>" & vbLf & "SEND <1B>s1", strShown)
+        Assert.Contains("<1B>QA3.00<0D>" & vbLf & "SEND <1B>s1", strShown)
+        Assert.Contains("<1B>QA15.50<0D>" & vbLf & "SEND <1B>s2", strShown)
     End Sub
 
     <Fact>

@@ -77,8 +77,8 @@ Public Class clsTLED
     End Function
     Public Function ShowLEDState(ByVal stState As LEDState) As Integer
         Dim buf As String
-        ' The enum member's name, such as "stPrice", follows ESC "s", not its number.
-        buf = Chr(&H1B) & "s" & stState.ToString()
+        ' The enum member's number, such as "1" for stPrice, follows ESC "s".
+        buf = Chr(&H1B) & "s" & CInt(stState).ToString()
         Try
             If com_send(buf, Len(buf)) Then
                 ShowLEDState = 1
