@@ -81,28 +81,28 @@ Partial Public Class clsTSpxx
         Try
             ' Order matters: each net figure below reads fields filled by the two calls just
             ' before it, and the last two totals need all of them.
-            getLrfxResult_cgjh(rltLrfxOut, strStartDate, strEndDate)
-            getLrfxResult_cgth(rltLrfxOut, strStartDate, strEndDate)
+            If getLrfxResult_cgjh(rltLrfxOut, strStartDate, strEndDate) < 0 Then Throw New Exception("getLrfxResult_cgjh")
+            If getLrfxResult_cgth(rltLrfxOut, strStartDate, strEndDate) < 0 Then Throw New Exception("getLrfxResult_cgth")
             ' Purchase sums are stored negated. With 实付金额 totalling 500 over positive rows and
             ' -80 over negative rows, dCgJhJeSum is -500 and dCgThJeSum is 80, so dCghzJeSum
             ' is -420. Both item counts are positive, so one is taken from the other, e.g. 12
             ' - 3 = 9.
             rltLrfxOut.dCghzSpCount = rltLrfxOut.dCgJhSpCount - rltLrfxOut.dCgThSpCount
             rltLrfxOut.dCghzJeSum = rltLrfxOut.dCgJhJeSum + rltLrfxOut.dCgThJeSum
-            getLrfxResult_xsxx(rltLrfxOut, strStartDate, strEndDate)
-            getLrfxResult_xsth(rltLrfxOut, strStartDate, strEndDate)
+            If getLrfxResult_xsxx(rltLrfxOut, strStartDate, strEndDate) < 0 Then Throw New Exception("getLrfxResult_xsxx")
+            If getLrfxResult_xsth(rltLrfxOut, strStartDate, strEndDate) < 0 Then Throw New Exception("getLrfxResult_xsth")
             ' Sales sums keep the sign of 实付金额, so 900 from positive rows and -100 from
             ' negative rows give dXshzJeSum 800. The item count is 销售数量>0 lines minus 销售数量<0
             ' lines.
             rltLrfxOut.dXshzDCount = rltLrfxOut.dXsxxSpCount - rltLrfxOut.dXsThSpCount
             rltLrfxOut.dXshzJeSum = rltLrfxOut.dXsxxJeSum + rltLrfxOut.dXsThJeSum
-            getLrfxResult_bsxx(rltLrfxOut, strStartDate, strEndDate)
-            getLrfxResult_byxx(rltLrfxOut, strStartDate, strEndDate)
+            If getLrfxResult_bsxx(rltLrfxOut, strStartDate, strEndDate) < 0 Then Throw New Exception("getLrfxResult_bsxx")
+            If getLrfxResult_byxx(rltLrfxOut, strStartDate, strEndDate) < 0 Then Throw New Exception("getLrfxResult_byxx")
             ' Both 变动原因 sums are 变动数量*预设售价 as stored, so their signs come from 变动数量. The count
             ' uses the SpCount fields, which the two helpers set equal to their row counts.
             rltLrfxOut.dBsyhzDCount = rltLrfxOut.dByxxSpCount - rltLrfxOut.dBsxxSpCount
             rltLrfxOut.dBsyhzJeSum = rltLrfxOut.dByxxJeSum + rltLrfxOut.dBsxxJeSum
-            getLrfxResult_kcxx(rltLrfxOut, strStartDate, strEndDate)
+            If getLrfxResult_kcxx(rltLrfxOut, strStartDate, strEndDate) < 0 Then Throw New Exception("getLrfxResult_kcxx")
             ' Purchase totals are negative here, so adding them lowers the result. With
             ' dXshzJeSum 800, dCghzJeSum -420 and dBsyhzJeSum 0, dLrhzProfit is 380. dLrhzCost
             ' is that same negative purchase total plus the 变动原因=3 sum.
