@@ -51,7 +51,7 @@ Public Class LibSpxxTests
         Return row.操作ID
     End Function
 
-    Private Shared Sub Purchase(sp As clsTSpxx, spCzid As String, qty As Integer, price As Decimal, Optional jhdCzid As String = "", Optional retour As Boolean = False)
+    Private Shared Sub Purchase(sp As clsTSpxx, spCzid As String, qty As Integer, price As Decimal, Optional jhdCzid As String = "", Optional retour As Boolean = False, Optional at As Date = Nothing)
         Dim ds As New dsSpcg
         Dim row = ds.商品采购.New商品采购Row
         row.操作ID = sp.GetCzID("311")
@@ -62,7 +62,7 @@ Public Class LibSpxxTests
         row.上次进价 = 0
         row.数量 = qty
         row.操作员 = VvId
-        row.操作时间 = Now
+        row.操作时间 = If(at = Nothing, Now, at)
         row.删除标志 = 0
         row.进货单操作ID = jhdCzid
         If retour Then
@@ -193,6 +193,9 @@ Public Class LibSpxxTests
         Assert.Equal(20, sp.GetCurKcslBySpczid(czid))
         Assert.Equal(2, sp.GetLocalHisSpcgBySpCzid(New dsSpcg, czid).商品采购.Count)
         Assert.Equal(2D, sp.GetLocalSpcgLastPriceBySpCzid(czid))
+        ' the last purchase price is the newest purchase's, not the first stored
+        Purchase(sp, czid, 6, 2.5D, at:=Now.AddMinutes(1))
+        Assert.Equal(2.5D, sp.GetLocalSpcgLastPriceBySpCzid(czid))
         Assert.Equal(1, sp.GetQryJhd(New DataSet, "").Tables(0).Rows.Count)
         Dim vw = sp.GetLocalVwSpcgByCzid(New dsVwSpcg, CStr(sp.GetLocalHisSpcgBySpCzid(New dsSpcg, czid).商品采购(0).操作ID))
         Assert.Equal("可口可乐", vw.VW_SPXX_SPCG(0).商品名称)

@@ -233,12 +233,13 @@ Partial Public Class clsTSpxx
         Try
             dsSpcg.Merge(GetCoDataSet(strTmpSql, "商品采购"))
             If IsNotRowNull(dsSpcg) Then
-                GetLocalSpcgLastPriceBySpCzid = dsSpcg.商品采购(0).参考进价
+                GetLocalSpcgLastPriceBySpCzid = CType(dsSpcg.商品采购.Select("", "操作时间 DESC")(0), dsSpcg.商品采购Row).参考进价
             Else
                 GetLocalSpcgLastPriceBySpCzid = 0
             End If
         Catch ex As Exception
-            Exit Function
+            TraceError(ex)
+            Throw
         End Try
     End Function
 
@@ -347,20 +348,20 @@ Partial Public Class clsTSpxx
         Dim strTmpSql As String
         For Each rowSpxs In dsSpxsIn.POS销售商品
             Try
-                '先处理库存
-                Call AddKcsl(EnumKcbdType.EnumKcbdType_Spxs, rowSpxs.操作员, rowSpxs.商品操作ID, rowSpxs.销售数量 * -1, rowSpxs.销售单价)
                 strTmpSql = "insert into POS销售商品 (操作ID,销售操作ID,商品操作ID,商品名称,销售单价,销售数量,销售总金额,打折率,折后金额,操作员,操作时间,删除标志,CO_ID,VV_ID) values "
                 strTmpSql = strTmpSql + "('" & Replace(rowSpxs.操作ID, "'", "''") & "','" & Replace(rowSpxs.销售操作ID, "'", "''") & "','" & Replace(rowSpxs.商品操作ID, "'", "''") & "','" & Replace(rowSpxs.商品名称, "'", "''") & "'," & rowSpxs.销售单价 & "," & rowSpxs.销售数量 & "," & rowSpxs.销售总金额 & "," & rowSpxs.打折率 & "," & rowSpxs.折后金额 & ",'" & Replace(rowSpxs.操作员, "'", "''") & "','" & rowSpxs.操作时间 & "'" & ",0" & "," & rowSpxs.CO_ID & "," & rowSpxs.VV_ID & ")"
                 Call ExecuteSql(strTmpSql)
+                '写入后处理库存
+                Call AddKcsl(EnumKcbdType.EnumKcbdType_Spxs, rowSpxs.操作员, rowSpxs.商品操作ID, rowSpxs.销售数量 * -1, rowSpxs.销售单价)
             Catch ex As Exception
-                GoTo NEXT_SPPX
+                TraceError(ex)
+                Throw
             End Try
-NEXT_SPPX:
         Next
         rowSpxsd = dsSpxsIn.POS销售单(0)
         rowSpxsd.VV_ID = gVvUserId
         rowSpxsd.CO_ID = gVvCoId
-        Call InsertData(rowSpxsd)
+        Return InsertData(rowSpxsd)
     End Function
 
     Public Function InsertSpth(ByVal dsSpxsIn As dsSpxs) As Integer
@@ -368,16 +369,16 @@ NEXT_SPPX:
         Dim rowSpxs As dsSpxs.POS销售商品Row
         Dim strTmpSql As String
         For Each rowSpxs In dsSpxsIn.POS销售商品
-            '先处理库存
-            Call AddKcsl(EnumKcbdType.EnumKcbdType_Spxsth, rowSpxs.操作员, rowSpxs.商品操作ID, rowSpxs.销售数量 * -1, rowSpxs.销售单价)
             strTmpSql = "insert into POS销售商品 (操作ID,销售操作ID,商品操作ID,商品名称,销售单价,销售数量,销售总金额,打折率,折后金额,操作员,操作时间,删除标志,CO_ID,VV_ID) values "
             strTmpSql = strTmpSql + "('" & Replace(rowSpxs.操作ID, "'", "''") & "','" & Replace(rowSpxs.销售操作ID, "'", "''") & "','" & Replace(rowSpxs.商品操作ID, "'", "''") & "','" & Replace(rowSpxs.商品名称, "'", "''") & "'," & rowSpxs.销售单价 & "," & Math.Abs(rowSpxs.销售数量) * -1 & "," & Math.Abs(rowSpxs.销售总金额) * -1 & "," & rowSpxs.打折率 & "," & Math.Abs(rowSpxs.折后金额) * -1 & ",'" & Replace(rowSpxs.操作员, "'", "''") & "','" & rowSpxs.操作时间 & "'" & ",0" & "," & rowSpxs.CO_ID & "," & rowSpxs.VV_ID & ")"
             Call ExecuteSql(strTmpSql)
+            '写入后处理库存
+            Call AddKcsl(EnumKcbdType.EnumKcbdType_Spxsth, rowSpxs.操作员, rowSpxs.商品操作ID, rowSpxs.销售数量 * -1, rowSpxs.销售单价)
         Next
         rowSpxsd = dsSpxsIn.POS销售单(0)
         rowSpxsd.VV_ID = gVvUserId
         rowSpxsd.CO_ID = gVvCoId
-        Call InsertData(rowSpxsd)
+        Return InsertData(rowSpxsd)
     End Function
 
     Public Function GetSpxs(ByVal dsSpxsIn As dsSpxs, ByVal strWhere As String) As dsSpxs
@@ -419,8 +420,9 @@ NEXT_SPPX:
             strTmpSql = "select top 100 操作ID,销售日期,应付金额,实付金额,操作员 from POS销售单 a where 1=1 "
         End If
         If bShowAll = False Then
-            strTmpSql = strTmpSql & " and a.VV_ID=" & gVvUserId & " and a.CO_ID=" & gVvCoId
+            strTmpSql = strTmpSql & " and a.VV_ID=" & gVvUserId
         End If
+        strTmpSql = strTmpSql & " and a.CO_ID=" & gVvCoId
         If strOrder <> "" Then
             strTmpSql = strTmpSql & " order by " + strOrder
         End If
@@ -446,8 +448,9 @@ NEXT_SPPX:
             strTmpSql = "select b.操作ID,b.销售日期,c.商品条码,c.商品名称,c.商品单位,a.销售单价,a.打折率,a.折后金额 as 折后单价,a.销售数量,a.销售总金额,a.操作员 from POS销售商品 a,POS销售单 b,商品信息 c where a.销售操作ID=b.操作ID and a.商品操作ID=c.操作ID  "
         End If
         If bShowAll = False Then
-            strTmpSql = strTmpSql & " and a.VV_ID=" & gVvUserId & " and a.CO_ID=" & gVvCoId
+            strTmpSql = strTmpSql & " and a.VV_ID=" & gVvUserId
         End If
+        strTmpSql = strTmpSql & " and a.CO_ID=" & gVvCoId
         dsSpxsIn.Clear()
         Try
             dsSpxsIn.Merge(GetDataSet(strTmpSql, "POS销售商品"))
