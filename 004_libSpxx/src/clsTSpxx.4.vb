@@ -39,7 +39,7 @@ Partial Public Class clsTSpxx
             Return dsHyjfIn
         Catch ex As Exception
             pub.clsTTrace.TraceError(ex)
-            Return dsHyjfIn
+            Throw
         End Try
     End Function
 #End Region
@@ -152,6 +152,7 @@ Partial Public Class clsTSpxx
             p.Close()
         Catch ex As Exception
             pub.clsTTrace.TraceError(ex)
+            Throw
 
         End Try
     End Sub
@@ -251,7 +252,7 @@ Partial Public Class clsTSpxx
     Public Function CreateDB() As Integer
         Dim LisAll As ArrayList = New ArrayList
         LisAll.AddRange(My.Resources.sqlCreateTable.Split(CChar(";")))
-        Me.ExecuteSqls(LisAll)
+        Return Me.ExecuteSqls(LisAll)
 
     End Function
 
@@ -354,7 +355,7 @@ Partial Public Class clsTSpxx
                 Sql(4) = ""
                 Sql(5) = ""
             Else
-                strRet = CStr(-1)
+                strRet = CStr(1)
             End If
         ElseIf dtMe = DbType.AnsiString Then
 
@@ -375,7 +376,7 @@ Partial Public Class clsTSpxx
                 Sql(4) = ""
                 Sql(5) = ""
             Else
-                strRet = CStr(-1)
+                strRet = CStr(1)
             End If
         End If
         Return CInt(strRet)
