@@ -100,7 +100,7 @@ Partial Public Class clsTSpxx
                 sSql(4) = ""
                 sSql(5) = ""
             Else
-                intRunState = -1
+                intRunState = 1
             End If
 
         ElseIf dtMe = DbType.AnsiString Then
@@ -137,7 +137,7 @@ Partial Public Class clsTSpxx
                 sSql(4) = ""
                 sSql(5) = ""
             Else
-                intRunState = -1
+                intRunState = 1
             End If
         End If
         Return intRunState
@@ -261,7 +261,7 @@ Partial Public Class clsTSpxx
                 sSql(4) = ""
                 sSql(5) = ""
             Else
-                intRunState = -1
+                intRunState = 1
             End If
 
         ElseIf dtMe = DbType.AnsiString Then
@@ -305,7 +305,7 @@ Partial Public Class clsTSpxx
                 sSql(4) = ""
                 sSql(5) = ""
             Else
-                intRunState = -1
+                intRunState = 1
             End If
         End If
         Return intRunState
@@ -399,7 +399,7 @@ Partial Public Class clsTSpxx
                 sSql(4) = ""
                 sSql(5) = ""
             Else
-                intRunState = -1
+                intRunState = 1
             End If
 
         ElseIf dtMe = DbType.AnsiString Then
@@ -436,7 +436,7 @@ Partial Public Class clsTSpxx
                 sSql(4) = ""
                 sSql(5) = ""
             Else
-                intRunState = -1
+                intRunState = 1
             End If
         End If
         Return intRunState
