@@ -75,7 +75,7 @@ Partial Public Class clsTSpxx
                 arrSql(4) = ""
                 arrSql(5) = ""
             Else
-                strB = -1
+                strB = 1
             End If
         ElseIf dtMe = DbType.AnsiString Then
             Dim blnExist As Boolean
@@ -105,7 +105,7 @@ Partial Public Class clsTSpxx
                 arrSql(4) = ""
                 arrSql(5) = ""
             Else
-                strB = -1
+                strB = 1
             End If
         End If
         ' CInt on the text in strB produces the numeric result the caller tests.
@@ -168,7 +168,7 @@ Partial Public Class clsTSpxx
                 arrSql(4) = ""
                 arrSql(5) = ""
             Else
-                strB = -1
+                strB = 1
             End If
         ElseIf dtMe = DbType.AnsiString Then
             Dim blnExist As Boolean
@@ -196,7 +196,7 @@ Partial Public Class clsTSpxx
                 arrSql(4) = ""
                 arrSql(5) = ""
             Else
-                strB = -1
+                strB = 1
             End If
         End If
         Return CInt(strB)
@@ -272,7 +272,7 @@ Partial Public Class clsTSpxx
                     arrSql(4) = ""
                     arrSql(5) = ""
                 Else
-                    strB = -1
+                    strB = 1
                 End If
             ElseIf dtMe = DbType.AnsiString Then
                 Dim blnExist As Boolean
@@ -306,7 +306,7 @@ Partial Public Class clsTSpxx
                     arrSql(4) = ""
                     arrSql(5) = ""
                 Else
-                    strB = -1
+                    strB = 1
                 End If
             End If
         Catch ex As Exception
@@ -377,7 +377,7 @@ Partial Public Class clsTSpxx
                     arrSql(4) = ""
                     arrSql(5) = ""
                 Else
-                    strB = -1
+                    strB = 1
                 End If
             ElseIf dtMe = DbType.AnsiString Then
                 Dim blnExist As Boolean
@@ -406,7 +406,7 @@ Partial Public Class clsTSpxx
                     arrSql(4) = ""
                     arrSql(5) = ""
                 Else
-                    strB = -1
+                    strB = 1
                 End If
             End If
         Catch ex As Exception
@@ -460,7 +460,7 @@ Partial Public Class clsTSpxx
                         strB = -1
                     End Try
                 Else
-                    strB = -1
+                    strB = 1
                 End If
             ElseIf dtMe = DbType.AnsiString Then
                 Dim blnExist As Boolean
@@ -478,7 +478,7 @@ Partial Public Class clsTSpxx
                         strB = -1
                     End Try
                 Else
-                    strB = -1
+                    strB = 1
                 End If
             End If
         Catch ex As Exception
