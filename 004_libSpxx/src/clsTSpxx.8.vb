@@ -54,6 +54,7 @@ Partial Public Class clsTSpxx
         Catch ex As Exception
             PCLASS_B001.pub.clsTTrace.TraceError(ex)
         End Try
+        Return strRlt
     End Function
 
 #End Region
@@ -66,7 +67,7 @@ Partial Public Class clsTSpxx
         Dim s As String
         Dim dt As DataTable
         dt = dsIn.Tables(0)
-        Dim lines() As String = strDataFile.Split(ControlChars.CrLf)
+        Dim lines() As String = strDataFile.Split(New String() {ControlChars.CrLf}, StringSplitOptions.None)
         Try
             dt.BeginLoadData()
             For Each strLine As String In lines
@@ -107,6 +108,7 @@ Partial Public Class clsTSpxx
             PCLASS_B001.pub.clsTTrace.TraceError(ex)
             Return -1
         End Try
+        Return strRlt
     End Function
 
     Private Function GetTableColumnFromStringLine(ByVal strLine As String) As PCLASS_B001.pub.clsTData.stTableDefine
@@ -420,7 +422,7 @@ Partial Public Class clsTSpxx
         Dim strSQL As String
         strSQL = "select * from VVINFO where  1=1 "
         If Not String.IsNullOrEmpty(strWhere) Then
-            If strWhere.ToLower.Contains("and") Then
+            If strWhere.Trim.ToLower.StartsWith("and ") Then
                 strSQL = strSQL & strWhere
             Else
                 strSQL = strSQL & " and " & strWhere
