@@ -383,8 +383,8 @@ Partial Public Class clsTSpxx
 
     ''' <summary>
     ''' The row is an Object, so the Is…Null and member accesses are late-bound. A plain DataRow
-    ''' lacking those members throws at the first one. On any exception the partly filled row is
-    ''' returned, with later fields left at their defaults.
+    ''' lacking those members throws at the first one. Any exception is traced and passed on to the
+    ''' caller.
     ''' </summary>
     Public Function GetRemoteVwSpxxRowToLocal(ByVal rowRemoteSpxxRow As Object, _
                                              ByVal dsSpxxLocal As dsSpxx) As dsSpxx.商品信息Row
@@ -427,7 +427,7 @@ Partial Public Class clsTSpxx
                 GetRemoteVwSpxxRowToLocal.商品单位 = ""
             End If
 
-            GetRemoteVwSpxxRowToLocal.操作员 = rowRemoteSpxxRow.Item("操作员")
+            GetRemoteVwSpxxRowToLocal.操作员 = rowRemoteSpxxRow.Item("操作员").ToString
             ' These flags are fixed for every copied row, whatever the remote values.
             GetRemoteVwSpxxRowToLocal.是否使用 = True
             GetRemoteVwSpxxRowToLocal.是否特价 = False
@@ -436,6 +436,7 @@ Partial Public Class clsTSpxx
             GetRemoteVwSpxxRowToLocal.删除标志 = 0
         Catch ex As Exception
             clsTTrace.TraceError(ex)
+            Throw
         End Try
     End Function
 
@@ -517,13 +518,14 @@ Partial Public Class clsTSpxx
 
     ''' <summary>
     ''' Removes every uploaded row for this store code first, so an upload replaces the store's data
-    ''' rather than appending to it. Errors are swallowed.
+    ''' rather than appending to it. Errors are passed on to the caller.
     ''' </summary>
     Private Function DelRemoteSpkcTjxx(ByVal strVVID As String) As Integer
         Dim strSql As String = "delete from 库存统计 where 门市编号='" & Replace(strVVID, "'", "''") & "'"
         Try
-            InsertDbSql(strSql)
+            If InsertDbSql(strSql) < 0 Then Throw New Exception(strSql)
         Catch ex As Exception
+            Throw
         End Try
     End Function
 
