@@ -117,6 +117,7 @@ Partial Public Class clsTSpxx
             Else : Return Nothing
             End If
         Catch ex As Exception
+            pub.clsTTrace.TraceError(ex)
             Return Nothing
         End Try
     End Function
@@ -471,7 +472,7 @@ Partial Public Class clsTSpxx
             If strBarCode.StartsWith("270") Then
                 scode = strBarCode.Substring(0, 7)
                 dsSpxxIn.Merge(GetLocalSpxxTopN(dsSpxxIn, "商品条码='" + Replace(scode, "'", "''") + "'", 500))
-                If Not IsNothing(dsSpxxIn) Then
+                If dsSpxxIn.商品信息.Rows.Count > 0 Then
                     dsSpxxIn.商品信息(0).商品条码 = strBarCode
                     If strBarCode.Length > 7 Then
                         dsSpxxIn.商品信息(0).预设售价 = 0.01 * Decimal.Parse(strBarCode.Substring(7))
