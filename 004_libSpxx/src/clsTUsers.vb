@@ -114,9 +114,21 @@ Public Class clsTUsers
             If dsTmp.Tables(0).Rows.Count > 0 Then
                 rowTmp = dsTmp.USERS.Item(0)
                 struUserIn.strID = rowTmp.USER_ID
-                struUserIn.strName = rowTmp.USER_NAME
-                struUserIn.strDesc = rowTmp.USER_DESC
-                struUserIn.strGroup = rowTmp.GROUP_NAME
+                If Not rowTmp.IsUSER_NAMENull Then
+                    struUserIn.strName = rowTmp.USER_NAME
+                Else
+                    struUserIn.strName = ""
+                End If
+                If Not rowTmp.IsUSER_DESCNull Then
+                    struUserIn.strDesc = rowTmp.USER_DESC
+                Else
+                    struUserIn.strDesc = ""
+                End If
+                If Not rowTmp.IsGROUP_NAMENull Then
+                    struUserIn.strGroup = rowTmp.GROUP_NAME
+                Else
+                    struUserIn.strGroup = ""
+                End If
                 struUserIn.strPwd = rowTmp.USER_PWD
                 If rowTmp.IsIS_ENABLENull Then
                     struUserIn.bEnable = True
