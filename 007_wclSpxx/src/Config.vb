@@ -63,6 +63,7 @@ Public Class Config
     ''' </summary>
     Private Sub cbkShowLED_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbkShowLED.CheckedChanged
         sBiz.bizCfgSetConfigValueByCheckBox(cbkShowLED, optHandId)
+        Me.btnTestLed.Enabled = Me.cbkShowLED.Checked
     End Sub
 
     ''' <summary>
