@@ -27,8 +27,8 @@ Public Class frmCSB
         If String.IsNullOrEmpty(strNode) = False Then
             sTypeName = strNode
             ListCsb(strNode)
-            ' Matching is by node text. The root "所有代码" matches no branch, so sTypeCode and btnImp
-            ' keep the values from the previous selection.
+            ' Matching is by node text. The root "所有代码" matches no branch, so sTypeCode is cleared
+            ' and btnImp is disabled.
             If strNode.Contains("商品类别") = True Then
                 sTypeCode = CStr(libSpxx.clsTCsb.tyTypeCode.商品类别)
                 btnImp.Enabled = True
@@ -39,6 +39,9 @@ Public Class frmCSB
                 sTypeCode = CStr(libSpxx.clsTCsb.tyTypeCode.商品颜色)
                 ' Colours have no import source, so the button is only enabled for categories and
                 ' units.
+                btnImp.Enabled = False
+            Else
+                sTypeCode = ""
                 btnImp.Enabled = False
             End If
         End If
