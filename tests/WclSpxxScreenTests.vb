@@ -277,6 +277,23 @@ Public Class WclSpxxScreenTests
     End Sub
 
     <Fact>
+    Public Sub PurchaseQuery_ListsTheRangeAndAnEmptyRangeGivesEmptyLists()
+        Dim conn As String = ""
+        Dim biz = BizTestSetup.NewBiz(conn)
+        Dim a = BizTestSetup.AddGoods(biz, "69" & Tag() & "94", "大米", "粮油", "3")
+        Purchase(biz, a, "5")
+        Dim f = Show(New wclSpxx.frmCX_JHXX With {.sBiz = biz})
+        Press(f, "btnSubmit")
+        Assert.Equal(1, GridRows(f, "dgDetail"))
+        Assert.Equal(1, GridRows(f, "dgMain"))
+        SetRange(f, New Date(2001, 1, 1), New Date(2001, 1, 31))
+        Press(f, "btnSubmit")
+        Assert.Equal(0, GridRows(f, "dgDetail"))
+        Assert.Equal(0, GridRows(f, "dgMain"))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub PurchaseDocumentQuery_FindsByKeywordAndAnEmptyRangeGivesEmptyLists()
         Dim conn As String = ""
         Dim biz = BizTestSetup.NewBiz(conn)

@@ -16,16 +16,20 @@ Public Class frmCX_JHXX
     Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmit.Click
         dsSpcg1 = New DataSet
         dsSpcgTj = New DataSet
-        ' The dates go in as the pickers' short-format text. Each grid is rebound only when its
-        ' query returns a count above zero.
+        ' The dates go in as the pickers' short-format text. Each grid is rebound when its
+        ' query returns a count above zero, and cleared otherwise.
         If sBiz.bizGetCxSpcgDay(dsSpcg1, dtpStart.Text, dtpEnd.Text, cbxSplb.Text, txtSearch.Text) > 0 Then
             Me.dgDetail.DataSource = dsSpcg1
             Me.dgDetail.DataMember = "商品采购"
+        Else
+            Me.dgDetail.DataSource = Nothing
         End If
 
         If sBiz.bizGetCxSpcgDayTj(dsSpcgTj, dtpStart.Text, dtpEnd.Text, cbxSplb.Text, txtSearch.Text) > 0 Then
             Me.dgMain.DataSource = dsSpcgTj
             Me.dgMain.DataMember = "商品信息"
+        Else
+            Me.dgMain.DataSource = Nothing
         End If
 
 
