@@ -95,6 +95,7 @@ Public Class frmHY_HYXX
 
         Catch ex As Exception
             Call PCLASS_B001.pub.clsTTrace.TraceError(ex)
+            MsgBox("出错了:" & ex.Message)
         End Try
     End Sub
 
