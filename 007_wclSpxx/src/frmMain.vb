@@ -53,10 +53,10 @@ Partial Public Class frmMain
     ''' <summary>
     ''' The free edition skips the lock loop. For the others, a negative iSoftReg disables the
     ''' direct sub-items of every top menu except system management, window and help. Deeper items
-    ''' are untouched and nothing is re-enabled here. Me.Menu must be set when this runs.
+    ''' are untouched and nothing is re-enabled here. The lock loop is skipped while Me.Menu is not set.
     ''' </summary>
     Private Sub showMainMenuRight()
-        If sBiz.AppType <> EnumAppType.sfSssmFre Then
+        If sBiz.AppType <> EnumAppType.sfSssmFre AndAlso Me.Menu IsNot Nothing Then
             For Each menuSub As System.Windows.Forms.MenuItem In Me.Menu.MenuItems
                 If menuSub.Text.Contains("系统管理") Or _
                     menuSub.Text.Contains("窗口") Or _
@@ -485,6 +485,7 @@ Partial Public Class frmMain
             tsmiShowMenu.Checked = False
         Else
             ShowMainMenu(sBiz)
+            showMainMenuRight()
             tsmiShowMenu.Checked = True
         End If
     End Sub
