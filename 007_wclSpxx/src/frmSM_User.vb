@@ -23,6 +23,8 @@ Public Class frmSM_User
             DsRight1 = sBiz.sSpxxMod.sSpxx.GetVVRight(DsRight1, "")
         Catch ex As Exception
             PCLASS_B001.pub.clsTTrace.TraceError(ex)
+        Finally
+            frm.Dispose()
         End Try
     End Sub
 
@@ -49,8 +51,8 @@ Public Class frmSM_User
                     ' Initial rights depend on the database type; any other type leaves RIGHT0 and
                     ' RIGHT1 unset.
                     If sBiz.DbType = PCLASS_B001.pub.EnumDbType.SQL2000 Then
-                        _ROW.RIGHT0 = 0
-                        _ROW.RIGHT1 = 0
+                        _ROW.RIGHT0 = 1
+                        _ROW.RIGHT1 = 1
                     ElseIf sBiz.DbType = PCLASS_B001.pub.EnumDbType.AC2003 Then
                         _ROW.RIGHT0 = 1
                         _ROW.RIGHT1 = 1
