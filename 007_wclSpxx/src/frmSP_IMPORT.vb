@@ -16,6 +16,7 @@ Public Class frmSP_IMPORT
             DataGridView1.DataMember = dsField.Tables(0).TableName
             sBiz.bizSpxxImportSpxxShowFields(dsField, cbxSptm, cbxSpdw, cbxSpgg, cbxSpjj, cbxSplb, cbxSpmc, cbxSpsj, cbxSpys)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
