@@ -396,13 +396,18 @@ Partial Public Class frmSP_POS
                 rlt = MsgBox("所选商品没有保存,是否保存?", MsgBoxStyle.YesNoCancel, "示例销售系统")
                 If rlt = MsgBoxResult.Yes Then
                     SaveXsxx()
+                    If bSaleState Then
+                        e.Cancel = True
+                    End If
                 ElseIf rlt = MsgBoxResult.Cancel Then
                     e.Cancel = True
                 End If
             End If
 
             '取消注册热键
-            sBiz.sComm.UnRegisterHotKey(Me.Handle)
+            If Not e.Cancel Then
+                sBiz.sComm.UnRegisterHotKey(Me.Handle)
+            End If
 
         Else
             e.Cancel = True
@@ -502,6 +507,7 @@ Partial Public Class frmSP_POS
         ' A total of 1000000 or more is refused before the pay dialog opens.
         If dSpSum >= 1000000 Then
             MsgBox("总金额不允许超过1000000,请检查", MsgBoxStyle.Information, "提示")
+            frm.Dispose()
             Return
         End If
 
@@ -529,6 +535,7 @@ Partial Public Class frmSP_POS
             sbpHelp.Text = rltIn.strReturn
             Me.InitFaceData()
         End If
+        frm.Dispose()
     End Sub
 
 
@@ -689,9 +696,9 @@ Partial Public Class frmSP_POS
             sbpStatus.Text = "待销售状态"
             bSaleState = False
             sBiz.bizSpPosSetGdsp(DsSpxs1, lblCzid.Text, lblJe.Text, frm.txtBz.Text)
-            frm.Dispose()
             Me.InitFaceData()
         End If
+        frm.Dispose()
     End Sub
 
     Private Function GetGdSpxx() As Integer
