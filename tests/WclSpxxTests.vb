@@ -225,6 +225,20 @@ Public Class WclSpxxTests
     End Sub
 
     <Fact>
+    Public Sub Pos_MemberDialog_OkOnAnUnknownCardKeepsNoEarlierMember()
+        Dim conn As String = ""
+        Dim biz = NewBiz(conn)
+        ' the POS reuses the dialog: the card box is cleared, the earlier member's id stays
+        Using mc As New MsgBoxCatcher, f As New frmSP_POS_HY With {.sBiz = biz, .strHyxxCzid = "8001"}
+            f.Show()
+            M(Of TextBox)(f, "txtCard").Text = "9999"
+            M(Of Button)(f, "btnOk").PerformClick()
+            Assert.True(mc.Has("该会员不存在"))
+            Assert.NotEqual(DialogResult.OK, f.DialogResult)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Pos_ChosenLineIsDeletedByKeyAndByMouse_NoResumeDuringASale()
         Dim conn As String = ""
         Dim biz = NewBiz(conn)

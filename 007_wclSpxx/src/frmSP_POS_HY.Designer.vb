@@ -359,7 +359,6 @@ Partial Class frmSP_POS_HY
         '
         Me.btnOk.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnOk.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "btnOK", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.btnOk.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOk.Location = New System.Drawing.Point(436, 312)
         Me.btnOk.Name = "btnOk"
         Me.btnOk.Size = New System.Drawing.Size(75, 23)

@@ -19,6 +19,10 @@ Public Class frmSP_POS_HY
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        If String.IsNullOrEmpty(strHyxxCzid) OrElse strHyxxCzid <> Me.txtCard.Text Then
+            btnFind_Click(sender, e)
+            Exit Sub
+        End If
         Me.txtCard.SelectAll()
         Me.txtCard.Focus()
         Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -68,6 +72,8 @@ Public Class frmSP_POS_HY
         Catch ex As Exception
             ' Errors are only traced; the dialog stays open.
             PCLASS_B001.pub.clsTTrace.TraceError(ex)
+        Finally
+            sForm.Dispose()
         End Try
     End Sub
 
