@@ -195,6 +195,8 @@ Public Class WclSpxxTests
         BizTestSetup.AddGoods(biz, "99012", "牛奶", "食品", "4.5")
         Using f As New frmSP_SPXS With {.sBiz = biz}
             Dialogs(Sub() f.Show())
+            ' an empty sale is not paid
+            Assert.Empty(Dialogs(Sub() M(Of Button)(f, "btnSale").PerformClick()))
             For Each x In {Tuple.Create("99011", "4"), Tuple.Create("99012", "2")}
                 M(Of TextBox)(f, "txtSl").Text = x.Item2
                 M(Of TextBox)(f, "txtSpbm").Text = x.Item1

@@ -336,7 +336,7 @@ Public Class frmSP_SPXS
         ' Enter here looks up the code box, not the quantity. It only does so when a code is
         ' present and the quantity starts with a digit.
         If e.KeyCode = Keys.Enter And txtSpbm.Text.Trim <> "" Then
-            If Char.IsDigit(txtSl.Text, 0) Then
+            If txtSl.Text.Length > 0 AndAlso Char.IsDigit(txtSl.Text, 0) Then
                 GetSpxx()
                 txtSpbm.Clear()
                 txtSpbm.Focus()
@@ -363,7 +363,7 @@ Public Class frmSP_SPXS
         End Try
     End Sub
     Private Sub actPay(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSale.Click
-        If lblJe.Text <> "0" Then
+        If dSpSum <> 0 Then
             SaveXsxx()
         End If
     End Sub
@@ -373,6 +373,7 @@ Public Class frmSP_SPXS
         ' A total of 1,000,000 or more is refused before the payment dialog opens.
         If dSpSum >= 1000000 Then
             MsgBox("总金额不允许超过1000000,请检查", MsgBoxStyle.Information, "提示")
+            fPay.Dispose()
             Exit Sub
         End If
         ' Math.Round rounds half to even by default. So 37.46 is shown as "37.50", and 37.45 as
@@ -395,6 +396,7 @@ Public Class frmSP_SPXS
             bSaleState = False
             ShowButtonEnable()
         End If
+        fPay.Dispose()
     End Sub
     Private Sub PosPrintBig(ByVal dsSpxsIn As dsSpxs)
         Dim bPrinted As Boolean = False
@@ -449,15 +451,16 @@ Public Class frmSP_SPXS
             lblJe.Text = dSpSum.ToString("#0.00")
             lblCzid.Text = sBiz.sComm.GetCZID("XSD")
 
-            iCurSalesCount = sBiz.sUserMod.gVvUserInfo.REMAIN - iSalesCount
-            ' When no sales remain, the count is pushed to the server and the local grade goes up
-            ' by 1, with REMAIN restarting at 99. For example, REMAIN 5 with 5 sales gives 0,
-            ' which means a level up.
-            If iCurSalesCount < 1 Then
-                UpdateUserGrade()
-                sBiz.sUserMod.gVvUserInfo.GRADE += CShort(1)
-                sBiz.sUserMod.gVvUserInfo.REMAIN = CShort(99)
-                iSalesCount = 0
+            If Not sBiz.sUserMod.gVvUserInfo.IsREMAINNull Then
+                iCurSalesCount = sBiz.sUserMod.gVvUserInfo.REMAIN - iSalesCount
+                ' When no sales remain, the count is pushed to the server and the local grade goes up
+                ' by 1, with REMAIN restarting at 99. For example, REMAIN 5 with 5 sales gives 0,
+                ' which means a level up.
+                If iCurSalesCount < 1 Then
+                    UpdateUserGrade()
+                    sBiz.sUserMod.gVvUserInfo.GRADE += CShort(1)
+                    sBiz.sUserMod.gVvUserInfo.REMAIN = CShort(99)
+                End If
             End If
             Dim sToolTips As String = "等级:" & CInt(sBiz.sUserMod.gVvUserInfo.GRADE) & ",升级剩余:" & iCurSalesCount & ",VV币:" & iVVGolds
             lblUser.Text = sBiz.sUserMod.gVvUserInfo.VV_ID.ToString & "(等级:" & CInt(sBiz.sUserMod.gVvUserInfo.GRADE) & ")"
