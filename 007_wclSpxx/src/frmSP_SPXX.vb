@@ -81,12 +81,13 @@ Public Class frmSP_SPXX
             cbxSpys.Text = growSpxx("商品颜色").ToString
             Try
                 If Not growSpxx.Is商品颜色Null Then
-                    If IsNumeric(growSpxx("商品颜色")) Then
+                    Dim iArgb As Integer
+                    If Integer.TryParse(growSpxx("商品颜色").ToString(), Globalization.NumberStyles.HexNumber, Globalization.CultureInfo.InvariantCulture, iArgb) Then
                         ' The colour is stored as hex ARGB text, the form btnFind_Ys writes. For
                         ' example, Color.Red gives ToArgb -65536, Hex "FFFF0000", and parsing that
                         ' back in base 16 gives -65536. A parse failure is only traced and leaves
                         ' the default back colour.
-                        cbxSpys.BackColor = System.Drawing.Color.FromArgb(Convert.ToInt32(growSpxx("商品颜色").ToString(), 16))
+                        cbxSpys.BackColor = System.Drawing.Color.FromArgb(iArgb)
                     End If
                 End If
 
@@ -170,7 +171,7 @@ Public Class frmSP_SPXX
     End Sub
 
     Private Sub txtCksj_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtCksj.GotFocus, txtKcxx.GotFocus
-        txtCksj.SelectAll()
+        CType(sender, TextBoxBase).SelectAll()
     End Sub
     Private Sub txtCksj_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCksj.KeyPress
         sBiz.sComm.KeyPressLimitNum(e)
