@@ -58,7 +58,7 @@ Public Class frmSP_SPXX_LC
                 rowSpxx.操作ID = growSpxx.Item("操作ID").ToString
                 ' Editing keeps the same 操作ID and removes the local row first, so the insert below
                 ' replaces it instead of adding a second copy.
-                sBiz.sSpxxMod.sSpxx.DeleteLocalSpxxByCzid(Str(growSpxx.Item("操作ID")))
+                sBiz.sSpxxMod.sSpxx.DeleteLocalSpxxByCzid(growSpxx.Item("操作ID").ToString)
             Else
                 rowSpxx.操作ID = sBiz.sComm.GetCZID("311", 0)
             End If
@@ -109,6 +109,7 @@ Public Class frmSP_SPXX_LC
 
         Catch ex As Exception
             clsTTrace.TraceError(ex)
+            MsgBox("出错了:" & ex.Message)
         End Try
     End Sub
 
@@ -147,7 +148,9 @@ Public Class frmSP_SPXX_LC
                     gbxSpxx.Text = "商品信息" & ":" & growSpxx.Item("操作ID").ToString
                 End If
                 lblSplb.Text = growSpxx.Item("所属类别").ToString
-                txtSptm.Text = growSpxx.Item("商品条码").ToString
+                Dim sSptm As String = growSpxx.Item("商品条码").ToString
+                If sSptm.StartsWith("270") Then sSptm = sSptm.Substring(3)
+                txtSptm.Text = sSptm
                 txtSpmc.Text = growSpxx.Item("商品名称").ToString
                 txtSpjm.Text = growSpxx.Item("商品简码").ToString
                 txtSpgg.Text = growSpxx.Item("规格型号").ToString
@@ -218,6 +221,8 @@ Public Class frmSP_SPXX_LC
 
         Catch ex As Exception
             clsTTrace.TraceError(ex)
+        Finally
+            frmCsb.Dispose()
         End Try
     End Sub
 
