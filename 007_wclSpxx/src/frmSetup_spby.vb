@@ -63,7 +63,7 @@ Public Class frmSetup_spby
 
     Private Sub txtSl_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSl.KeyDown
         ' Enter saves only when a quantity has been typed.
-        If Me.txtSl.Text.Trim.Length > 0 Then
+        If Me.txtSl.Text.Trim.Length > 0 AndAlso Me.btnSave.Enabled Then
             If e.KeyCode = Keys.Enter Then
                 btnSave_Click(sender, e)
             End If
