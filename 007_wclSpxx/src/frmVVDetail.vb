@@ -21,7 +21,7 @@ Public Class frmVVDetail
             End If
         End If
 
-        If Not bHave Then
+        If Not bHave AndAlso DsVVUserInfo1.VVUSERS.Count > 0 Then
             ' Writes the mask into the dataset row itself, so the bound lblVV_Mobile shows it and
             ' this copy no longer holds the real number.
             DsVVUserInfo1.VVUSERS(0).VV_MOBILE = "139********"
