@@ -22,9 +22,10 @@ Public Class frmVVIMPORT
                                             cbxVVMobile, _
                                             cbxCOAddr)
         Catch ex As Exception
-            ' Failures are only traced, so the grid may already show data while the lists stay
-            ' unfilled.
+            ' Failures are traced and shown to the user; the grid may already show data while the
+            ' lists stay unfilled.
             PCLASS_B001.pub.clsTTrace.TraceError(ex)
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
