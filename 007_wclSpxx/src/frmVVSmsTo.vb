@@ -30,8 +30,10 @@ Public Class frmVVSmsTo
                 End If
             Catch ex As Exception
             End Try
-            sBiz.lstMobileList = lst
-            MsgBox("已进入后台短信息发送队列，请通过接收日志邮箱查看发送结果", MsgBoxStyle.OkOnly, "示例短信平台")
+            If lst.Count > 0 Then
+                sBiz.lstMobileList = lst
+                MsgBox("已进入后台短信息发送队列，请通过接收日志邮箱查看发送结果", MsgBoxStyle.OkOnly, "示例短信平台")
+            End If
         Catch exTr As Exception
             PCLASS_B001.pub.clsTTrace.TraceError(exTr)
         End Try
@@ -60,10 +62,11 @@ Public Class frmVVSmsTo
                 Catch ex As Exception
                 End Try
             Next
-            ' The whole list replaces the previous one, and the notice shows even when no number
-            ' was valid and the list is empty.
-            sBiz.lstMobileList = lst
-            MsgBox("已进入后台短信息发送队列，请通过接收日志邮箱查看发送结果", MsgBoxStyle.OkOnly, "示例短信平台")
+            ' The whole list replaces the previous one; with no valid number nothing is queued.
+            If lst.Count > 0 Then
+                sBiz.lstMobileList = lst
+                MsgBox("已进入后台短信息发送队列，请通过接收日志邮箱查看发送结果", MsgBoxStyle.OkOnly, "示例短信平台")
+            End If
         Catch exTr As Exception
             PCLASS_B001.pub.clsTTrace.TraceError(exTr)
         End Try
