@@ -568,6 +568,22 @@ Public Class WclSpxxDialogTests
             Assert.Equal("13900000001", ds.VVINFO(0).VV_MOBILE)
             Assert.Equal(strVVId, ds.VVINFO(0).VV_ID.ToString)
             Assert.Equal(CByte(1), ds.VVINFO(0).IS_SUPPLIER)
+            ' a contact found by keyword is the one edited
+            Using d As New DialogDriver(Of frmCoAdd)(Sub(dlg)
+                                                         SetText(dlg, "txtVVName", "赵六")
+                                                         SetText(dlg, "txtCoName", "粮油店")
+                                                         SetText(dlg, "txtMobile", "13700000002")
+                                                         Click(Ctl(dlg, "btnSave"))
+                                                     End Sub)
+                Click(Ctl(f, "tsbAddCo"))
+            End Using
+            CType(Ctl(f, "txtKeyword"), ToolStripTextBox).Text = "粮油"
+            Click(Ctl(f, "tsbFind"))
+            CType(Ctl(f, "BindingSource1"), BindingSource).Position = 0
+            Using d As New DialogDriver(Of frmCoEdit)(Sub(dlg) Assert.Equal("粮油店", CType(Ctl(dlg, "txtCoName"), TextBox).Text))
+                Click(Ctl(f, "btnEdit"))
+                Assert.Equal(1, d.Ran)
+            End Using
         End Using
     End Sub
 

@@ -89,9 +89,9 @@ Public Class frmWH_CoInfo
     Private Sub btnEdit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         Dim ds As New libSpxx.dsVVInfo
         Try
-            ' With no rows, Position is -1 and this index throws. The error is traced, and the
+            ' With no rows, Current is Nothing and reading its row throws. The error is traced, and the
             ' reload below still runs.
-            Dim drowNew As libSpxx.dsVVInfo.VVINFORow = Me.DsVVInfo1.VVINFO((Me.BindingSource1.Position))
+            Dim drowNew As DataRow = CType(Me.BindingSource1.Current, DataRowView).Row
             ' ImportRow copies the row, so the edit form works on its own dataset and the grid
             ' only changes through the reload after it.
             ds.VVINFO.ImportRow(drowNew)
@@ -109,6 +109,7 @@ Public Class frmWH_CoInfo
                 Catch ex As Exception
                     PCLASS_B001.pub.clsTTrace.TraceError(ex)
                 End Try
+                frmCoEdit.Dispose()
 
             End If
         Catch ex As Exception
