@@ -145,7 +145,7 @@ Partial Class WAdmLogin
         Me.txtPass.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtPass.Size = New System.Drawing.Size(81, 21)
         Me.txtPass.TabIndex = 44
-        Me.ToolTip1.SetToolTip(Me.txtPass, "测试VV帐号10009密码为空")
+        Me.ToolTip1.SetToolTip(Me.txtPass, "请输入VV密码")
         '
         'Label4
         '
