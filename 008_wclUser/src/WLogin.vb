@@ -40,6 +40,7 @@ Public Class WLogin
         frmMemReg.Owner = Me
         frmMemReg.sBiz = sBiz
         frmMemReg.ShowDialog()
+        frmMemReg.Dispose()
     End Sub
 
     Private Sub lblGetPwd_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblGetPwd.LinkClicked
@@ -47,6 +48,7 @@ Public Class WLogin
         frmPassForget.Owner = Me
         frmPassForget.sBiz = sBiz
         frmPassForget.ShowDialog()
+        frmPassForget.Dispose()
     End Sub
 
     Private Sub cbxSrvType_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cbxSrvType.SelectedIndexChanged
