@@ -198,6 +198,11 @@ Public Class WclUserTests
         Using mc As New MsgBoxCatcher, f = Show(Of frmDBSetup)(sBiz)
             Member(Of CheckBox)(f, "CheckBox1").Checked = True
             Assert.False(Member(Of Control)(f, "txtServer").Enabled)
+            ' unticked, the own server is back and can be edited
+            Member(Of CheckBox)(f, "CheckBox1").Checked = False
+            Assert.True(Member(Of Control)(f, "txtServer").Enabled)
+            Assert.Equal(TestServers.SqlServer, Member(Of Control)(f, "txtServer").Text)
+            Member(Of CheckBox)(f, "CheckBox1").Checked = True
             Click(f, "OK_Button")
             Assert.Equal(DialogResult.OK, f.DialogResult)
         End Using

@@ -6,10 +6,12 @@ Public Class frmDBSetup
 
     Public strConn As String
 
+    Private strPrevServer As String = ""
+
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' When the test data centre is ticked, the dialog returns OK without CheckForm or a
-        ' connection test; any stored connection comes from CheckBox1_CheckedChanged.
-        If CheckBox1.Checked Then
+        ' When the test data centre is ticked and its definition was loaded, the dialog returns OK
+        ' without CheckForm or a connection test; the stored connection comes from CheckBox1_CheckedChanged.
+        If CheckBox1.Checked AndAlso Not txtServer.Enabled Then
             DialogResult = DialogResult.OK
             Exit Sub
         End If
@@ -108,8 +110,9 @@ Public Class frmDBSetup
         If CheckBox1.Checked Then
             Dim sConnName As String = sBiz.sSpxxMod.sGCsb.GetDbConnectDefine("NSSMTESTDB")
             ' An empty definition leaves the fields editable and the config unchanged; unticking
-            ' never re-enables them.
+            ' re-enables them.
             If sConnName <> "" Then
+                If txtServer.Enabled Then strPrevServer = txtServer.Text
                 txtServer.Enabled = False
                 txtServer.Text = "test.dbhost.example"
                 txtDbName.Enabled = False
@@ -121,6 +124,12 @@ Public Class frmDBSetup
 
                 End If
             End If
+        ElseIf Not txtServer.Enabled Then
+            txtServer.Text = strPrevServer
+            txtServer.Enabled = True
+            txtDbName.Enabled = True
+            txtUser.Enabled = True
+            txtPasswd.Enabled = True
         End If
     End Sub
 End Class
