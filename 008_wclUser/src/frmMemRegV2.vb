@@ -69,6 +69,8 @@ Public Class frmMemRegV2
                 btnSubmit.Enabled = sRlt.bSubmitEnable
             Catch ex As Exception
                 clsTTrace.TraceError(ex)
+                tsslHelp.Text = "用户注册失败"
+                MsgBox("用户注册失败:" & ex.Message, MsgBoxStyle.Critical, "系统提示")
             End Try
         End If
     End Sub
