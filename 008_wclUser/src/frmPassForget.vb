@@ -22,7 +22,7 @@ Public Class frmPassForget
             sr = Me.sBiz.bizHelpSendForgetPwdMobile(Me.txtMobile.Text, sRadNum, sVV_Id)
             lblTip.Text = sr.strReturn
         Catch ex As Exception
-
+            lblTip.Text = ex.Message
         End Try
 
 
@@ -57,7 +57,7 @@ Public Class frmPassForget
             sr = sBiz.bizHelpSendForgetPwdMail(Me.txtMail.Text, sRadNum, sVV_Id)
             lblTip.Text = sr.strReturn
         Catch ex As Exception
-
+            lblTip.Text = ex.Message
         End Try
     End Sub
 
