@@ -37,7 +37,7 @@ Public Class frmVVTalk
     End Sub
 
     Private Sub txtSend_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSend.KeyDown
-        If e.KeyCode = Keys.Enter And e.Control Then
+        If e.KeyCode = Keys.Enter And e.Control And btnSend.Enabled Then
             btnSend_Click(sender, e)
         End If
     End Sub
