@@ -6,8 +6,8 @@ Partial Public Class clsTSpxx
 
     ''' <summary>
     ''' Creates the member table HYXX when missing. On Access it returns 1 if the table already
-    ''' exists, else the ExecuteSQL result. On both SQL Server paths it returns -1 if the table
-    ''' already exists, 1 if it exists after creation, else the ExecuteSQL result. There is no Try
+    ''' exists, else the ExecuteSQL result. On both SQL Server paths it returns 1 if the table
+    ''' already exists or exists after creation, else the ExecuteSQL result. There is no Try
     ''' here, so exceptions from the data classes reach the caller.
     ''' </summary>
     Public Function CreateOrAlterTableHyxx() As Integer
@@ -127,7 +127,7 @@ Partial Public Class clsTSpxx
                         ret = 1
                     End If
                 Else
-                    ret = -1
+                    ret = 1
                 End If
                 strSql(3) = ""
                 strSql(4) = ""
@@ -199,7 +199,7 @@ Partial Public Class clsTSpxx
                     strSql(4) = ""
                     strSql(5) = ""
                 Else
-                    ret = -1
+                    ret = 1
                 End If
             Case DbType.AnsiString
                 If DataRemoteSql.IsExistTable("CNCITY") = False Then
@@ -222,7 +222,7 @@ Partial Public Class clsTSpxx
                     strSql(4) = ""
                     strSql(5) = ""
                 Else
-                    ret = -1
+                    ret = 1
                 End If
         End Select
         Return CInt(ret)
@@ -276,7 +276,7 @@ Partial Public Class clsTSpxx
                     strSql(4) = ""
                     strSql(5) = ""
                 Else
-                    ret = -1
+                    ret = 1
                 End If
             Case DbType.AnsiString
                 If DataRemoteSql.IsExistTable("DICT_BUSI") = False Then
@@ -299,7 +299,7 @@ Partial Public Class clsTSpxx
                     strSql(4) = ""
                     strSql(5) = ""
                 Else
-                    ret = -1
+                    ret = 1
                 End If
         End Select
         Return CInt(ret)
@@ -355,7 +355,7 @@ Partial Public Class clsTSpxx
                     strSql(4) = ""
                     strSql(5) = ""
                 Else
-                    ret = -1
+                    ret = 1
                 End If
             Case DbType.AnsiString
                 If DataRemoteSql.IsExistTable("DICT_SPLB") = False Then
@@ -378,7 +378,7 @@ Partial Public Class clsTSpxx
                     strSql(4) = ""
                     strSql(5) = ""
                 Else
-                    ret = -1
+                    ret = 1
                 End If
         End Select
         Return CInt(ret)
