@@ -40,6 +40,7 @@ Public Class NLogin
         frmMemReg.Owner = Me
         frmMemReg.sBiz = sBiz
         frmMemReg.ShowDialog()
+        frmMemReg.Dispose()
     End Sub
 
     Private Sub lblGetPwd_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblGetPwd.LinkClicked
@@ -47,6 +48,7 @@ Public Class NLogin
         frmPassForget.Owner = Me
         frmPassForget.sBiz = sBiz
         frmPassForget.ShowDialog()
+        frmPassForget.Dispose()
     End Sub
 
     Private Sub cbxSrvType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxSrvType.SelectedIndexChanged

@@ -60,6 +60,7 @@ Public Class SLogin
                 End If
                 cbxUser.Text = myFrm.txtVV.Text
             End If
+            myFrm.Dispose()
         End If
 
     End Sub
@@ -79,6 +80,7 @@ Public Class SLogin
                     cbxUser.Items.Add(myFrm.txtMobile.Text.Trim)
                 End If
             End If
+            myFrm.Dispose()
         End If
     End Sub
 #End Region

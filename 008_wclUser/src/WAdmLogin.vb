@@ -35,6 +35,7 @@ Public Class WAdmLogin
         sR.Owner = Me
         sR.sBiz = Me.sBiz
         sR.ShowDialog()
+        sR.Dispose()
     End Sub
 
     Private Sub lblGetPwd_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblGetPwd.LinkClicked
@@ -43,6 +44,7 @@ Public Class WAdmLogin
         sT.Owner = Me
         sT.sBiz = Me.sBiz
         sT.ShowDialog()
+        sT.Dispose()
     End Sub
 
     Private Sub cbxSrvType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxSrvType.SelectedIndexChanged
