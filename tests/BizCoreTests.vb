@@ -5,7 +5,7 @@ Imports bizSpxx.pub
 Imports PCLASS_B001.pub
 
 ''' <summary>
-''' bizSpxx core (issue 6): one test per job, calling clsTBizSpxx as the launcher and the forms do,
+''' bizSpxx core: one test per job, calling clsTBizSpxx as the launcher and the forms do,
 ''' against the SQL Server stand-in (local database per test, user centre sq_jalderix).
 ''' </summary>
 <Collection("bizSpxx")>

@@ -84,7 +84,7 @@ Public NotInheritable Class BizTestSetup
 End Class
 
 ''' <summary>
-''' bizSpxx goods, POS, stock and purchase members (issue 7), called as the screens call them, against
+''' bizSpxx goods, POS, stock and purchase members, called as the screens call them, against
 ''' the SQL Server stand-in.
 ''' </summary>
 <Collection("bizSpxx")>

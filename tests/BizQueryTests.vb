@@ -5,7 +5,7 @@ Imports bizSpxx.pub
 Imports Xunit
 
 ''' <summary>
-''' bizSpxx member, contact, data-mail, query and report members (issue 8), called as the screens call
+''' bizSpxx member, contact, data-mail, query and report members, called as the screens call
 ''' them, against the SQL Server stand-in (local database, and a user-centre database for data mail).
 ''' </summary>
 <Collection("bizSpxx")>

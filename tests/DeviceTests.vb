@@ -7,7 +7,7 @@ Imports wclSpxx
 Imports Xunit
 
 ''' <summary>
-''' Devices and outside hosts reached by jobs (issue 16): the LED customer display (stand-in stubs/api_com,
+''' Devices and outside hosts reached by jobs: the LED customer display (stand-in stubs/api_com,
 ''' which appends what the display receives to $API_COM_LOG), the receipt printer and cash drawer (the
 ''' port setting names a file), the POS's ad panes and hotkey, and the update download from a local
 ''' HTTP folder. The screens are set through the options screen Config as a user sets them.

@@ -7,7 +7,7 @@ Imports wclSpxx
 Imports Xunit
 
 ''' <summary>
-''' wclSpxx dialogs that the existing screens open (issue 13), each worked from the screen that opens
+''' wclSpxx dialogs that the existing screens open, each worked from the screen that opens
 ''' it: the screen (POS, code tables, members, rights, contacts) is shown over a business object on a
 ''' fresh local database and user centre of the SQL Server stand-in, logged in as a registered VV
 ''' user; its button or handler opens the modal dialog, which DialogDriver fills and confirms as a

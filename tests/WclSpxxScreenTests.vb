@@ -5,7 +5,7 @@ Imports bizSpxx.pub
 Imports Xunit
 
 ''' <summary>
-''' wclSpxx purchase, return, stock, stocktake and query screens (issue 12): one test per job, each
+''' wclSpxx purchase, return, stock, stocktake and query screens: one test per job, each
 ''' opening the screen as its menu does (sBiz set, shown) on a fresh local database of the SQL
 ''' Server stand-in, pressing its buttons (and those of the dialogs it opens) and checking the rows.
 ''' </summary>

@@ -7,7 +7,7 @@ Imports wclSpxx
 Imports Xunit
 
 ''' <summary>
-''' wclSpxx system, database and help screens (issue 11): each form gets a business object over its
+''' wclSpxx system, database and help screens: each form gets a business object over its
 ''' own database of the SQL Server stand-in (BizTestSetup), its boxes are filled and its own handler
 ''' run; the test then checks the file, the rows or the setting. The class shares the collection of
 ''' the other tests that write the test assembly's .config (NConnectionString), so they never overlap.

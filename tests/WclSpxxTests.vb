@@ -6,7 +6,7 @@ Imports wclSpxx
 Imports Xunit
 
 ''' <summary>
-''' wclSpxx main window and POS (issue 10): the screens are built from their designers, .resx and
+''' wclSpxx main window and POS: the screens are built from their designers, .resx and
 ''' settings, given a business object over a fresh database of the SQL Server stand-in, and driven
 ''' through their own buttons and handlers; dialogs they open are answered by a timer.
 ''' </summary>
