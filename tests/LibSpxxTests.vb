@@ -217,6 +217,9 @@ Public Class LibSpxxTests
         Assert.Equal({-1.0, 3.0}, back.POS销售商品.Cast(Of dsSpxs.POS销售商品Row)().Select(Function(r) r.销售数量).OrderBy(Function(x) x).ToArray())
         Dim tj = sp.GetQryTjSpxs(New DataSet, "")
         Assert.Equal(2.0, CDbl(tj.Tables(0).Rows(0)("销售数量")))
+        ' two sales lines and three stock movements: each is counted once
+        Dim rec = sp.GetQryPosSpxsRec(New DataSet, "", VvId).Tables(0).Rows(0)
+        Assert.Equal({2.0, 8.0}, {CDbl(rec("商品数量")), CDbl(rec("库存量"))})
     End Sub
 
     <Fact>
@@ -231,7 +234,8 @@ Public Class LibSpxxTests
         Dim yj = sp.GetQryKcyj(New DataSet, "")
         Assert.Single(yj.Tables(0).Rows.Cast(Of DataRow))
         Assert.Equal("可口可乐", CStr(yj.Tables(0).Rows(0)("商品名称")))
-        Assert.Equal(2, sp.GetQryKcxxAndSpxx(New dsKcxx, "").库存信息.Count)
+        Dim kx = sp.GetQryKcxxAndSpxx(New dsKcxx, "")
+        Assert.Equal({2, 2}, {kx.库存信息.Count, kx.商品信息.Count})
 
         Dim pd = New dsPdxx().PDXX.NewPDXXRow
         pd.CZY = CInt(VvId) : pd.SPTM = "6901234567892" : pd.PDSL = 2 : pd.PDDATE = Now

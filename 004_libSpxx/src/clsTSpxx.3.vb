@@ -134,14 +134,14 @@ Partial Public Class clsTSpxx
         Dim strSql As String
 
         If strWhere <> "" Then
-            strSql = "select c.商品条码,c.商品名称,sum(a.销售数量) as 商品数量,sum(a.销售总金额) as 商品金额,sum(b.变动数量) as 库存量" _
-                    & " from POS销售商品 a,库存信息 b,商品信息 c " & " where " _
+            strSql = "select c.商品条码,c.商品名称,sum(a.销售数量) as 商品数量,sum(a.销售总金额) as 商品金额,max(b.变动数量) as 库存量" _
+                    & " from POS销售商品 a,(select 商品条码,sum(变动数量) as 变动数量 from 库存信息 group by 商品条码) b,商品信息 c " & " where " _
                     & " a.商品操作ID=c.操作ID and c.操作ID=b.商品条码 and " _
                     & " a.操作员='" & Replace(strVVId, "'", "''") & "' " & strWhere _
                     & " group by c.商品条码,c.商品名称"
         Else
-            strSql = "select c.商品条码,c.商品名称,sum(a.销售数量) as 商品数量,sum(a.销售总金额) as 商品金额,sum(b.变动数量) as 库存量" _
-                   & " from POS销售商品 a,库存信息 b,商品信息 c " & " where " _
+            strSql = "select c.商品条码,c.商品名称,sum(a.销售数量) as 商品数量,sum(a.销售总金额) as 商品金额,max(b.变动数量) as 库存量" _
+                   & " from POS销售商品 a,(select 商品条码,sum(变动数量) as 变动数量 from 库存信息 group by 商品条码) b,商品信息 c " & " where " _
                    & " a.商品操作ID=c.操作ID and c.操作ID=b.商品条码 and " _
                    & " a.操作员='" & Replace(strVVId, "'", "''") & "'" _
                    & " group by c.商品条码,c.商品名称"
@@ -413,6 +413,7 @@ Partial Public Class clsTSpxx
 
         Try
             dsKcxxIn.Merge(GetDataSet(strSql1, "库存信息"))
+            dsKcxxIn.Merge(GetDataSet(strSql2, "商品信息"))
             dsKcxxIn.Merge(GetDataSet(strSql, "DICT_KCBD"))
             For Each dr As DataRow In dsKcxxIn.商品信息.Rows
                 dr("商品名称") = sEncry.DecryptString(dr("商品名称"))
