@@ -325,17 +325,24 @@ Public Class WclSpxxScreenTests
     End Sub
 
     <Fact>
-    Public Sub PriceChange_SetsThePriceAndRecordsTheHistory()
+    Public Sub PriceChange_EnterOnTheGoodsGrid_SetsThePriceAndRecordsTheHistory()
         Dim conn As String = ""
         Dim biz = BizTestSetup.NewBiz(conn)
         Dim a = BizTestSetup.AddGoods(biz, "69" & Tag() & "93", "可乐", "饮料", "3")
-        Dim f As New wclSpxx.frmSetup_spjg
-        f.Init(biz, a.操作ID)
-        Show(f)
-        Assert.Equal("3.00", Ctl(Of TextBox)(f, "txtYsj").Text)
-        SetText(f, "txtYxsj", "4.5")
-        Press(f, "btnSave")
-        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Dim f = Show(New wclSpxx.frmSP_BDJG With {.sBiz = biz})
+        Press(f, "btnFind")
+        Dim dg = Ctl(Of DataGridView)(f, "dgSpxx")
+        SelectRow(dg, "商品条码", a.商品条码)
+        dg.Focus()
+        Dim strOld As String = ""
+        OnDialog("frmSetup_spjg", Sub(d)
+                                      strOld = Ctl(Of TextBox)(d, "txtYsj").Text
+                                      SetText(d, "txtYxsj", "4.5")
+                                      Press(d, "btnSave")
+                                  End Sub)
+        dg.PreProcessMessage(Message.Create(dg.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
+        f.Close()
+        Assert.Equal("3.00", strOld)
 
         Assert.Equal(4.5D, CDec(BizTestSetup.Scalar(conn, "select 预设售价 from 商品信息 where 操作ID=@id", "@id", a.操作ID)))
         Assert.Equal(3D, CDec(BizTestSetup.Scalar(conn, "select 原先售价 from 商品调价 where 商品操作ID=@id", "@id", a.操作ID)))

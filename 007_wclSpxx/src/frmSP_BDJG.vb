@@ -21,9 +21,9 @@ Public Class frmSP_BDJG
     ''' <remarks></remarks>
     Protected Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, ByVal keyData As System.Windows.Forms.Keys) As Boolean
         '回车键操作响应
-        If keyData = Keys.Enter And Me.ActiveControl.[GetType]().Name = "DataGridTextBox" Then
-            ' The check matches only the runtime type name "DataGridTextBox". After EditData the
-            ' key still goes to the base class, so the default Enter handling also runs.
+        If keyData = Keys.Enter And dgSpxx.Focused Then
+            ' Enter on the goods grid opens the price setting. After EditData the key still goes
+            ' to the base class, so the default Enter handling also runs.
             Call EditData()
         End If
         Return MyBase.ProcessCmdKey(msg, keyData)
