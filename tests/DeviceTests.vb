@@ -183,7 +183,6 @@ Public Class DeviceTests
         Directory.CreateDirectory(Path.Combine(strRoot, "down", "WIS"))
         Directory.CreateDirectory(strWork)
         File.WriteAllText(Path.Combine(strRoot, "down", "WIS", "POSVER.TXT"), "20261215" & vbCrLf & "SPOS.TXT" & vbCrLf)
-        File.WriteAllText(Path.Combine(strRoot, "down", "SPOS.TXT"), "新版本")
         File.WriteAllText(Path.Combine(strWork, "LOCALVER.TXT"), "20200101" & vbCrLf)
         Dim t As New Sockets.TcpListener(IPAddress.Loopback, 0)
         t.Start()
@@ -221,6 +220,10 @@ Public Class DeviceTests
             pItem.SetValue(oSet, "http://127.0.0.1:" & iPort & "/down/", {"UpdateDownUrl"})
             Directory.SetCurrentDirectory(strWork)
             Dim upd As New libUser.clsTUpdate
+            ' a listed file that fails to download keeps the old version, so it is fetched next time
+            upd.UpdateFile()
+            Assert.Equal("20200101", File.ReadAllLines(Path.Combine(strWork, "LOCALVER.TXT"))(0))
+            File.WriteAllText(Path.Combine(strRoot, "down", "SPOS.TXT"), "新版本")
             upd.UpdateFile()
             Assert.Equal("新版本", File.ReadAllText(Path.Combine(strWork, "SPOS.TXT")))
             Assert.Equal("20261215", File.ReadAllLines(Path.Combine(strWork, "LOCALVER.TXT"))(0))

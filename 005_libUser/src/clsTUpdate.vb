@@ -55,6 +55,7 @@ Public Class clsTUpdate
 
             Catch eDog2 As Exception
                 pub.clsTTrace.TraceError(eDog2)
+                If Not IsNothing(sReader1) Then sReader1.Close()
 
             End Try
 
@@ -111,6 +112,7 @@ Public Class clsTUpdate
 
             Catch eDog2 As Exception
                 pub.clsTTrace.TraceError(eDog2)
+                If Not IsNothing(sReader1) Then sReader1.Close()
 
             End Try
 
@@ -135,6 +137,7 @@ Public Class clsTUpdate
             Console.WriteLine("完成文件下载:" & strFileIn)
         Catch eDog5 As Exception
             pub.clsTTrace.TraceError(eDog5)
+            Throw
         End Try
     End Sub
 
