@@ -56,9 +56,6 @@ Public Class frmSP_SPXX_LC
             Dim rowSpxx As dsSpxx.商品信息Row = dsSpxxData.商品信息.New商品信息Row
             If Not IsNothing(growSpxx) Then
                 rowSpxx.操作ID = growSpxx.Item("操作ID").ToString
-                ' Editing keeps the same 操作ID and removes the local row first, so the insert below
-                ' replaces it instead of adding a second copy.
-                sBiz.sSpxxMod.sSpxx.DeleteLocalSpxxByCzid(growSpxx.Item("操作ID").ToString)
             Else
                 rowSpxx.操作ID = sBiz.sComm.GetCZID("311", 0)
             End If
@@ -89,6 +86,9 @@ Public Class frmSP_SPXX_LC
             saValue(1) = rowSpxx.商品名称
             saValue(2) = rowSpxx.商品简码
 
+            ' Editing keeps the same 操作ID and removes the local row just before the insert, so the
+            ' insert replaces it instead of adding a second copy; a failed insert puts the old row back.
+            If Not IsNothing(growSpxx) Then sBiz.sSpxxMod.sSpxx.DeleteLocalSpxxByCzid(growSpxx.Item("操作ID").ToString)
             If sBiz.sSpxxMod.sSpxx.InsertLocalSpxxByRow(rowSpxx) > 0 Then
 
                 '加入列表
@@ -104,6 +104,7 @@ Public Class frmSP_SPXX_LC
                 ' and Add to disabled, overriding the two lines above.
                 Me.btnAdd_Click(sender, e)
             Else
+                If Not IsNothing(growSpxx) Then sBiz.sSpxxMod.sSpxx.InsertLocalSpxxByRow(growSpxx)
                 MsgBox("很抱歉,保存失败", , "提示")
             End If
 
