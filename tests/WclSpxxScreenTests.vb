@@ -335,14 +335,17 @@ Public Class WclSpxxScreenTests
         SelectRow(dg, "商品条码", a.商品条码)
         dg.Focus()
         Dim strOld As String = ""
+        Dim res As DialogResult = DialogResult.None
         OnDialog("frmSetup_spjg", Sub(d)
                                       strOld = Ctl(Of TextBox)(d, "txtYsj").Text
                                       SetText(d, "txtYxsj", "4.5")
                                       Press(d, "btnSave")
+                                      res = d.DialogResult
                                   End Sub)
         dg.PreProcessMessage(Message.Create(dg.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
         f.Close()
         Assert.Equal("3.00", strOld)
+        Assert.Equal(DialogResult.OK, res)
 
         Assert.Equal(4.5D, CDec(BizTestSetup.Scalar(conn, "select 预设售价 from 商品信息 where 操作ID=@id", "@id", a.操作ID)))
         Assert.Equal(3D, CDec(BizTestSetup.Scalar(conn, "select 原先售价 from 商品调价 where 商品操作ID=@id", "@id", a.操作ID)))
